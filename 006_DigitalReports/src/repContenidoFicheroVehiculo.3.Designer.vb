@@ -1,0 +1,4 @@
+Partial Public Class repContenidoFicheroVehiculo
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class
