@@ -18,6 +18,11 @@ Namespace Idioma
 		Basque = 1069
 		Galician = 1110
 
+		' Other names of Spanish (Castilian) and Catalan.
+		CAS = Spanish
+		Castellano = Spanish
+		CAT = Catala
+
 	End Enum
 
 End Namespace
