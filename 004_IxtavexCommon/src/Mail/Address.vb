@@ -637,7 +637,12 @@ Partial Public Class SMTP
         End Try
 
         If m_UseDefaultCredentials Then
-            m_SmtpClientW.UseDefaultCredentials = True
+            ' Mono has no default (Windows) credentials and throws here; the client then stays
+            ' anonymous, which is what default credentials give a server that asks for none.
+            Try
+                m_SmtpClientW.UseDefaultCredentials = True
+            Catch ex As NotImplementedException
+            End Try
         Else
             m_SmtpClientW.UseDefaultCredentials = False
             Try

@@ -45,7 +45,8 @@ Namespace PageHTML
             If Not _ForeColor.IsEmpty Then cRet += "color: " & pHtmlColor(_ForeColor) & "; "
             If Not _BackColor.IsEmpty Then cRet += "background-color: " & pHtmlColor(_BackColor) & "; "
             If _Font IsNot Nothing Then
-                cRet += "font-family: " & _Font.Name & "; "
+                ' The family asked for, not the one this machine substitutes for it.
+                cRet += "font-family: " & If(_Font.OriginalFontName, _Font.Name) & "; "
                 cRet += "font-size: " & _Font.SizeInPoints.ToString(Globalization.CultureInfo.InvariantCulture) & "pt; "
                 If _Font.Bold Then cRet += "font-weight: bold; "
                 If _Font.Italic Then cRet += "font-style: italic; "
