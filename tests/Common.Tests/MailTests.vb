@@ -94,6 +94,41 @@ Public Class MailTests
         Assert.Contains("CONFIDENTIALITY NOTICE", body)
     End Sub
 
+    ' With sendAsync, Send returns at once and StatusSend reports the outcome.
+    <Fact>
+    Public Sub AsyncSendReportsItsOutcomeInStatusSend()
+        Dim sink As New SmtpSink
+        Dim smtp As SMTP = SMTP.GetInstance
+        smtp.DisConnect()
+        Assert.True(smtp.Connect("127.0.0.1", sink.Port, "", "", False, True))
+        Assert.True(smtp.Send(New Message("a@b.c", "d@e.f", "Async", "body")))
+        smtp.DisConnect()
+        Assert.True(sink.Done.Wait(10000))
+        Dim waited As Integer = 0
+        While smtp.StatusSend = 1 AndAlso waited < 10000
+            Threading.Thread.Sleep(50)
+            waited += 50
+        End While
+        Assert.Equal(0, smtp.StatusSend)
+        Assert.Contains("Subject: Async", sink.Data)
+    End Sub
+
+    <Fact>
+    Public Sub SendToClosedPortFailsWithLastErrorString()
+        Dim closed As New TcpListener(IPAddress.Loopback, 0)
+        closed.Start()
+        Dim port As Integer = CType(closed.LocalEndpoint, IPEndPoint).Port
+        closed.Stop()
+
+        Dim smtp As SMTP = SMTP.GetInstance
+        smtp.DisConnect()
+        Assert.True(smtp.Connect("127.0.0.1", port, "", "", False))
+        Dim sent As Boolean = smtp.Send(New Message("a@b.c", "d@e.f", "s", "b"))
+        smtp.DisConnect()
+        Assert.False(sent)
+        Assert.NotEqual("", smtp.LastErrorString)
+    End Sub
+
     <Fact>
     Public Sub SendWithoutConnectFails()
         Dim smtp As SMTP = SMTP.GetInstance
