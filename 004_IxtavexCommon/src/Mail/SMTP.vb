@@ -60,6 +60,7 @@ Partial Public Class SMTP
             m_LastErrorString = ex.Message
             If ex.InnerException IsNot Nothing Then m_LastErrorString += " " & ex.InnerException.Message
             m_StatusSend = -1
+            RemoveHandler m_SmtpClientW.SendCompleted, AddressOf pSendCompleted
             mm.Dispose()
             Return False
         End Try
