@@ -1072,7 +1072,8 @@ Public Class HandlerFicheroConductor
             ' Monthly activity is computed with the same fill flag as the working days, so the
             ' months and days are built on the same basis.
             Dim activitiesPerMonth As List(Of ActivityPerMonth) = ficheroConductor.GetActividadPorMeses(_OmplirDiesDeDescansManual)
-            CType(_report.subJornadas.ReportSource, repAnalisisFicheroConductorActividades).DataSource = activitiesPerMonth
+            ' The calendar subreport prints one row per month (ActivityMonth); each ActivityPerMonth holds a year's months.
+            CType(_report.subJornadas.ReportSource, repAnalisisFicheroConductorJornadasTrabajadas).DataSource = activitiesPerMonth.SelectMany(Function(year) year.Months).ToList()
 
             GestorInfracciones = Nothing
             ' A single analyser supplies every period grid and the infractions subreport

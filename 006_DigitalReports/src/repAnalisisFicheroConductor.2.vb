@@ -196,7 +196,7 @@ Partial Public Class repAnalisisFicheroConductor
     ''' printed text cannot tell them apart. Types not listed print their enumeration member name,
     ''' which is not taken from the localized resources.
     ''' </summary>
-    Private Function getTipo(ByVal p_tipo As DigitalRules.Util.TipoActividad) As String
+    Friend Shared Function getTipo(ByVal p_tipo As DigitalRules.Util.TipoActividad) As String
         Select Case p_tipo
             Case DigitalRules.Util.TipoActividad.CDT
                 Return My.Resources.FileReports.TipoActividadNormal

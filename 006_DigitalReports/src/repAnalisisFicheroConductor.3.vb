@@ -18,14 +18,14 @@ Partial Public Class repAnalisisFicheroConductor
                 Case colTotalConduccion3.Name
                     ' A Nothing cell converts to TimeSpan.Zero before formatting.
                     Dim totalConduccion As TimeSpan = view.GetRowCellValue(e.RowHandle, "TotalConduccion")
-                    e.Value = Util.FormatTimeSpan(totalConduccion)
+                    e.Value = DigitalRules.Util.FormatTimeSpan(totalConduccion)
                 Case colMaximoConduccion3.Name
                     Dim maximoConduccion As TimeSpan = view.GetRowCellValue(e.RowHandle, "MaximoConduccion")
-                    e.Value = Util.FormatTimeSpan(maximoConduccion)
+                    e.Value = DigitalRules.Util.FormatTimeSpan(maximoConduccion)
                 Case colTipoDeActividad3.Name
                     ' The stored value is converted to the enum before getTipo maps it to display
                     ' text.
-                    Dim tipoActividad As Util.TipoActividad = view.GetRowCellValue(e.RowHandle, "TipoActividad")
+                    Dim tipoActividad As DigitalRules.Util.TipoActividad = view.GetRowCellValue(e.RowHandle, "TipoActividad")
                     e.Value = getTipo(tipoActividad)
                 Case colInfraccionDetalle3.Name
                     Dim infraccionDetalle As Infraccion = view.GetRowCellValue(e.RowHandle, "InfraccionDetalle")
@@ -43,12 +43,12 @@ Partial Public Class repAnalisisFicheroConductor
 
                 Case colTotalDescanso4.Name
                     Dim totalDescanso As TimeSpan = view.GetRowCellValue(e.RowHandle, "TotalDescanso")
-                    e.Value = Util.FormatTimeSpan(totalDescanso)
+                    e.Value = DigitalRules.Util.FormatTimeSpan(totalDescanso)
                 Case colMinimoDescanso4.Name
                     Dim minimoDescanso As TimeSpan = view.GetRowCellValue(e.RowHandle, "MinimoDescanso")
-                    e.Value = Util.FormatTimeSpan(minimoDescanso)
+                    e.Value = DigitalRules.Util.FormatTimeSpan(minimoDescanso)
                 Case colTipoDeActividad4.Name
-                    Dim tipoActividad As Util.TipoActividad = view.GetRowCellValue(e.RowHandle, "TipoActividad")
+                    Dim tipoActividad As DigitalRules.Util.TipoActividad = view.GetRowCellValue(e.RowHandle, "TipoActividad")
                     e.Value = getTipo(tipoActividad)
                 Case colInfraccionDetalle4.Name
                     ' A Date left at its default (Nothing) means no compensation was recorded.
@@ -114,10 +114,10 @@ Partial Public Class repAnalisisFicheroConductor
             Select Case e.Column.Name
                 Case colTotalConduccion5.Name
                     Dim totalConduccion As TimeSpan = view.GetRowCellValue(e.RowHandle, "TotalConduccion")
-                    e.Value = Util.FormatTimeSpan(totalConduccion)
+                    e.Value = DigitalRules.Util.FormatTimeSpan(totalConduccion)
                 Case colMaximoConduccion5.Name
                     Dim maximoConduccion As TimeSpan = view.GetRowCellValue(e.RowHandle, "MaximoConduccion")
-                    e.Value = Util.FormatTimeSpan(maximoConduccion)
+                    e.Value = DigitalRules.Util.FormatTimeSpan(maximoConduccion)
                 Case colInfraccionDetalle5.Name
                     Dim infraccionDetalle As Infraccion = view.GetRowCellValue(e.RowHandle, "InfraccionDetalle")
                     If infraccionDetalle IsNot Nothing Then e.Value = infraccionDetalle.IdInfraccion & ". " & infraccionDetalle.Nombre

@@ -18,6 +18,118 @@ Partial Public Class repInfracciones
 
 #End Region
 
+    ''' <summary>
+    ''' ManagerRepInfracciones.GetReport passes the infractions flag before the activities flag.
+    ''' </summary>
+    Public Sub New(ByVal verDetalleInfracciones As Boolean, ByVal verActividades As Boolean, ByVal noShowEmpty As Boolean, ByVal dataI As Date, ByVal dataF As Date)
+        MyBase.New()
+        InitializeComponent()
+        m_verDetalleInfracciones = verDetalleInfracciones
+        m_verActividades = verActividades
+        m_NoShowReportInfraccionsEmpty = noShowEmpty
+        m_fechaInicial = dataI
+        m_fechaFinal = dataF
+        lblTitol.Text = My.Resources.DigitalReports.Infracciones & " (" & m_fechaInicial.ToString("d") & " - " & m_fechaFinal.ToString("d") & ")"
+    End Sub
+
+#Region " Grid 0 - Conducción ininterrumpida "
+
+    Private Sub gvConduccionIninterrumpida_CustomUnboundColumnData(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CustomColumnDataEventArgs) Handles gvConduccionIninterrumpida.CustomUnboundColumnData
+        Dim view As ColumnView = CType(sender, ColumnView)
+        If e.IsGetData Then
+            Select Case e.Column.Name
+                Case colTotalConduccion.Name
+                    Dim TotalConduccion As TimeSpan = view.GetRowCellValue(e.RowHandle, "TotalConduccion")
+                    e.Value = DigitalRules.Util.FormatTimeSpan(TotalConduccion)
+                Case colMaximoConduccion.Name
+                    Dim MaximoConduccion As TimeSpan = view.GetRowCellValue(e.RowHandle, "MaximoConduccion")
+                    e.Value = DigitalRules.Util.FormatTimeSpan(MaximoConduccion)
+                Case colInfraccionDetalle.Name
+                    Dim infraccionDetalle As Infraccion = CType(view.GetRowCellValue(e.RowHandle, "InfraccionDetalle"), Infraccion)
+                    If infraccionDetalle IsNot Nothing Then e.Value = infraccionDetalle.IdInfraccion & ". " & infraccionDetalle.Nombre
+            End Select
+        End If
+    End Sub
+
+#End Region
+
+#Region " Grid 1 - Conducción diaria "
+
+    Private Sub gvConduccionDiaria_CustomUnboundColumnData(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CustomColumnDataEventArgs) Handles gvConduccionDiaria.CustomUnboundColumnData
+        Dim view As ColumnView = CType(sender, ColumnView)
+        If e.IsGetData Then
+            Select Case e.Column.Name
+                Case colTotalConduccion1.Name
+                    Dim TotalConduccion As TimeSpan = view.GetRowCellValue(e.RowHandle, "TotalConduccion")
+                    e.Value = DigitalRules.Util.FormatTimeSpan(TotalConduccion)
+                Case colMaximoConduccion1.Name
+                    Dim MaximoConduccion As TimeSpan = view.GetRowCellValue(e.RowHandle, "MaximoConduccion")
+                    e.Value = DigitalRules.Util.FormatTimeSpan(MaximoConduccion)
+                Case colTipoDeActividad1.Name
+                    Dim tipoDeActividad As DigitalRules.Util.TipoActividad = CType(view.GetRowCellValue(e.RowHandle, "TipoActividad"), Integer)
+                    e.Value = repAnalisisFicheroConductor.getTipo(tipoDeActividad)
+                Case colInfraccionDetalle1.Name
+                    Dim infraccionDetalle As Infraccion = CType(view.GetRowCellValue(e.RowHandle, "InfraccionDetalle"), Infraccion)
+                    If infraccionDetalle IsNot Nothing Then e.Value = infraccionDetalle.IdInfraccion & ". " & infraccionDetalle.Nombre
+            End Select
+        End If
+    End Sub
+
+#End Region
+
+#Region " Grid 2 - Descanso diario "
+
+    ''' <summary>
+    ''' The infraction text replaces the rest-unification marker when both apply.
+    ''' </summary>
+    Private Sub gvDescansoDiario_CustomUnboundColumnData(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CustomColumnDataEventArgs) Handles gvDescansoDiario.CustomUnboundColumnData
+        Dim view As ColumnView = CType(sender, ColumnView)
+        If e.IsGetData Then
+            Select Case e.Column.Name
+                Case colTotalDescanso2.Name
+                    Dim TotalDescanso As TimeSpan = view.GetRowCellValue(e.RowHandle, "TotalDescanso")
+                    e.Value = DigitalRules.Util.FormatTimeSpan(TotalDescanso)
+                Case colMinimoDescanso2.Name
+                    Dim MinimoDescanso As TimeSpan = view.GetRowCellValue(e.RowHandle, "MinimoDescanso")
+                    e.Value = DigitalRules.Util.FormatTimeSpan(MinimoDescanso)
+                Case colTipoDeActividad2.Name
+                    Dim tipoDeActividad As DigitalRules.Util.TipoActividad = CType(view.GetRowCellValue(e.RowHandle, "TipoActividad"), Integer)
+                    e.Value = repAnalisisFicheroConductor.getTipo(tipoDeActividad)
+                Case colInfraccionDetalle2.Name
+                    Dim UnificacionDePausas As Boolean = view.GetRowCellValue(e.RowHandle, "UnioDePausesPerInterrupcions")
+                    If UnificacionDePausas Then e.Value = "* " & My.Resources.FileReports.UnificacionDescansos
+                    Dim infraccionDetalle As Infraccion = CType(view.GetRowCellValue(e.RowHandle, "InfraccionDetalle"), Infraccion)
+                    If infraccionDetalle IsNot Nothing Then e.Value = infraccionDetalle.IdInfraccion & ". " & infraccionDetalle.Nombre
+            End Select
+        End If
+    End Sub
+
+#End Region
+
+#Region " Grid 3 - Conducción semanal "
+
+    Private Sub gvConduccionSemanal_CustomUnboundColumnData(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CustomColumnDataEventArgs) Handles gvConduccionSemanal.CustomUnboundColumnData
+        Dim view As ColumnView = CType(sender, ColumnView)
+        If e.IsGetData Then
+            Select Case e.Column.Name
+                Case colTotalConduccion3.Name
+                    Dim TotalConduccion As TimeSpan = view.GetRowCellValue(e.RowHandle, "TotalConduccion")
+                    e.Value = DigitalRules.Util.FormatTimeSpan(TotalConduccion)
+                Case colMaximoConduccion3.Name
+                    Dim MaximoConduccion As TimeSpan = view.GetRowCellValue(e.RowHandle, "MaximoConduccion")
+                    e.Value = DigitalRules.Util.FormatTimeSpan(MaximoConduccion)
+                Case colTipoDeActividad3.Name
+                    Dim tipoDeActividad As DigitalRules.Util.TipoActividad = CType(view.GetRowCellValue(e.RowHandle, "TipoActividad"), Integer)
+                    e.Value = repAnalisisFicheroConductor.getTipo(tipoDeActividad)
+                Case colInfraccionDetalle3.Name
+                    Dim infraccionDetalle As Infraccion = CType(view.GetRowCellValue(e.RowHandle, "InfraccionDetalle"), Infraccion)
+                    If infraccionDetalle IsNot Nothing Then e.Value = infraccionDetalle.IdInfraccion & ". " & infraccionDetalle.Nombre
+            End Select
+        End If
+    End Sub
+
+#End Region
+
 #Region " Grid 4 - Descanso semanal "
 
     Private Sub GridView1_CustomUnboundColumnData_4(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CustomColumnDataEventArgs) Handles gvDescansoSemanal.CustomUnboundColumnData
@@ -39,7 +151,7 @@ Partial Public Class repInfracciones
                     ' The stored value is converted through Integer into the activity enum
                     ' before it is turned into text.
                     Dim tipoDeActividad As DigitalRules.Util.TipoActividad = CType(view.GetRowCellValue(e.RowHandle, "TipoActividad"), Integer)
-                    e.Value = getTipo(tipoDeActividad)
+                    e.Value = repAnalisisFicheroConductor.getTipo(tipoDeActividad)
 
                 Case colInfraccionDetalle4.Name
                     Dim recuperacionDescanso As DateTime

@@ -7,7 +7,7 @@ Public Class repKmsPerConductor
         InitializeComponent()
     End Sub
 
-    Private Sub xBKms_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs)
+    Private Sub xBKms_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles xEKms.BeforePrint, xBKms.BeforePrint
         Dim lblControl As DevExpress.XtraReports.UI.XRLabel
         lblControl = CType(sender, DevExpress.XtraReports.UI.XRLabel)
 

@@ -17,11 +17,11 @@ Public Class repKmsPerVehicle
         ' A reading of -1 means no data; the check compares the printed text exactly.
         If lbl.Text = "-1" Then
             lbl.Text = My.Resources.DigitalReports.noDataRep
-            lbl.ForeColor = Drawing.Color.LightGray
+            lbl.ForeColor = System.Drawing.Color.LightGray
         Else
             ' The same label prints every row, so reset the colour or a no-data row's grey carries
             ' over.
-            lbl.ForeColor = Drawing.Color.Gray
+            lbl.ForeColor = System.Drawing.Color.Gray
         End If
     End Sub
 

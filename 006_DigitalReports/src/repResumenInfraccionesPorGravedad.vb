@@ -114,7 +114,7 @@ Public Class repResumenInfraccionesPorGravedad
             Public Shared ReadOnly height As Integer = 61
 
             Class font
-                Public Shared titol As Font = commonStyle.font.titol
+                Public Shared titol As System.Drawing.Font = commonStyle.font.titol
             End Class
 
             Class backgroundColor
