@@ -227,16 +227,16 @@ Public Class Config
     ''' be read are skipped without error.
     ''' </summary>
     Private Function pFindFolders(ByVal _path As String, ByVal _pattern As String) As List(Of String)
-        Dim oOriginal As New IO.DirectoryInfo(_path)
+        Dim oOriginal As New System.IO.DirectoryInfo(_path)
         Dim folders As New List(Of String)
 
         Try
-            folders.AddRange(IO.Directory.GetDirectories(_path, _pattern, IO.SearchOption.TopDirectoryOnly))
+            folders.AddRange(System.IO.Directory.GetDirectories(_path, _pattern, System.IO.SearchOption.TopDirectoryOnly))
         Catch ex As Exception
         End Try
 
         Try
-            For Each dir As IO.DirectoryInfo In oOriginal.GetDirectories()
+            For Each dir As System.IO.DirectoryInfo In oOriginal.GetDirectories()
                 ' A child with the same name as the folder being searched is not entered, for
                 ' example ...\Temp\Temp.
                 If _path.EndsWith("\" & dir.Name) Then
@@ -258,16 +258,16 @@ Public Class Config
     ''' Same walk as pFindFolders, but collects file paths.
     ''' </summary>
     Private Function pFindFiles(ByVal _path As String, ByVal _pattern As String) As List(Of String)
-        Dim oOriginal As New IO.DirectoryInfo(_path)
+        Dim oOriginal As New System.IO.DirectoryInfo(_path)
         Dim folders As New List(Of String)
 
         Try
-            folders.AddRange(IO.Directory.GetFiles(_path, _pattern, IO.SearchOption.TopDirectoryOnly))
+            folders.AddRange(System.IO.Directory.GetFiles(_path, _pattern, System.IO.SearchOption.TopDirectoryOnly))
         Catch ex As Exception
         End Try
 
         Try
-            For Each dir As IO.DirectoryInfo In oOriginal.GetDirectories()
+            For Each dir As System.IO.DirectoryInfo In oOriginal.GetDirectories()
                 If _path.EndsWith("\" & dir.Name) Then
                     Continue For
                 End If
@@ -302,7 +302,7 @@ Public Class Config
             oProgressBar.ChangeText(String.Format(Me.GetIDI("Buscando ficheros configuración en {0}", "Buscant fitxers de configuració a {0}"), cFolderUserProfile))
             oProgressBar.MoveToStep(1)
             Dim allFiles As String()
-            If IO.Directory.Exists(cFolderUserProfile) Then
+            If System.IO.Directory.Exists(cFolderUserProfile) Then
                 allFiles = pFindFiles(cFolderUserProfile, "user.config").ToArray()
             Else
                 allFiles = Nothing
@@ -338,7 +338,7 @@ Public Class Config
                             Continue For
                         End If
 
-                        cXMLConfig = IO.File.ReadAllText(allFiles(i))
+                        cXMLConfig = System.IO.File.ReadAllText(allFiles(i))
                         If cXMLConfig.IndexOf("<ObratorLite.My.MySettings>") > -1 Then
                             ' Obtenir la configuració
                             Dim ini As Integer
@@ -375,7 +375,7 @@ Public Class Config
                         oProgressBar.ChangeText(Me.GetIDI("Actualizando la configuración", "Actualitzant la configuració"))
                         ' Overwrites the current user.config, and Reload makes My.Settings.Info
                         ' hold the copied blob before pLoadFromXML reads it again.
-                        IO.File.Copy(allFiles(indexLastFileVersion), lastFileVersion, True)
+                        System.IO.File.Copy(allFiles(indexLastFileVersion), lastFileVersion, True)
                         My.Settings.Reload()
 
                         Try
@@ -425,7 +425,7 @@ Public Class Config
     ''' </summary>
     Private Sub pRecuperaFtpsPendents()
         Dim cFolderUserProfile As String = Environment.GetEnvironmentVariable("UserProfile")
-        If Not IO.Directory.Exists(cFolderUserProfile) Then
+        If Not System.IO.Directory.Exists(cFolderUserProfile) Then
             Exit Sub
         End If
 
@@ -435,9 +435,9 @@ Public Class Config
         End If
 
         Dim cTargetFolder As String = GetTemporalFolderFTP
-        If Not IO.Directory.Exists(cTargetFolder) Then
+        If Not System.IO.Directory.Exists(cTargetFolder) Then
             Try
-                IO.Directory.CreateDirectory(cTargetFolder)
+                System.IO.Directory.CreateDirectory(cTargetFolder)
             Catch ex As Exception
 
             End Try
@@ -449,12 +449,12 @@ Public Class Config
         Dim fileName As String
         For Each cFolder As String In folders
             ' GetFiles is outside the Try, so an unreadable folder throws to the caller.
-            files = IO.Directory.GetFiles(cFolder, "*.*", IO.SearchOption.TopDirectoryOnly)
+            files = System.IO.Directory.GetFiles(cFolder, "*.*", System.IO.SearchOption.TopDirectoryOnly)
             For Each fileName In files
-                targetFileName = IO.Path.Combine(cTargetFolder, IO.Path.GetFileName(fileName))
+                targetFileName = System.IO.Path.Combine(cTargetFolder, System.IO.Path.GetFileName(fileName))
 
                 Try
-                    If (Not IO.File.Exists(targetFileName)) Then IO.File.Move(fileName, targetFileName)
+                    If (Not System.IO.File.Exists(targetFileName)) Then System.IO.File.Move(fileName, targetFileName)
                 Catch ex As Exception
 
                 End Try
@@ -468,7 +468,7 @@ Public Class Config
     ''' </summary>
     Private Sub pRecuperaMailsPendents()
         Dim cFolderUserProfile As String = Environment.GetEnvironmentVariable("UserProfile")
-        If Not IO.Directory.Exists(cFolderUserProfile) Then
+        If Not System.IO.Directory.Exists(cFolderUserProfile) Then
             Exit Sub
         End If
 
@@ -478,9 +478,9 @@ Public Class Config
         End If
 
         Dim cTargetFolder As String = GetTemporalFolderMail
-        If Not IO.Directory.Exists(cTargetFolder) Then
+        If Not System.IO.Directory.Exists(cTargetFolder) Then
             Try
-                IO.Directory.CreateDirectory(cTargetFolder)
+                System.IO.Directory.CreateDirectory(cTargetFolder)
             Catch ex As Exception
 
             End Try
@@ -491,12 +491,12 @@ Public Class Config
         Dim targetFileName As String
         Dim fileName As String
         For Each cFolder As String In folders
-            files = IO.Directory.GetFiles(cFolder, "*.xml", IO.SearchOption.TopDirectoryOnly)
+            files = System.IO.Directory.GetFiles(cFolder, "*.xml", System.IO.SearchOption.TopDirectoryOnly)
             For Each fileName In files
-                targetFileName = IO.Path.Combine(cTargetFolder, IO.Path.GetFileName(fileName))
+                targetFileName = System.IO.Path.Combine(cTargetFolder, System.IO.Path.GetFileName(fileName))
 
                 Try
-                    If (Not IO.File.Exists(targetFileName)) Then IO.File.Move(fileName, targetFileName)
+                    If (Not System.IO.File.Exists(targetFileName)) Then System.IO.File.Move(fileName, targetFileName)
                 Catch ex As Exception
 
                 End Try
@@ -647,7 +647,7 @@ Public Class Config
     Private Shared Function PROFXXXpGetHardwareOfFile(ByVal _PathFile As String) As String
         Try
             Dim eResult As String = String.Empty
-            If Not IO.File.Exists(_PathFile) Then Return eResult
+            If Not System.IO.File.Exists(_PathFile) Then Return eResult
 
             ' Cargo dicho fichero y recupero el HardwareID
             Dim hXmlDoc As New XmlDocument
@@ -695,7 +695,7 @@ Public Class Config
             oWindow.MoveToStep(1)
             oWindow.ChangeText(Me.GetIDI("Realizando búsqueda ...", "Realizant cerca ..."))
 
-            If IO.Directory.Exists(cFolderUserProfile) Then
+            If System.IO.Directory.Exists(cFolderUserProfile) Then
                 aUsuarios.AddRange(pFindFiles(cFolderUserProfile, "user.config"))
             End If
 
@@ -719,7 +719,7 @@ Public Class Config
                     partsVersion = parts(parts.Length - 2).Split("."c)
 
                     If EsIgual(currentVersion, partsVersion) Then
-                        cXMLConfig = IO.File.ReadAllText(aUsuarios(i))
+                        cXMLConfig = System.IO.File.ReadAllText(aUsuarios(i))
                         If cXMLConfig.IndexOf("<ObratorLite.My.MySettings>") > -1 Then
                             ' Obtenir la configuracio
                             Dim ini As Integer
@@ -2004,7 +2004,7 @@ Public Class Config
         For i As Integer = 0 To m_TransferCards.Count - 1
             xmlCard = oDoc.CreateNode(XmlNodeType.Element, fCardID, String.Empty)
             ' XML
-            Call pCreateU(oDoc, xmlCard, fCardCountry, m_TransferCards.Item(i))
+            Call pCreateU(oDoc, xmlCard, fCardCountry, m_TransferCards(i))
             Call pCreateU(oDoc, xmlCard, fCardNumber, m_TransferCards.Card14(i))
             Call pCreateU(oDoc, xmlCard, fCardHolderName, m_TransferCards.HolderName(i))
             Call pCreateU(oDoc, xmlCard, fCardFileName, m_TransferCards.FileName(i))

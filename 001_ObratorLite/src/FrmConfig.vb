@@ -214,7 +214,7 @@ Partial Public Class FrmConfig
         cmbCountryDefine.Items.Clear()
         pCargaComboCountryDefineX(FileTGD.IFileInfo.eFormats.Spanish, "España")
         pCargaComboCountryDefineX(FileTGD.IFileInfo.eFormats.French, "France")
-        pCargaComboCountryDefineX(FileTGD.IFileInfo.eFormats.Generic, "Rest of Europe")
+        pCargaComboCountryDefineX(FileTGD.IFileInfo.eFormats.European, "Rest of Europe")
     End Sub
     Private Sub pCargaComboCountryDefineX(ByVal oCountry As FileTGD.IFileInfo.eFormats, ByVal sText As String)
         cmbCountryDefine.Items.Add(Utilities.GetStrCountryDefine(oCountry) & "-" & sText)

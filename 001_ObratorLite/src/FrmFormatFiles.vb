@@ -163,7 +163,7 @@ Public Class FrmFormatFiles
 
             '' ficheros de impresión
             myFileList.add(Ixtavex.Common.IO.Directory.GetFiles(m_FolderToFormat, _
-                                             m_Config.Get_SearchPattern_PrintingFiles(IFileInfo.eFormats.Tachograph_Spain), _
+                                             m_Config.SearchPattern_DriverFile(IFileInfo.eFormats.Tachograph_Spain), _
                                              SearchOption.AllDirectories))
 
             '' fichero de vehículo
@@ -175,7 +175,7 @@ Public Class FrmFormatFiles
             '' France
             '' ficheros de impresión
             myFileList.add(Ixtavex.Common.IO.Directory.GetFiles(m_FolderToFormat, _
-                                             m_Config.Get_SearchPattern_PrintingFiles(IFileInfo.eFormats.Tachograph_France), _
+                                             m_Config.SearchPattern_DriverFile(IFileInfo.eFormats.Tachograph_France), _
                                              SearchOption.AllDirectories))
 
             '' fichero de vehículo
@@ -186,7 +186,7 @@ Public Class FrmFormatFiles
             '' Rest of Europe
             '' ficheros de impresión
             myFileList.add(Ixtavex.Common.IO.Directory.GetFiles(m_FolderToFormat, _
-                                             m_Config.Get_SearchPattern_PrintingFiles(IFileInfo.eFormats.Tachograph_RestEurope), _
+                                             m_Config.SearchPattern_DriverFile(IFileInfo.eFormats.Tachograph_RestEurope), _
                                              SearchOption.AllDirectories))
 
             '' fichero de vehículo

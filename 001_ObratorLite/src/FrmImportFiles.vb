@@ -73,11 +73,11 @@ Public Class FrmImportFiles
         Dim _collectedFiles As New fileCollection
         ' Each pattern is searched through all subfolders. A file matching several patterns is
         ' listed once, because fileCollection skips repeats.
-        _collectedFiles.add(Ixtavex.Common.IO.Directory.GetFiles(m_FolderImport, m_Config.SearchPattern_XOF, System.IO.SearchOption.AllDirectories))
+        _collectedFiles.add(Ixtavex.Common.IO.Directory.GetFiles(m_FolderImport, m_Config.SearchPattern_DriverFile(DigitalTacho.FileTGD.IFileInfo.eFormats.XOF), System.IO.SearchOption.AllDirectories))
         _collectedFiles.add(Ixtavex.Common.IO.Directory.GetFiles(m_FolderImport, m_Config.SearchPattern_VehicleFile(DigitalTacho.FileTGD.IFileInfo.eFormats.XOF), System.IO.SearchOption.AllDirectories))
-        _collectedFiles.add(Ixtavex.Common.IO.Directory.GetFiles(m_FolderImport, m_Config.SearchPattern_M1, System.IO.SearchOption.AllDirectories))
+        _collectedFiles.add(Ixtavex.Common.IO.Directory.GetFiles(m_FolderImport, m_Config.SearchPattern_DriverFile(DigitalTacho.FileTGD.IFileInfo.eFormats.M1), System.IO.SearchOption.AllDirectories))
         _collectedFiles.add(Ixtavex.Common.IO.Directory.GetFiles(m_FolderImport, m_Config.SearchPattern_VehicleFile(DigitalTacho.FileTGD.IFileInfo.eFormats.M1), System.IO.SearchOption.AllDirectories))
-        _collectedFiles.add(Ixtavex.Common.IO.Directory.GetFiles(m_FolderImport, m_Config.SearchPattern_V1, System.IO.SearchOption.AllDirectories))
+        _collectedFiles.add(Ixtavex.Common.IO.Directory.GetFiles(m_FolderImport, m_Config.SearchPattern_DriverFile(DigitalTacho.FileTGD.IFileInfo.eFormats.V1), System.IO.SearchOption.AllDirectories))
         _collectedFiles.add(Ixtavex.Common.IO.Directory.GetFiles(m_FolderImport, m_Config.SearchPattern_VehicleFile(DigitalTacho.FileTGD.IFileInfo.eFormats.V1), System.IO.SearchOption.AllDirectories))
         ' fill clears the list first. Files are checked on load and browse, but after an import
         ' they are listed unchecked, so files that could not be moved are not re-imported by

@@ -808,7 +808,7 @@ Partial Public Class frmInforme
     ''' therefore flips the order instead of starting with descending.
     ''' </summary>
     Private Sub ListViewSort(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs, ByVal listV As ListView)
-        If e.Column = lvwColumnSorter.ColumnToSort Then
+        If e.Column = lvwColumnSorter.ColumnIdx Then
             ' Reverse the current sort direction for this column.
             If (lvwColumnSorter.Order = SortOrder.Ascending) Then
                 lvwColumnSorter.Order = SortOrder.Descending
@@ -817,7 +817,7 @@ Partial Public Class frmInforme
             End If
         Else
             ' Set the column number that is to be sorted; default to descending.
-            lvwColumnSorter.ColumnToSort = e.Column
+            lvwColumnSorter.ColumnIdx = e.Column
             lvwColumnSorter.Order = SortOrder.Descending
         End If
 

@@ -142,11 +142,11 @@ Public Class FTPServer
         Dim listFiles As List(Of String) = New List(Of String)
         listFiles = New List(Of String)
         Dim oConfig As Config = Config.GetInstance
-        listFiles.AddRange(Ixtavex.Common.IO.Directory.GetFiles(path, oConfig(DigitalTacho.FileTGD.IFileInfo.eFormats.TachoRequest), System.IO.SearchOption.TopDirectoryOnly))
+        listFiles.AddRange(Ixtavex.Common.IO.Directory.GetFiles(path, oConfig.SearchPattern_DriverFile(DigitalTacho.FileTGD.IFileInfo.eFormats.TachoRequest), System.IO.SearchOption.TopDirectoryOnly))
         listFiles.AddRange(Ixtavex.Common.IO.Directory.GetFiles(path, oConfig.SearchPattern_VehicleFile(DigitalTacho.FileTGD.IFileInfo.eFormats.TachoRequest), System.IO.SearchOption.TopDirectoryOnly))
-        listFiles.AddRange(Ixtavex.Common.IO.Directory.GetFiles(path, oConfig(DigitalTacho.FileTGD.IFileInfo.eFormats.RorData), System.IO.SearchOption.TopDirectoryOnly))
+        listFiles.AddRange(Ixtavex.Common.IO.Directory.GetFiles(path, oConfig.SearchPattern_DriverFile(DigitalTacho.FileTGD.IFileInfo.eFormats.RorData), System.IO.SearchOption.TopDirectoryOnly))
         listFiles.AddRange(Ixtavex.Common.IO.Directory.GetFiles(path, oConfig.SearchPattern_VehicleFile(DigitalTacho.FileTGD.IFileInfo.eFormats.RorData), System.IO.SearchOption.TopDirectoryOnly))
-        listFiles.AddRange(Ixtavex.Common.IO.Directory.GetFiles(path, oConfig(DigitalTacho.FileTGD.IFileInfo.eFormats.LinkRequest), System.IO.SearchOption.TopDirectoryOnly))
+        listFiles.AddRange(Ixtavex.Common.IO.Directory.GetFiles(path, oConfig.SearchPattern_DriverFile(DigitalTacho.FileTGD.IFileInfo.eFormats.LinkRequest), System.IO.SearchOption.TopDirectoryOnly))
         listFiles.AddRange(Ixtavex.Common.IO.Directory.GetFiles(path, oConfig.SearchPattern_VehicleFile(DigitalTacho.FileTGD.IFileInfo.eFormats.LinkRequest), System.IO.SearchOption.TopDirectoryOnly))
         For Each fileName As String In listFiles
             Try
