@@ -13,6 +13,7 @@ Namespace DevExpress.XtraEditors
     Public Class XtraForm
         Inherits Form
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel
+        Public ReadOnly Property Appearance As New AppearanceObject
     End Class
 
     Public Class SimpleButton
