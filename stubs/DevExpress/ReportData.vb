@@ -30,12 +30,15 @@ Namespace DevExpress
             Return obj
         End Function
 
-        ''' <summary>The rows of a data source: a list, an IListSource or any enumerable; Nothing gives no rows.</summary>
+        ''' <summary>The rows of a data source: a list, an IListSource or any enumerable; another object is one row;
+        ''' Nothing gives no rows.</summary>
         Public Function Rows(ByVal source As Object, Optional ByVal member As String = "") As List(Of Object)
             Dim result As New List(Of Object)
-            If source Is Nothing OrElse TypeOf source Is String Then Return result
-            Dim list As Object = If(TypeOf source Is IEnumerable OrElse TypeOf source Is IListSource, ListBindingHelper.GetList(source, member), Nothing)
-            If TypeOf list Is IEnumerable Then
+            If source Is Nothing Then Return result
+            Dim list As Object = ListBindingHelper.GetList(source, member)
+            If TypeOf list Is String OrElse Not TypeOf list Is IEnumerable Then
+                If list IsNot Nothing Then result.Add(list)
+            Else
                 For Each r As Object In DirectCast(list, IEnumerable)
                     result.Add(r)
                 Next

@@ -187,10 +187,14 @@ Namespace DevExpress.XtraReports.UI
                 Case PageInfo.None : Return info.Text
                 Case PageInfo.DateTime : value = Date.Now
                 Case PageInfo.UserName : value = Environment.UserName
-                Case PageInfo.PageNumberOfTotal : Return String.Format(If(info.Format <> "", info.Format, "{0} / {1}"), _root.PrintingSystem.Pages.Count, "?")
-                Case Else : value = _root.PrintingSystem.Pages.Count
+                Case PageInfo.PageNumberOfTotal : Return String.Format(If(info.Format <> "", info.Format, "{0} / {1}"), PageNumber(), XtraReport.TotalMark)
+                Case Else : value = PageNumber()
             End Select
             Return ReportData.FormatValue(value, info.Format)
+        End Function
+
+        Private Function PageNumber() As Integer
+            Return Math.Max(1, _root.PrintingSystem.Pages.Count)
         End Function
 
         ''' <summary>A binding's value on a row; a binding with its own data source reads that source's first row.</summary>
@@ -247,7 +251,15 @@ Namespace DevExpress.XtraReports.UI
             Run(Me, Nothing)
             PrintPageFooters()
             If Pages.Count = 0 Then Pages.Add(New List(Of String))
+            For Each page As List(Of String) In Pages
+                For i As Integer = 0 To page.Count - 1
+                    page(i) = page(i).Replace(TotalMark, Pages.Count.ToString())
+                Next
+            Next
         End Sub
+
+        ''' <summary>Stands for the page total until the document is complete.</summary>
+        Friend Const TotalMark As String = ChrW(&HE000)
 
         ''' <summary>Closes the page with its footer and opens the next with its header.</summary>
         Friend Sub NewPage()
