@@ -1,8 +1,9 @@
 Imports ObratorLite
 
 Public Class ConfigTests
-    ' The start job keeps every setting in one encrypted blob, My.Settings.Info: DoSaveFile writes it and a
-    ' Config built afterwards (as at the next start) reads the paths and passwords back from it.
+    ' The start job keeps every setting in one encrypted blob, My.Settings.Info: DoSaveFile writes it, the
+    ' application saves My.Settings on exit, and the Config built at the next start reads the paths and
+    ' passwords back from it.
     <Fact>
     Public Sub SettingsSurviveASaveAndAReload()
         Dim oConfig As Config = Config.GetInstance()
@@ -13,6 +14,7 @@ Public Class ConfigTests
             oConfig.fSet_Paths("/tmp/obrator/%year%/%drivercard%", "/tmp/obrator/veh", "/tmp/obrator/pro", "/tmp/obrator/in")
             oConfig.fSet_Security("intro-1", "adv-2")
             Assert.True(oConfig.DoSaveFile())
+            ObratorLite.My.MySettings.Default.Save()
             ObratorLite.My.MySettings.Default.Reload()
 
             Dim oRead As Config = CType(Activator.CreateInstance(GetType(Config), True), Config)
@@ -26,6 +28,7 @@ Public Class ConfigTests
             oConfig.fSet_Paths(oldXof, oldVeh, oldPro, oldImport)
             oConfig.fSet_Security(oldIntro, oldAdv)
             oConfig.DoSaveFile()
+            ObratorLite.My.MySettings.Default.Save()
         End Try
     End Sub
 End Class
