@@ -52,17 +52,9 @@ Namespace DigitalTacho.FileTGD
                 Errors.Add(New ErrorItem("The file is not a vehicle unit download (TREP blocks)."))
                 Return
             End If
-            If Data(1) >= &H21 Then Generation = eGenerationTacho.G2
-            If Data(1) = &H1 Then
-                Try
-                    ReadOverview(2)
-                Catch ex As IndexOutOfRangeException
-                    vuResumHeader = Nothing
-                    Errors.Add(New ErrorItem("The overview block is shorter than the regulation's size."))
-                End Try
-            Else
-                Errors.Add(New ErrorItem("The file does not begin with a Gen1 overview block (76 01)."))
-            End If
+            Generation = If(Data(1) >= &H21, eGenerationTacho.G2, eGenerationTacho.G1)
+            If Data(1) <> &H1 Then Errors.Add(New ErrorItem("The file does not begin with a Gen1 overview block (76 01)."))
+            ReadBlocks()
         End Sub
 
         ''' <summary>True when the file begins with a TREP block: 76 then 01 to 05 (Gen1), 21 to 25 or 31 to 35 (Gen2).</summary>
@@ -81,7 +73,7 @@ Namespace DigitalTacho.FileTGD
             Dim p As Integer = _offset + 2 * CERTIFICATE_LENGTH
             Dim header As New vuResumHeader
             header.VehicleIdentificationNumber = IA5At(Data, p, 17)
-            header.VehicleRegistration = New VehicleRegistration With {.Nation = Country.FromNumeric(Data(p + 17)), .Matricula = NameAt(Data, p + 18, 14)}
+            header.VehicleRegistration = VehicleRegistrationAt(Data, p + 17)
             header.CurrentDateTime = TimeRealAt(Data, p + 32)
             header.DownloadablePeriodBegin = TimeRealAt(Data, p + 36)
             header.DownloadablePeriodEnd = TimeRealAt(Data, p + 40)
@@ -90,13 +82,19 @@ Namespace DigitalTacho.FileTGD
             header.DownloadActivityFullCardNumber = FullCardNumberAt(Data, p + 49)
             header.DownloadActivityCompany = NameAt(Data, p + 67, 36)
             p += 103
-            Dim noOfLocks As Integer = Data(p)
-            p += 1 + 98 * noOfLocks
-            Dim noOfControls As Integer = Data(p)
-            p += 1 + 31 * noOfControls + SIGNATURE_LENGTH
+            Dim locks As List(Of vuCompanyLockRecord) = Records(p, 1, 98, AddressOf CompanyLockAt)
+            Dim controls As List(Of vuControlActivityRecord) = Records(p, 1, 31, AddressOf ControlAt)
+            p += SIGNATURE_LENGTH
             If p > Data.Length Then Throw New IndexOutOfRangeException()
             vuResumHeader = header
+            m_Content.CompanyLocks.AddRange(locks)
+            m_Content.Controls.AddRange(controls)
             Return p
+        End Function
+
+        ''' <summary>VehicleRegistrationIdentification: nation, then the number as a 14-byte Name.</summary>
+        Friend Shared Function VehicleRegistrationAt(ByVal _data As Byte(), ByVal _offset As Integer) As VehicleRegistration
+            Return New VehicleRegistration With {.Nation = Country.FromNumeric(_data(_offset)), .Matricula = NameAt(_data, _offset + 1, 14)}
         End Function
 
         ''' <summary>FullCardNumber: card type, issuing member state, 16-character card number.</summary>
