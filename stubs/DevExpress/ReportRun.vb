@@ -60,9 +60,11 @@ Namespace DevExpress.XtraReports.UI
         Friend Sub Run(ByVal root As XtraReport, ByVal parent As XtraReportBase)
             _root = root
             _parent = parent
-            _rows = If(DataSource Is Nothing AndAlso parent Is Nothing AndAlso TypeOf Me Is XtraReport, New List(Of Object) From {Nothing}, SourceRows())
             Dim headers As List(Of GroupHeaderBand) = Bands.OfType(Of GroupHeaderBand).OrderByDescending(Function(b) b.Level).ToList()
             Dim detail As DetailBand = Bands.OfType(Of DetailBand).FirstOrDefault()
+            _rows = SourceRows()
+            ' A report without rows prints its detail once: always without a data source, else as its Detail says.
+            If _rows.Count = 0 AndAlso parent Is Nothing AndAlso (DataSource Is Nothing OrElse (detail IsNot Nothing AndAlso detail.PrintOnEmptyDataSource)) Then _rows.Add(Nothing)
             Dim keys As New List(Of GroupField)
             For Each h As GroupHeaderBand In headers
                 keys.AddRange(h.GroupFields)
