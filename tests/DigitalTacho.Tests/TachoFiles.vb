@@ -56,6 +56,35 @@ Public Module TachoFiles
             .Concat({CByte(0), CByte(0)}).Concat(New Byte(127) {}).ToArray()
     End Function
 
+    ''' <summary>
+    ''' Gen1 vehicle unit blocks to follow the overview, each with a dummy signature; only the TREPs given are made.
+    ''' 76 02, the day before the download: the card goes in at 08:00 (123500 km) and out at 17:00 (123900 km);
+    ''' driver break from 00:00 (no card), work from 08:00, driving from 08:30; co-driver availability from 08:00;
+    ''' a begin place in Spain. 76 03: one over-speeding event from 10:00, 95 / 91 km/h. 76 04: the minute from
+    ''' 09:00, second s at 60 + s km/h. 76 05: one calibration, authorised speed 90 km/h.
+    ''' </summary>
+    Public Function VehicleUnitBlocks(ByVal ParamArray treps As Integer()) As Byte()
+        Dim day As Date = DownloadTime.Date.AddDays(-1)
+        Dim card As Byte() = {CByte(1), CByte(&HF)}.Concat(Ia5(CARD_NUMBER_14 & "01", 16)).ToArray()
+        Dim km As Func(Of Integer, Byte()) = Function(k) {CByte(k >> 16), CByte(k >> 8 And &HFF), CByte(k And &HFF)}
+        ' ActivityChangeInfo 'scpaattttttttttt': the top five bits (slot, crew, no card, activity), then the minute.
+        Dim change As Func(Of Integer, Integer, Byte()) = Function(scpaa, minute) {CByte(scpaa << 3 Or minute >> 8), CByte(minute And &HFF)}
+        Dim activities As Byte() = TimeReal(day).Concat(km(123000)).Concat({CByte(0), CByte(1)}).Concat(Name("GARCÍA", 36)) _
+            .Concat(Name("JUAN", 36)).Concat(card).Concat(New Byte(3) {}).Concat(TimeReal(day.AddHours(8))).Concat(km(123500)) _
+            .Concat({CByte(0)}).Concat(TimeReal(day.AddHours(17))).Concat(km(123900)).Concat(New Byte(19) {}) _
+            .Concat({CByte(0), CByte(4)}).Concat(change(4, 0)).Concat(change(2, 480)).Concat(change(17, 480)).Concat(change(3, 510)) _
+            .Concat({CByte(1)}).Concat(card).Concat(TimeReal(day.AddHours(8))).Concat({CByte(0), CByte(&HF), CByte(0)}).Concat(km(123500)) _
+            .Concat({CByte(0), CByte(0)}).ToArray()
+        Dim events As Byte() = {CByte(0), CByte(0)}.Concat(New Byte(8) {}).Concat({CByte(1), CByte(7), CByte(1)}) _
+            .Concat(TimeReal(day.AddHours(10))).Concat(TimeReal(day.AddHours(10).AddMinutes(2))).Concat({CByte(95), CByte(91)}) _
+            .Concat(card).Concat({CByte(1), CByte(0)}).ToArray()
+        Dim speeds As Byte() = {CByte(0), CByte(1)}.Concat(TimeReal(day.AddHours(9))).Concat(Enumerable.Range(60, 60).Select(Function(v) CByte(v))).ToArray()
+        Dim technical As Byte() = Name("MAKER", 36).Concat(New Byte(99) {}).Concat({CByte(1), CByte(3)}).Concat(Name("TALLER", 36)) _
+            .Concat(New Byte(110) {}).Concat({CByte(90)}).Concat(New Byte(17) {}).ToArray()
+        Dim blocks As Byte()() = {activities, events, speeds, technical}
+        Return treps.SelectMany(Function(t) {CByte(&H76), CByte(t)}.Concat(blocks(t - 2)).Concat(New Byte(127) {})).ToArray()
+    End Function
+
     ''' <summary>Writes the bytes to a new file of that name in a fresh temporary folder and gives its path.</summary>
     Public Function WriteTemp(ByVal fileName As String, ByVal bytes As Byte()) As String
         Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))
