@@ -92,6 +92,8 @@ Namespace DigitalTacho.FileTGD.Dictionary
         Public Property NomRegimConduccio As String = String.Empty
         Public Property EstatTarjeta As String = String.Empty
         Public Property CardSlotDescription As String = String.Empty
+        ''' <summary>How long the activity lasts (until the next change), in minutes.</summary>
+        Friend Minutes As Integer
 
         Public ReadOnly Property HoraActividad As Date
             Get

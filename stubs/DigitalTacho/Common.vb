@@ -40,10 +40,10 @@ Namespace DigitalTacho
         End Function
     End Class
 
-    ''' <summary>Activities of a driver card as the rules read them (filled by the card activities work).</summary>
+    ''' <summary>Activities of a driver card as the rules read them.</summary>
     Public Class CreateCommon
         Public Shared Function LoadTimeActivities(ByVal _card As FileTGD.FileCard) As Dictionary.TimeActivityCollection
-            Return New Dictionary.TimeActivityCollection
+            Return _card.TimeActivities()
         End Function
     End Class
 
@@ -125,9 +125,41 @@ End Namespace
 Namespace DigitalTacho.FileTGD
 
     Public Class Common
-        ''' <summary>The text of an EventFaultType code (the table comes with the card activities work).</summary>
+        ''' <summary>The text of an EventFaultType code of the regulation (Gen1 codes; others are reserved or the maker's).</summary>
         Public Shared Function getEventDescription(ByVal _type As Integer) As String
-            Return String.Format("0x{0:X2}", _type)
+            Select Case _type
+                Case &H0 : Return "General event"
+                Case &H1 : Return "Insertion of a non-valid card"
+                Case &H2 : Return "Card conflict"
+                Case &H3 : Return "Time overlap"
+                Case &H4 : Return "Driving without an appropriate card"
+                Case &H5 : Return "Card insertion while driving"
+                Case &H6 : Return "Last card session not correctly closed"
+                Case &H7 : Return "Over speeding"
+                Case &H8 : Return "Power supply interruption"
+                Case &H9 : Return "Motion data error"
+                Case &H10 : Return "Vehicle unit security breach attempt"
+                Case &H11 : Return "Motion sensor authentication failure"
+                Case &H12 : Return "Tachograph card authentication failure"
+                Case &H13 : Return "Unauthorised change of motion sensor"
+                Case &H14 : Return "Card data input integrity error"
+                Case &H15 : Return "Stored user data integrity error"
+                Case &H16, &H23 : Return "Internal data transfer error"
+                Case &H17, &H24 : Return "Unauthorised case opening"
+                Case &H18, &H25 : Return "Hardware sabotage"
+                Case &H20 : Return "Sensor security breach attempt"
+                Case &H21 : Return "Authentication failure"
+                Case &H22 : Return "Stored data integrity error"
+                Case &H30 : Return "Recording equipment fault"
+                Case &H31 : Return "VU internal fault"
+                Case &H32 : Return "Printer fault"
+                Case &H33 : Return "Display fault"
+                Case &H34 : Return "Downloading fault"
+                Case &H35 : Return "Sensor fault"
+                Case &H40 : Return "Card fault"
+                Case Is >= &H80 : Return String.Format("Manufacturer specific (0x{0:X2})", _type)
+                Case Else : Return String.Format("Reserved (0x{0:X2})", _type)
+            End Select
         End Function
     End Class
 
