@@ -94,7 +94,7 @@ Namespace DigitalRules
         End Property
     End Class
 
-    Public Class GestorInfracciones
+    Partial Public Class GestorInfracciones
         Private ReadOnly m_Activities As DigitalTacho.Dictionary.TimeActivityCollection
         Private ReadOnly m_SpecificConditions As List(Of SpecificConditionPeriod)
 
@@ -104,6 +104,7 @@ Namespace DigitalRules
                        ByVal _baremo As eBaremoSancionador, ByVal _fechaMaxima As Date)
             m_Activities = _activities
             m_SpecificConditions = If(_specificConditions, New List(Of SpecificConditionPeriod))
+            Calcular(_unificarDescansos, _islas2300, _fechaMaxima)
         End Sub
 
         Public ReadOnly Property SpecificConditionPeriods As List(Of SpecificConditionPeriod)
