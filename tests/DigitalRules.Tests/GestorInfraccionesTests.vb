@@ -16,10 +16,12 @@ Public Class GestorInfraccionesTests
 
     Private Shared ReadOnly Lunes As New Date(2024, 1, 1, 6, 0, 0)
 
+    ' The fleet infractions report lists a driver's periods that carry an infraction (006 ItemInfraccionAdapter).
     <Fact>
     Public Sub FiveHoursWithoutBreakIsOneContinuousDrivingInfraction()
-        Dim infr = Gestor(Lunes, "C300", "D1140").getInfracciones()
-        Dim i As Infraccion = Assert.Single(infr)
+        Dim item As New DigitalReports.ItemInfraccionAdapter(1, "Flota", "Conductor", "", "E000000000000000", Gestor(Lunes, "C300", "D1140"))
+        Dim i As Infraccion = Assert.Single(item.ResumenDeInfracciones).InfraccionDetalle
+        Assert.Same(i, Assert.Single(item.DetalleInfracciones))
         Assert.Equal(Infraccion.TipoInfraccion.ConducionContinuada, i.Tipo)
         Assert.Equal(300, i.ValorActual)
         Assert.Equal(270, i.ValorLimite)
