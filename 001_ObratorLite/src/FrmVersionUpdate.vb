@@ -5,7 +5,8 @@ Imports System.Deployment.Application
 ''' </summary>
 Public Class frmVersionUpdate
 
-    Private WithEvents m_appDeployment As ApplicationDeployment
+    ' An ApplicationDeployment, held as Object so that the form loads where System.Deployment has no ClickOnce (Mono).
+    Private m_appDeployment As Object
 
     Public Sub New()
         ' Llamada necesaria para el diseñador.
@@ -28,12 +29,22 @@ Public Class frmVersionUpdate
     End Sub
 
     Public Function existenActualizaciones() As Boolean
+        ' Without an application identity there is no ClickOnce deployment (IsNetworkDeployed is False), and
+        ' System.Deployment is not touched.
+        If AppDomain.CurrentDomain.ApplicationIdentity Is Nothing Then Return False
+        Return pExistenActualizacionesClickOnce()
+    End Function
+
+    Private Function pExistenActualizacionesClickOnce() As Boolean
         Dim updateInfo As UpdateCheckInfo
 
         If ApplicationDeployment.IsNetworkDeployed Then
-            m_appDeployment = ApplicationDeployment.CurrentDeployment
+            Dim appDeployment As ApplicationDeployment = ApplicationDeployment.CurrentDeployment
+            AddHandler appDeployment.UpdateCompleted, AddressOf ad_UpdateCompleted
+            AddHandler appDeployment.UpdateProgressChanged, AddressOf ad_UpdateProgressChanged
+            m_appDeployment = appDeployment
 
-            updateInfo = m_appDeployment.CheckForDetailedUpdate()
+            updateInfo = appDeployment.CheckForDetailedUpdate()
             Return updateInfo.UpdateAvailable
         End If
 
@@ -41,11 +52,11 @@ Public Class frmVersionUpdate
     End Function
 
 
-    Private Sub ad_UpdateCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles m_appDeployment.UpdateCompleted
+    Private Sub ad_UpdateCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
         Application.Restart()
     End Sub
 
-    Private Sub ad_UpdateProgressChanged(ByVal sender As Object, ByVal e As DeploymentProgressChangedEventArgs) Handles m_appDeployment.UpdateProgressChanged
+    Private Sub ad_UpdateProgressChanged(ByVal sender As Object, ByVal e As DeploymentProgressChangedEventArgs)
         Me.ProgressBarControl1.Position = e.ProgressPercentage
     End Sub
 
