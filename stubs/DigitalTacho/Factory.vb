@@ -9,7 +9,8 @@ Namespace DigitalTacho.FileTGD
         ''' <summary>
         ''' File naming conventions. NoDefined (0) is "not configured". The names the forms use for the three
         ''' conventions are aliases: Spanish, TGD, Tachograph_Spain; French, Tachograph_France; European, Generic,
-        ''' Tachograph_RestEurope. XOF, M1 and V1 stand for the three families the import scans.
+        ''' Tachograph_RestEurope. XOF, M1 and V1 stand for the three families the import scans, and TachoRequest,
+        ''' RorData and LinkRequest for the three the FTP upload sends: each trio is Spain, France, rest of Europe.
         ''' </summary>
         Enum eFormats
             NoDefined = 0

@@ -14,7 +14,7 @@ Namespace DigitalTacho.FileTGD
 
     Public Class Tools
 
-        ''' <summary>The wildcard of a convention's driver or vehicle files; empty for a format without a naming convention.</summary>
+        ''' <summary>The wildcard of a convention's driver or vehicle files; empty for NoDefined.</summary>
         Public Shared Function GetSearchPattern(ByVal _format As IFileInfo.eFormats, ByVal _type As eEquipmentType) As String
             Dim driver As Boolean = (_type = eEquipmentType.Driver)
             Select Case FileNames.Convention(_format)
@@ -99,9 +99,9 @@ Namespace DigitalTacho.FileTGD
         ''' <summary>The convention a format names files by: Spanish, French or European; NoDefined for the rest.</summary>
         Friend Function Convention(ByVal _format As IFileInfo.eFormats) As IFileInfo.eFormats
             Select Case _format
-                Case IFileInfo.eFormats.Spanish, IFileInfo.eFormats.XOF : Return IFileInfo.eFormats.Spanish
-                Case IFileInfo.eFormats.French, IFileInfo.eFormats.M1 : Return IFileInfo.eFormats.French
-                Case IFileInfo.eFormats.European, IFileInfo.eFormats.V1 : Return IFileInfo.eFormats.European
+                Case IFileInfo.eFormats.Spanish, IFileInfo.eFormats.XOF, IFileInfo.eFormats.TachoRequest : Return IFileInfo.eFormats.Spanish
+                Case IFileInfo.eFormats.French, IFileInfo.eFormats.M1, IFileInfo.eFormats.RorData : Return IFileInfo.eFormats.French
+                Case IFileInfo.eFormats.European, IFileInfo.eFormats.V1, IFileInfo.eFormats.LinkRequest : Return IFileInfo.eFormats.European
             End Select
             Return IFileInfo.eFormats.NoDefined
         End Function
