@@ -61,7 +61,7 @@ Namespace DigitalTacho.FileTGD
                     ide.LastDownload = TimeRealAt(download, 0)
                 End If
                 CardIde = ide
-                Return True
+                Return pSucceed()
             Finally
                 m_Reader.Close()
             End Try
@@ -122,7 +122,7 @@ Namespace DigitalTacho.FileTGD
             FileName = IO.Path.Combine(_destinationPath, name)
             IO.File.WriteAllBytes(FileName, bytes)
             If Not String.IsNullOrEmpty(_professionalPath) Then IO.File.WriteAllBytes(IO.Path.Combine(_professionalPath, name), bytes)
-            Return True
+            Return pSucceed()
         End Function
 
         ''' <summary>Opens the reader and connects to the first card that answers the selection of the tachograph application.</summary>
@@ -175,6 +175,13 @@ Namespace DigitalTacho.FileTGD
             LastMessageCode = _code
             LastMessageStr = _message
             Return False
+        End Function
+
+        ''' <summary>Clears what a step that may fail (a reader without card, the Gen2 application) left.</summary>
+        Private Function pSucceed() As Boolean
+            LastMessageCode = 0
+            LastMessageStr = String.Empty
+            Return True
         End Function
 
         Private Shared Function pIsSigned(ByVal _fid As Integer) As Boolean
