@@ -8,14 +8,8 @@ Namespace PageHTML
     ''' </summary>
     Public Class Table
 
-        Public Width As String = String.Empty
-
         Private m_StyleId As String = String.Empty
         Private m_Rows As New RowCollection
-
-        Public Sub New()
-
-        End Sub
 
         Public Sub New(ByVal _StyleId As String)
             StyleId = _StyleId
@@ -63,7 +57,6 @@ Namespace PageHTML
             Dim t As New HtmlTable
 
             If Not m_StyleId = String.Empty Then t.Attributes.Add("class", m_StyleId)
-            If Not Width = String.Empty Then t.Width = Width
 
             For nInd As Integer = 0 To m_Rows.Count - 1
                 t.Rows.Add(m_Rows(nInd).f_GetHtmlControl())
