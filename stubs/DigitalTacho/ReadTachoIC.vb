@@ -45,8 +45,10 @@ Namespace DigitalTacho.FileTGD
         Public Function DoReaderIDE() As Boolean
             Try
                 Dim identification As Byte() = Nothing, download As Byte() = Nothing
-                If Not pConnect() OrElse Not pReadEF(FileCard.EF_APPLICATION_IDENTIFICATION, False, m_ApplicationId) Then Return False
+                ' The card type and structure version (5 bytes on every card type), then a driver card's sizes.
+                If Not pConnect() OrElse Not pReadEF(FileCard.EF_APPLICATION_IDENTIFICATION, False, m_ApplicationId, 5) Then Return False
                 Dim driver As Boolean = (m_ApplicationId(0) = eEquipmentType.DriverCard)
+                If driver AndAlso Not pReadEF(FileCard.EF_APPLICATION_IDENTIFICATION, False, m_ApplicationId) Then Return False
                 ' CardIdentification (65 bytes); on a driver card DriverCardHolderIdentification's names follow.
                 If Not pReadEF(FileCard.EF_IDENTIFICATION, False, identification, If(driver, 137, 65)) Then Return False
                 If driver AndAlso Not pReadEF(FileCard.EF_CARD_DOWNLOAD, False, download) Then Return False
