@@ -25,26 +25,19 @@ Public Class PcscTests
         File.WriteAllBytes(cardFile, CardImage("12345678901234"))
         Dim start As New ProcessStartInfo("mono", """" & GetType(VirtualTachoCard.TachoCard).Assembly.Location & """ """ & cardFile & """") With {.UseShellExecute = False}
         Using card As Process = Process.Start(start)
-            Dim reader As New WinSmartCardReader
             Try
-                Dim connected As Boolean = False
+                ' Polls as FrmMain does: a new reader and ReadTachoIC each time, until pcscd sees the card.
+                Dim tacho As DigitalTacho.FileTGD.ReadTachoIC = Nothing
+                Dim found As Boolean = False
                 For i As Integer = 1 To 40
-                    connected = reader.Open(CardScopes.User) AndAlso reader.Connect(reader.CardReaders(0))
-                    If connected Then Exit For
+                    tacho = New DigitalTacho.FileTGD.ReadTachoIC(New WinSmartCardReader)
+                    found = tacho.DoReaderIDE()
+                    If found Then Exit For
                     Threading.Thread.Sleep(250)
                 Next
-                Assert.True(connected, "no card in the first reader: " & reader.LastErrorMessage)
-
-                Dim apdu As New APDU(reader)
-                Dim cmd As New APDU.APDUCommand With {.INS = &HA4, .P1 = 4, .P2 = &HC, .bSendData = True, .LenDataIO = 6, .vDataIO = {&HFF, &H54, &H41, &H43, &H48, &H4F}}
-                Assert.True(apdu.SendData(cmd), apdu.LastErrorMessage)
-                cmd = New APDU.APDUCommand With {.INS = &HA4, .P1 = 2, .P2 = &HC, .bSendData = True, .LenDataIO = 2, .vDataIO = {5, &H20}}
-                Assert.True(apdu.SendData(cmd), apdu.LastErrorMessage)
-                cmd = New APDU.APDUCommand With {.INS = &HB0, .LenDataIO = 143}
-                Assert.True(apdu.SendData(cmd), apdu.LastErrorMessage)
-                Assert.Equal("12345678901234", Text.Encoding.ASCII.GetString(cmd.vDataIO, 1, 14))
+                Assert.True(found, tacho.LastMessageStr)
+                Assert.Equal("12345678901234", tacho.CardIde.CardNumber.Number14)
             Finally
-                reader.Close()
                 card.Kill()
                 File.Delete(cardFile)
             End Try
