@@ -131,9 +131,9 @@ Namespace DevExpress.XtraReports.UI
             Return header.GroupFields.All(Function(f) Object.Equals(ReportData.GetValue(a, f.FieldName), ReportData.GetValue(b, f.FieldName)))
         End Function
 
-        ''' <summary>Prints a band unless it is hidden or BeforePrint cancels it; scope is the rows its summaries cover.</summary>
+        ''' <summary>Prints a band unless BeforePrint cancels it or leaves it hidden; scope is the rows its summaries cover.</summary>
         Friend Sub PrintBand(ByVal band As Band, ByVal scope As List(Of Object))
-            If Not band.Visible OrElse Not band.RaiseBeforePrint() Then Return
+            If Not band.RaiseBeforePrint() OrElse Not band.Visible Then Return
             If band.PageBreak = PageBreak.BeforeBand Then _root.NewPage()
             For Each c As XRControl In band.Controls.ToList()
                 PrintControl(c, scope)
@@ -157,7 +157,7 @@ Namespace DevExpress.XtraReports.UI
             If label IsNot Nothing AndAlso label.Summary.Running <> SummaryRunning.None AndAlso textBinding IsNot Nothing Then
                 label.Summarize(scope.Select(Function(r) BoundValue(r, textBinding)).ToList(), textBinding.FormatString)
             End If
-            If Not c.Visible OrElse Not c.RaiseBeforePrint() OrElse Not c.Visible Then Return
+            If Not c.RaiseBeforePrint() OrElse Not c.Visible Then Return
             Dim ps As PrintingSystem = _root.PrintingSystem
             If TypeOf c Is XRPageBreak Then
                 _root.NewPage()
