@@ -34,9 +34,10 @@ Namespace DevExpress.XtraReports.UI
             Return ReportData.GetValue(GetCurrentRow(), columnName)
         End Function
 
-        ''' <summary>Own data source with its member; else the member read on the master's current row.</summary>
+        ''' <summary>Own data source with its member; else (no data source, or the master's) the member read on the
+        ''' master's current row: "Flotas.Conductores" under "Flotas" reads Conductores on the current Flota.</summary>
         Private Function SourceRows() As List(Of Object)
-            If DataSource IsNot Nothing OrElse _parent Is Nothing Then Return ReportData.Rows(DataSource, DataMember)
+            If _parent Is Nothing OrElse (DataSource IsNot Nothing AndAlso DataSource IsNot _parent.DataSource) Then Return ReportData.Rows(DataSource, DataMember)
             Dim found As Boolean
             Dim p As XtraReportBase = _parent
             While p IsNot Nothing
