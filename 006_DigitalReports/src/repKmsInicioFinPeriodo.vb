@@ -14,6 +14,8 @@ Public Class repKmsInicioFinPeriodo
         ' The period uses the same dd/MM/yyyy format as the detail dates.
         lblTitol.Text += String.Format(" ({0:dd/MM/yyyy} - {1:dd/MM/yyyy})", content.FechaInicial, content.FechaFinal)
         bindReport.DataSource = content
+        ' The rows are the vehicles' readings; the labels bind their fields (Matricula, KmsIniciales...).
+        bindReport.DataMember = "Kilometraje"
         pDefineScreen()
     End Sub
 
