@@ -10,7 +10,7 @@ Public Class FileReportTests
 
     ''' <summary>2 March: work from 08:00, driving 08:30-14:30 (six hours without a break), break, work, rest by hand;
     ''' 4 March: driving 06:00-10:00, work, driving 10:30-15:00, rest. Vehicle 1234ABC; a card insertion while driving.</summary>
-    Private Shared Function Driver() As IFileReport
+    Friend Shared Function DriverFile() As String
         Dim activities As Byte() = DriverActivityData(200, 0,
             DailyRecord(Day1, 350, Change(0, 0, 0, True), Change(2, 8, 0), Change(3, 8, 30), Change(0, 14, 30), Change(2, 15, 30), Change(0, 16, 5, True, True)),
             DailyRecord(Day2, 350, Change(0, 0, 0, True, True), Change(3, 6, 0), Change(2, 10, 0), Change(3, 10, 30), Change(0, 15, 0), Change(0, 17, 0, True, True)))
@@ -18,8 +18,11 @@ Public Class FileReportTests
             VehicleRecord(100350, 100700, Day2.AddMinutes(355), Day2.AddMinutes(1025), "1234ABC"))
         Dim placeRecords As Byte() = Places(PlaceRecord(Day1.AddMinutes(475), 0, &HF, 5, 100000), PlaceRecord(Day1.AddMinutes(965), 1, &HF, 5, 100350))
         Dim events As Byte() = Record(&H502, 0, EventRecord(5, Day2.AddHours(10), Day2.AddHours(10), "1234ABC").Concat(New Byte(23) {}).ToArray())
-        Dim path As String = WriteTemp("card.ddd", DriverCardFile("GARCÍA", "JUAN", activities, vehicles, placeRecords, events))
-        Return FactoryFileReport.getFileReport(path, Dictionary.eEquipmentType.Conductor, True, True, 1)
+        Return WriteTemp("card.ddd", DriverCardFile("GARCÍA", "JUAN", activities, vehicles, placeRecords, events))
+    End Function
+
+    Private Shared Function Driver() As IFileReport
+        Return FactoryFileReport.getFileReport(DriverFile(), Dictionary.eEquipmentType.Conductor, True, True, 1)
     End Function
 
     Private Shared Function Vehicle() As IFileReport

@@ -1,6 +1,9 @@
 Imports System.Windows.Forms
 Imports DevExpress.XtraPrinting.Control
 
+' The previews are WinForms windows with their own message loops: the tests must not run beside each other.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>Runs a call that opens a report preview, reads the document the preview shows and closes it.</summary>
 Friend Module Preview
 
