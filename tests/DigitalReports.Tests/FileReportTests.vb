@@ -34,8 +34,10 @@ Public Class FileReportTests
     <Fact>
     Public Sub DriverAnalysis()
         Dim text As String = Preview.Shown(Sub() Driver().RunReportAnalysis(eBaremoSancionador.RD560, Color.Red, Color.Green, Color.Yellow, Color.Blue, True, False, False, Spain, Date.MaxValue))
-        For Each value As String In {CARD_NUMBER_14, "GARCÍA JUAN", "March 2024", "Saturday, 03/02/2024", "08:30" & vbTab & "06:00" & vbTab & "Actividad conduccion",
-                                     "1234ABC" & vbTab & "07:55" & vbTab & "16:05", "Card insertion while driving", "Conducción ininterrumpida superior a 4h30: 06:00 (04:30)"}
+        For Each value As String In {CARD_NUMBER_14, "GARCÍA JUAN", "March 2024", "Saturday, 03/02/2024" & vbTab & "06:00" & vbTab & "01:05",
+                                     "08:30" & vbTab & "06:00" & vbTab & "Actividad conduccion", "1234ABC" & vbTab & "07:55" & vbTab & "16:05", "Card insertion while driving",
+                                     "03/02/2024 08:30" & vbTab & "03/02/2024 14:30" & vbTab & "06:00" & vbTab & "04:30" & vbTab & "1. Conducción ininterrumpida",
+                                     "Conducción ininterrumpida superior a 4h30: 06:00 (04:30)"}
             Assert.Contains(value, text)
         Next
     End Sub

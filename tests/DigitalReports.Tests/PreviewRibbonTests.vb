@@ -94,12 +94,15 @@ Public Class PreviewRibbonTests
     Public Sub ResumenTiempos()
         Dim rows = {New With {.VisualNameXOF = "PEREZ ANA", .Week = 10, .DateDisk = New Date(2024, 3, 4), .BeginSeconds = 21600, .Drive = 240},
                     New With {.VisualNameXOF = "PEREZ ANA", .Week = 10, .DateDisk = New Date(2024, 3, 4), .BeginSeconds = 37800, .Drive = 270}}
-        For Each r As Object In {New repResumenTiempos("FLOTA NORTE"), New repResumenTiemposEfectivos("FLOTA NORTE")}
-            Dim text As String = Show(r, rows, (r.lblConductor, "VisualNameXOF"), (r.dTotalDrive, "Drive"), (r.TotalDrive, "Drive"), (r.WeekDrive, "Drive"))
-            For Each value As String In {"PEREZ ANA", "240", "270", "08:30"}
-                Assert.Contains(value, text)
-            Next
-        Next
+        Dim check = Sub(text As String)
+                        For Each value As String In {"PEREZ ANA", "240", "270", "08:30"}
+                            Assert.Contains(value, text)
+                        Next
+                    End Sub
+        Dim r As New repResumenTiempos("FLOTA NORTE")
+        check(Show(r, rows, (r.lblConductor, "VisualNameXOF"), (r.dTotalDrive, "Drive"), (r.TotalDrive, "Drive"), (r.WeekDrive, "Drive")))
+        Dim e As New repResumenTiemposEfectivos("FLOTA NORTE")
+        check(Show(e, rows, (e.lblConductor, "VisualNameXOF"), (e.dTotalDrive, "Drive"), (e.TotalDrive, "Drive"), (e.WeekDrive, "Drive")))
     End Sub
 
     ' The effective work of the rows is summed in minutes in the group footer.
