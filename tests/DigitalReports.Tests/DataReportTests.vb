@@ -11,6 +11,7 @@ Public Class DataReportTests
         Public ReadOnly Property FechaInicial As Date = New Date(2024, 1, 1) Implements KmsInicioFinPeriodo.IReport.FechaInicial
         Public ReadOnly Property FechaFinal As Date = New Date(2024, 3, 31) Implements KmsInicioFinPeriodo.IReport.FechaFinal
         Public ReadOnly Property Kilometraje As New List(Of KmsInicioFinPeriodo.IKilometraje) From {
+            New itemReportKmsInicioFinPeriodo("FLOTA SUR", "5678XYZ", New Date(2024, 1, 3), New Date(2024, 3, 29), 50000, 51000),
             New itemReportKmsInicioFinPeriodo("FLOTA NORTE", "1234ABC", New Date(2024, 1, 2), New Date(2024, 3, 30), 118000, 120500)} Implements KmsInicioFinPeriodo.IReport.Kilometraje
     End Class
 
@@ -57,9 +58,11 @@ Public Class DataReportTests
     <Fact>
     Public Sub KmsAtStartAndEndOfPeriod()
         Dim text As String = Preview.Shown(AddressOf factoryReport.getReport(New Kms).DisplayPreview)
-        For Each value As String In {"(01/01/2024 - 31/03/2024)", "FLOTA NORTE", "1234ABC", "02/01/2024", "118000", "30/03/2024", "120500", "2500"}
+        For Each value As String In {"(01/01/2024 - 31/03/2024)", "1234ABC", "02/01/2024", "118000", "30/03/2024", "120500", "2500"}
             Assert.Contains(value, text)
         Next
+        ' Each fleet heads its own vehicles.
+        Assert.Matches("Flota: FLOTA NORTE\s+2500\s[^F]*Flota: FLOTA SUR\s+1000\s", text)
     End Sub
 
     <Fact>
