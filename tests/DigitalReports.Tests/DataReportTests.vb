@@ -96,7 +96,7 @@ Public Class DataReportTests
     Public Sub FleetInfractions()
         Dim card As New FileCard(FileReportTests.DriverFile(), False, False, False)
         Dim gestor As New DigitalRules.GestorInfracciones(DigitalTacho.CreateCommon.LoadTimeActivities(card), DigitalTacho.Dictionary.DiscCollection.GetDiscs(card.GetDiscs),
-            True, False, Country.GetCountry("ES"), card.SpecificConditionsPeriods, DigitalTacho.Dictionary.PlaceCollection.GetPlaces(card.GetPlaces), DigitalRules.eBaremoSancionador.RD560, Date.MaxValue)
+            True, False, Country.GetCountry("ES"), card.SpecificConditionsPeriods, DigitalTacho.Dictionary.PlaceCollection.GetPlaces(card.GetPlaces), DigitalRules.eBaremoSancionador.RD560, Date.MinValue)
         Dim items As New List(Of ItemInfraccionAdapter) From {New ItemInfraccionAdapter(1, "FLOTA NORTE", "GARCÍA JUAN", "X7", CARD_NUMBER_14, gestor)}
         Dim report = New ManagerRepInfracciones(True, True, True, New Date(2024, 3, 1), New Date(2024, 3, 31), items, Color.Blue, Color.Red, Color.Green, Color.Yellow, False).GetReport()
         report.CreateDocument()

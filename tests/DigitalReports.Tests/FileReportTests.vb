@@ -30,11 +30,13 @@ Public Class FileReportTests
         Return FactoryFileReport.getFileReport(path, Dictionary.eEquipmentType.Vehiculo, True, True, 1)
     End Function
 
-    ' Header, working days, month calendar, daily detail (activities, session, event), periods and infractions.
+    ' Header, working days, month calendar, daily detail (activities, session, event), periods and infractions; as 001 asks
+    ' it, with the day without a record filled as rest.
     <Fact>
     Public Sub DriverAnalysis()
-        Dim text As String = Preview.Shown(Sub() Driver().RunReportAnalysis(eBaremoSancionador.RD560, Color.Red, Color.Green, Color.Yellow, Color.Blue, True, False, False, Spain, Date.MaxValue))
+        Dim text As String = Preview.Shown(Sub() Driver().RunReportAnalysis(eBaremoSancionador.RD560, Color.Red, Color.Green, Color.Yellow, Color.Blue, True, False, True, Spain, Date.MinValue))
         For Each value As String In {CARD_NUMBER_14, "GARCÍA JUAN", "March 2024", "Saturday, 03/02/2024" & vbTab & "06:00" & vbTab & "01:05",
+                                     "Sunday, 03/03/2024" & vbTab & "00:00" & vbTab & "00:00" & vbTab & "00:00" & vbTab & "24:00",
                                      "08:30" & vbTab & "06:00" & vbTab & "Actividad conduccion", "1234ABC" & vbTab & "07:55" & vbTab & "16:05", "Card insertion while driving",
                                      "03/02/2024 08:30" & vbTab & "03/02/2024 14:30" & vbTab & "06:00" & vbTab & "04:30" & vbTab & "1. Conducción ininterrumpida",
                                      "Conducción ininterrumpida superior a 4h30: 06:00 (04:30)"}
@@ -53,7 +55,7 @@ Public Class FileReportTests
 
     <Fact>
     Public Sub DriverInfractions()
-        Dim text As String = Preview.Shown(Sub() Driver().RunReportInfractions(eBaremoSancionador.RD560, True, False, Spain, Date.MaxValue))
+        Dim text As String = Preview.Shown(Sub() Driver().RunReportInfractions(eBaremoSancionador.RD560, True, False, Spain, Date.MinValue))
         Assert.Contains(CARD_NUMBER_14, text)
         Assert.Contains("03/04/2024 06:00" & vbTab & "03/04/2024 15:00" & vbTab & "Conducción ininterrumpida superior a 4h30" & vbTab & "04:30h" & vbTab & "08:30h", text)
     End Sub
@@ -61,7 +63,7 @@ Public Class FileReportTests
     ' Card insertions, over-speeding and places of the vehicle unit's day.
     <Fact>
     Public Sub VehicleAnalysis()
-        Dim text As String = Preview.Shown(Sub() Vehicle().RunReportAnalysis(eBaremoSancionador.RD560, True, False, False, Spain, Date.MaxValue))
+        Dim text As String = Preview.Shown(Sub() Vehicle().RunReportAnalysis(eBaremoSancionador.RD560, True, False, False, Spain, Date.MinValue))
         For Each value As String In {"VF1ABCDEFGH123456", "GARCÍA JUAN" & vbTab & "04/03/24 08:00" & vbTab & "123,500", "Over speeding" & vbTab & "04/03/24 10:00" & vbTab & "04/03/24 10:02" & vbTab & "00:03" & vbTab & "95"}
             Assert.Contains(value, text)
         Next
@@ -86,7 +88,7 @@ Public Class FileReportTests
     <Fact>
     Public Sub UnreadableFileGivesTheErrorReport()
         Dim report As IFileReport = FactoryFileReport.getFileReport("/nonexistent/card.ddd", Dictionary.eEquipmentType.Conductor, True, True, 1)
-        Dim text As String = Preview.Shown(Sub() report.RunReportAnalysis(eBaremoSancionador.RD560, True, False, False, Spain, Date.MaxValue))
+        Dim text As String = Preview.Shown(Sub() report.RunReportAnalysis(eBaremoSancionador.RD560, True, False, False, Spain, Date.MinValue))
         Assert.Contains("/nonexistent/card.ddd", text)
     End Sub
 
