@@ -91,14 +91,20 @@ Public Class DataReportTests
         Next
     End Sub
 
-    ' A driver's card judged by the rules: his periods, with their infractions, in the fleet's report.
+    Private Shared Function Gestor(ByVal path As String) As DigitalRules.GestorInfracciones
+        Dim card As New FileCard(path, False, False, False)
+        Return New DigitalRules.GestorInfracciones(DigitalTacho.CreateCommon.LoadTimeActivities(card), DigitalTacho.Dictionary.DiscCollection.GetDiscs(card.GetDiscs),
+            True, False, Country.GetCountry("ES"), card.SpecificConditionsPeriods, DigitalTacho.Dictionary.PlaceCollection.GetPlaces(card.GetPlaces), DigitalRules.eBaremoSancionador.RD560, Date.MinValue)
+    End Function
+
+    ' Drivers' cards judged by the rules: each one's periods, with their infractions, in the fleet's report; asked to leave
+    ' out drivers without infractions, the one who drove two hours is not listed.
     <Fact>
     Public Sub FleetInfractions()
-        Dim card As New FileCard(FileReportTests.DriverFile(), False, False, False)
-        Dim gestor As New DigitalRules.GestorInfracciones(DigitalTacho.CreateCommon.LoadTimeActivities(card), DigitalTacho.Dictionary.DiscCollection.GetDiscs(card.GetDiscs),
-            True, False, Country.GetCountry("ES"), card.SpecificConditionsPeriods, DigitalTacho.Dictionary.PlaceCollection.GetPlaces(card.GetPlaces), DigitalRules.eBaremoSancionador.RD560, Date.MinValue)
-        Dim items As New List(Of ItemInfraccionAdapter) From {New ItemInfraccionAdapter(1, "FLOTA NORTE", "GARCÍA JUAN", "X7", CARD_NUMBER_14, gestor)}
-        Dim report = New ManagerRepInfracciones(True, True, True, New Date(2024, 3, 1), New Date(2024, 3, 31), items, Color.Blue, Color.Red, Color.Green, Color.Yellow, False).GetReport()
+        Dim rested As String = WriteTemp("card.ddd", DriverCardFile("LOPEZ", "ANA", DriverActivityData(40, 0, DailyRecord(New Date(2024, 3, 4), 120, Change(0, 0, 0), Change(3, 8, 0), Change(0, 10, 0)))))
+        Dim items As New List(Of ItemInfraccionAdapter) From {New ItemInfraccionAdapter(1, "FLOTA NORTE", "GARCÍA JUAN", "X7", CARD_NUMBER_14, Gestor(FileReportTests.DriverFile())),
+                                                              New ItemInfraccionAdapter(1, "FLOTA NORTE", "LOPEZ ANA", "X8", CARD_NUMBER_14, Gestor(rested))}
+        Dim report = New ManagerRepInfracciones(True, True, True, New Date(2024, 3, 1), New Date(2024, 3, 31), items, Color.Blue, Color.Red, Color.Green, Color.Yellow, True).GetReport()
         report.CreateDocument()
         For Each value As String In {"FLOTA NORTE", "GARCÍA JUAN " & CARD_NUMBER_14 & " (X7)",
                                      "03/04/2024 06:00:00" & vbTab & "03/04/2024 15:00:00" & vbTab & "08:30" & vbTab & "04:30" & vbTab & "1. Conducción ininterrumpida superior a 4h30",
@@ -107,6 +113,7 @@ Public Class DataReportTests
                                      "03/04/2024 00:00:00" & vbTab & "03/11/2024 00:00:00" & vbTab & "08:30" & vbTab & "56:00"}
             Assert.Contains(value, report.PrintingSystem.Text)
         Next
+        Assert.DoesNotContain("LOPEZ ANA", report.PrintingSystem.Text)
     End Sub
 
 End Class

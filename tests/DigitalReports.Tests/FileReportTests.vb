@@ -84,12 +84,16 @@ Public Class FileReportTests
         Assert.Contains("118" & vbTab & "119", text)
     End Sub
 
-    ' A file that is not a driver card gives the error report with the reader's message, whichever report is asked.
+    ' A file that cannot be read gives the error report with the reader's message, whichever report is asked; so does a
+    ' vehicle unit file asked with no acceleration.
     <Fact>
     Public Sub UnreadableFileGivesTheErrorReport()
         Dim report As IFileReport = FactoryFileReport.getFileReport("/nonexistent/card.ddd", Dictionary.eEquipmentType.Conductor, True, True, 1)
         Dim text As String = Preview.Shown(Sub() report.RunReportAnalysis(eBaremoSancionador.RD560, True, False, False, Spain, Date.MinValue))
         Assert.Contains("/nonexistent/card.ddd", text)
+        Dim vu As String = WriteTemp("vu.ddd", VehicleUnitFile(&HF, "1234ABC", "VF1ABCDEFGH123456"))
+        report = FactoryFileReport.getFileReport(vu, Dictionary.eEquipmentType.Vehiculo, True, True, 0)
+        Assert.Contains("Acceleracion no admitida", Preview.Shown(AddressOf report.RunReportContents))
     End Sub
 
 End Class
