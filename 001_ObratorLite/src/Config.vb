@@ -1634,10 +1634,9 @@ Public Class Config
                     Case fLicenseNumber
                         Me.m_FileLicense = xmlNode.InnerText
                     Case fCreateDate
-                        ' The date is written with Convert.ToString and read with
-                        ' Convert.ToDateTime, both under the current culture. Save and load must
-                        ' run under the same culture, and SetUILanguage changes it.
-                        Me.m_CreateDate = Convert.ToDateTime(xmlNode.InnerText.ToString)
+                        ' The dates are written and read in the invariant culture: SetUILanguage
+                        ' changes the current one between a start's read and its saves.
+                        Me.m_CreateDate = Convert.ToDateTime(xmlNode.InnerText.ToString, Globalization.CultureInfo.InvariantCulture)
                 End Select
             End If
         Next
@@ -1702,7 +1701,7 @@ Public Class Config
         xmlNode = oDoc.CreateNode(XmlNodeType.Element, fLicenseInfoID, String.Empty)
         Call pCreateU(oDoc, xmlNode, fProductID, m_FileHardwareID)
         Call pCreateU(oDoc, xmlNode, fLicenseNumber, m_FileLicense)
-        Call pCreateU(oDoc, xmlNode, fCreateDate, Convert.ToString(m_CreateDate))
+        Call pCreateU(oDoc, xmlNode, fCreateDate, Convert.ToString(m_CreateDate, Globalization.CultureInfo.InvariantCulture))
         ' XML
         ' '</' & fLicenseInfoID & '>'
         Return xmlNode
@@ -1756,7 +1755,7 @@ Public Class Config
                         m_PathLastImport = xmlNode.InnerText
                     Case fLastCheckDate
                         ' The tag named LastCheckDate holds the next check date.
-                        m_NextCheckDate = Convert.ToDateTime(xmlNode.InnerText.ToString)
+                        m_NextCheckDate = Convert.ToDateTime(xmlNode.InnerText.ToString, Globalization.CultureInfo.InvariantCulture)
                     Case fLastMessageFromServer
                         m_MessageFromServer = xmlNode.InnerText
                 End Select
@@ -1788,7 +1787,7 @@ Public Class Config
         Call pCreateU(doc, xmlNode, fPathVEH, pSetPath(m_PathVeh))
         Call pCreateU(doc, xmlNode, fPathTemporal, pSetPath(m_PathProfessional))
         Call pCreateU(doc, xmlNode, fPathLastImport, pSetPath(m_PathLastImport))
-        Call pCreateU(doc, xmlNode, fLastCheckDate, Convert.ToString(m_NextCheckDate))
+        Call pCreateU(doc, xmlNode, fLastCheckDate, Convert.ToString(m_NextCheckDate, Globalization.CultureInfo.InvariantCulture))
         Call pCreateU(doc, xmlNode, fLastMessageFromServer, m_MessageFromServer)
         Call pCreateU(doc, xmlNode, fStartAdvancedMode, pSetYN(m_AdvancedMode))
         Call pCreateU(doc, xmlNode, fAutomaticReading, pSetYN(m_AutomaticReading))
@@ -1914,7 +1913,7 @@ Public Class Config
                                     Case fCardMail
                                         cMail = xmlCard.InnerText
                                     Case fCardLastDate
-                                        dLastDate = Convert.ToDateTime(xmlCard.InnerText.ToString)
+                                        dLastDate = Convert.ToDateTime(xmlCard.InnerText.ToString, Globalization.CultureInfo.InvariantCulture)
                                 End Select
                             End If
                         Next
@@ -1941,7 +1940,7 @@ Public Class Config
             Call pCreateU(oDoc, xmlCard, fCardCountry, m_AcceptCards.Country(i))
             Call pCreateU(oDoc, xmlCard, fCardNumber, m_AcceptCards.Card14(i))
             Call pCreateU(oDoc, xmlCard, fCardMail, m_AcceptCards.Mail(i))
-            Call pCreateU(oDoc, xmlCard, fCardLastDate, Convert.ToString(m_AcceptCards.LastDate(i)))
+            Call pCreateU(oDoc, xmlCard, fCardLastDate, Convert.ToString(m_AcceptCards.LastDate(i), Globalization.CultureInfo.InvariantCulture))
 
             ' Nodo
             ' '<' & fCardID & '>'
