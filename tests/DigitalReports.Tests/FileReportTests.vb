@@ -1,3 +1,4 @@
+Imports DevExpress.XtraReports.UI
 Imports DigitalRules
 Imports DigitalTacho.FileTGD
 Imports DigitalReports
@@ -43,6 +44,25 @@ Public Class FileReportTests
             Assert.Contains(value, text)
         Next
     End Sub
+
+    ' The daily detail draws each day's disc; the last day printed, 4 March, drives at 08:00 and rests at 20:00.
+    <Fact>
+    Public Sub DriverAnalysisDrawsTheDisc()
+        Dim report As XtraReport = Driver().getReportAnalysis(eBaremoSancionador.RD560, True, False, False, Spain, Date.MinValue)
+        report.CreateDocument()
+        Dim daily As XtraReport = AllControls(report).OfType(Of XRSubreport).Single(Function(s) s.Name = "subDetalleDiario").ReportSource
+        Dim disc As Bitmap = AllControls(daily).OfType(Of XRPictureBox).Single(Function(p) p.Name = "imgDisc").Image
+        ' 00:00 at the top of the 380-pixel disc, clockwise, in the middle of the activity ring.
+        Dim at = Function(hour As Double) disc.GetPixel(CInt(190 + 125 * Math.Sin(hour * Math.PI / 12)), CInt(190 - 125 * Math.Cos(hour * Math.PI / 12)))
+        Assert.Equal(at(7), at(9))
+        Assert.NotEqual(at(8), at(20))
+    End Sub
+
+    Private Shared Function AllControls(ByVal report As XtraReport) As IEnumerable(Of XRControl)
+        Dim below As Func(Of XRControl, IEnumerable(Of XRControl)) = Nothing
+        below = Function(c) c.Controls.Cast(Of XRControl).SelectMany(Function(k) {k}.Concat(below(k)))
+        Return report.Bands.Cast(Of Band).SelectMany(below)
+    End Function
 
     <Fact>
     Public Sub DriverContents()
