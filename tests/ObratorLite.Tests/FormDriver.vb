@@ -9,6 +9,11 @@ Friend Module FormDriver
 
     ''' <summary>Clicks the button of a shown form, answers each message box it opens, and gives their texts.</summary>
     Friend Function Click(ByVal button As Button, ByVal answer As DialogResult) As List(Of String)
+        Return Answering(answer, AddressOf button.PerformClick)
+    End Function
+
+    ''' <summary>Runs the action, answers each message box it opens, and gives their texts.</summary>
+    Friend Function Answering(ByVal answer As DialogResult, ByVal action As Action) As List(Of String)
         Dim texts As New List(Of String)
         Using timer As New Timer With {.Interval = 50}
             AddHandler timer.Tick, Sub()
@@ -18,7 +23,7 @@ Friend Module FormDriver
                                        Next
                                    End Sub
             timer.Start()
-            button.PerformClick()
+            action()
         End Using
         Return texts
     End Function
