@@ -44,6 +44,37 @@ Public Class MailFtpTests
         listener.Stop()
     End Function
 
+    ''' <summary>Debian's python3-pyftpdlib on 127.0.0.1 (a free port), serving root with write access to user
+    ''' "obrator", password "secret"; the caller kills it.</summary>
+    Private Shared Function StartFtpServer(ByVal root As String, ByRef port As Integer) As Process
+        port = FreePort()
+        Dim server As Process = Process.Start(New ProcessStartInfo("/usr/bin/python3",
+            String.Format("-m pyftpdlib -i 127.0.0.1 -p {0} -w -d ""{1}"" -u obrator -P secret", port, root)) With {.UseShellExecute = False})
+        Dim deadline As Date = Now.AddSeconds(10)
+        Do
+            Assert.False(server.HasExited, "The FTP server did not start: is python3-pyftpdlib installed?")
+            Try
+                Using probe As New TcpClient("127.0.0.1", port)
+                End Using
+                Return server
+            Catch ex As SocketException When Now < deadline
+                Threading.Thread.Sleep(100)
+            End Try
+        Loop
+    End Function
+
+    ''' <summary>Runs the test with FTP on, to the host given, as user "obrator"; puts the old settings back after.</summary>
+    Private Shared Sub WithFtp(ByVal host As String, ByVal test As Action)
+        Dim c As Config = Config.GetInstance()
+        Dim old As Object() = {c.FTPActive, c.FTPHostName, c.FTPUserName, c.FTPPassword}
+        c.fSet_FTP(True, host, "obrator", "secret")
+        Try
+            test()
+        Finally
+            c.fSet_FTP(CBool(old(0)), CStr(old(1)), CStr(old(2)), CStr(old(3)))
+        End Try
+    End Sub
+
     ''' <summary>Queues a register with one attachment through MailTXT and opens FrmSendMailPdts as FrmMain's
     ''' button does, with the mail server set to 127.0.0.1:port; clicks Ok and gives the message boxes' texts.</summary>
     Private Shared Function SendPending(ByVal port As Integer) As List(Of String)
@@ -85,6 +116,77 @@ Public Class MailFtpTests
         Assert.Contains(" 0 ", texts.Last)
         Assert.Equal(2, IO.Directory.GetFiles(Config.GetTemporalFolderMail).Length)
         IO.Directory.Delete(Config.GetTemporalFolderMail, True)
+    End Sub
+
+    ' The FTP step of an import (as of a read): the file is staged in FTPTemp and uploaded with its content to the
+    ' configured server and folder; the staged copy goes and the FTP log says so.
+    <Fact>
+    Public Sub ImportedFileIsUploadedToTheConfiguredFtpFolder()
+        Dim source As String = NewFolder(), archive As String = NewFolder(), root As String = NewFolder(), port As Integer
+        Dim name As String = "C_E123456789012301_JG_20240305_1026.TGD", content As Byte() = DriverCardFile("GARCIA", "JUAN")
+        IO.Directory.CreateDirectory(IO.Path.Combine(root, "in"))
+        IO.File.WriteAllBytes(IO.Path.Combine(source, name), content)
+        Using server As Process = StartFtpServer(root, port)
+            Try
+                WithFtp("127.0.0.1:" & port & "/in", Sub() WithPaths(archive, archive, String.Empty, source,
+                    Sub()
+                        Using form As New FrmImportFiles
+                            form.Show()
+                            Click(form.btnImport, DialogResult.OK)
+                            Dim deadline As Date = Now.AddSeconds(30)
+                            While form.bgrWorker.IsBusy AndAlso Now < deadline
+                                Application.DoEvents()
+                                Threading.Thread.Sleep(50)
+                            End While
+                        End Using
+                    End Sub))
+            Finally
+                server.Kill()
+            End Try
+        End Using
+        Assert.Equal(content, IO.File.ReadAllBytes(IO.Path.Combine(root, "in", name)))
+        Assert.False(IO.File.Exists(Config.GetTemporalFolderFTP & "\" & name))
+        Assert.EndsWith(name & ". Transfer OK.", FTPServer.GetLogLines.Last)
+    End Sub
+
+    ' With the FTP server down the staged file stays for the next run and the log shows the error.
+    <Fact>
+    Public Sub WithTheFtpServerDownTheStagedFileStays()
+        Dim file As String = IO.Path.Combine(NewFolder(), "C_E123456789012301_JG_20240305_1026.TGD")
+        IO.File.WriteAllBytes(file, DriverCardFile("GARCIA", "JUAN"))
+        Dim ftp As New FTPServer("127.0.0.1:" & FreePort(), "obrator", "secret")
+        Assert.True(ftp.SaveFTPTemp(file))
+        ftp.SendPendingFiles(Config.GetTemporalFolderFTP)
+        Dim staged As String = Config.GetTemporalFolderFTP & "\" & IO.Path.GetFileName(file)
+        Assert.True(IO.File.Exists(staged))
+        IO.File.Delete(staged)
+        Assert.StartsWith("* ", FTPServer.GetLogLines.Last)
+    End Sub
+
+    ' J8: FrmConfig's FTP test saves the dialog and uploads its test file to the server typed in.
+    <Fact>
+    Public Sub FtpTestButtonUploadsTheTestFile()
+        Dim root As String = NewFolder(), paths As String = NewFolder(), port As Integer
+        Using server As Process = StartFtpServer(root, port)
+            Try
+                WithFtp(String.Empty, Sub() WithPaths(paths, paths, String.Empty, String.Empty,
+                    Sub()
+                        Using form As New FrmConfig
+                            form.Show()
+                            form.chkComActive.Checked = False ' no mail settings to check
+                            form.TabControlG.SelectTab(4)
+                            form.chkFTPActive.Checked = True
+                            form.iFTPServerIP.Text = "127.0.0.1:" & port
+                            form.iFTPUser.Text = "obrator"
+                            form.iFTPPassword.Text = "secret"
+                            Assert.Contains("verificada", Click(form.btnTestFTP, DialogResult.OK).Single)
+                        End Using
+                    End Sub))
+            Finally
+                server.Kill()
+            End Try
+        End Using
+        Assert.True(IO.File.Exists(IO.Path.Combine(root, "test.txt")))
     End Sub
 
 End Class
