@@ -1634,9 +1634,7 @@ Public Class Config
                     Case fLicenseNumber
                         Me.m_FileLicense = xmlNode.InnerText
                     Case fCreateDate
-                        ' The dates are written and read in the invariant culture: SetUILanguage
-                        ' changes the current one between a start's read and its saves.
-                        Me.m_CreateDate = Convert.ToDateTime(xmlNode.InnerText.ToString, Globalization.CultureInfo.InvariantCulture)
+                        Me.m_CreateDate = pReadDate(xmlNode.InnerText.ToString)
                 End Select
             End If
         Next
@@ -1701,7 +1699,7 @@ Public Class Config
         xmlNode = oDoc.CreateNode(XmlNodeType.Element, fLicenseInfoID, String.Empty)
         Call pCreateU(oDoc, xmlNode, fProductID, m_FileHardwareID)
         Call pCreateU(oDoc, xmlNode, fLicenseNumber, m_FileLicense)
-        Call pCreateU(oDoc, xmlNode, fCreateDate, Convert.ToString(m_CreateDate, Globalization.CultureInfo.InvariantCulture))
+        Call pCreateU(oDoc, xmlNode, fCreateDate, m_CreateDate.ToString("o"))
         ' XML
         ' '</' & fLicenseInfoID & '>'
         Return xmlNode
@@ -1755,7 +1753,7 @@ Public Class Config
                         m_PathLastImport = xmlNode.InnerText
                     Case fLastCheckDate
                         ' The tag named LastCheckDate holds the next check date.
-                        m_NextCheckDate = Convert.ToDateTime(xmlNode.InnerText.ToString, Globalization.CultureInfo.InvariantCulture)
+                        m_NextCheckDate = pReadDate(xmlNode.InnerText.ToString)
                     Case fLastMessageFromServer
                         m_MessageFromServer = xmlNode.InnerText
                 End Select
@@ -1787,7 +1785,7 @@ Public Class Config
         Call pCreateU(doc, xmlNode, fPathVEH, pSetPath(m_PathVeh))
         Call pCreateU(doc, xmlNode, fPathTemporal, pSetPath(m_PathProfessional))
         Call pCreateU(doc, xmlNode, fPathLastImport, pSetPath(m_PathLastImport))
-        Call pCreateU(doc, xmlNode, fLastCheckDate, Convert.ToString(m_NextCheckDate, Globalization.CultureInfo.InvariantCulture))
+        Call pCreateU(doc, xmlNode, fLastCheckDate, m_NextCheckDate.ToString("o"))
         Call pCreateU(doc, xmlNode, fLastMessageFromServer, m_MessageFromServer)
         Call pCreateU(doc, xmlNode, fStartAdvancedMode, pSetYN(m_AdvancedMode))
         Call pCreateU(doc, xmlNode, fAutomaticReading, pSetYN(m_AutomaticReading))
@@ -1913,7 +1911,7 @@ Public Class Config
                                     Case fCardMail
                                         cMail = xmlCard.InnerText
                                     Case fCardLastDate
-                                        dLastDate = Convert.ToDateTime(xmlCard.InnerText.ToString, Globalization.CultureInfo.InvariantCulture)
+                                        dLastDate = pReadDate(xmlCard.InnerText.ToString)
                                 End Select
                             End If
                         Next
@@ -1940,7 +1938,7 @@ Public Class Config
             Call pCreateU(oDoc, xmlCard, fCardCountry, m_AcceptCards.Country(i))
             Call pCreateU(oDoc, xmlCard, fCardNumber, m_AcceptCards.Card14(i))
             Call pCreateU(oDoc, xmlCard, fCardMail, m_AcceptCards.Mail(i))
-            Call pCreateU(oDoc, xmlCard, fCardLastDate, Convert.ToString(m_AcceptCards.LastDate(i), Globalization.CultureInfo.InvariantCulture))
+            Call pCreateU(oDoc, xmlCard, fCardLastDate, m_AcceptCards.LastDate(i).ToString("o"))
 
             ' Nodo
             ' '<' & fCardID & '>'
@@ -2017,6 +2015,17 @@ Public Class Config
         ' XML
         ' '</' & fTransferCardsID & '>'
         Return xmlNode
+    End Function
+
+    ''' <summary>
+    ''' The dates are written in the round-trip format, which reads back in any culture (SetUILanguage
+    ''' changes the culture between a start's read and its saves). A date an earlier version wrote in
+    ''' the culture of its time is read in the current culture.
+    ''' </summary>
+    Private Shared Function pReadDate(ByVal _Text As String) As Date
+        Dim _Date As Date
+        If Date.TryParseExact(_Text, "o", Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.RoundtripKind, _Date) Then Return _Date
+        Return Convert.ToDateTime(_Text)
     End Function
 
     ''' <summary>
