@@ -159,6 +159,41 @@ Public Class SettingsJobsTests
         End Try
     End Sub
 
+    ' J8's rules: a confirmation that differs from the password is refused and nothing is saved; Set defaults puts the
+    ' template paths; the FTP log goes after the question.
+    <Fact>
+    Public Sub ConfigurationRefusesADifferentConfirmationSetsDefaultsAndClearsTheLog()
+        Dim c As Config = Config.GetInstance()
+        Dim oldAdv As String = c.PasswordOptionsAdv
+        Dim log As String = Config.GetFTPLogFileName
+        Dim oldLog As String = If(IO.File.Exists(log), IO.File.ReadAllText(log), Nothing)
+        IO.Directory.CreateDirectory(Config.GetTemporalFolderFTP)
+        IO.File.WriteAllLines(log, {"01/03/2026 10:00 C_1.TGD", "01/03/2026 10:01 C_2.TGD"})
+        Try
+            Using form As New FrmConfig
+                Assert.Empty(Answering(DialogResult.OK, AddressOf form.Show))
+                form.txtFolder1.Text = "/tmp/obrator/%year%"
+                form.txtFolder2.Text = "/tmp/obrator/%vehicle%"
+                form.CheckedListBoxIDI.SetItemChecked(0, True)
+                form.chkPasswordOptionsAdv.Checked = True
+                form.txtPassword3.Text = "abcd"
+                form.txtPassword4.Text = "abce"
+                Assert.Equal({"ERROR: Las contraseñas introducidas no coinciden."}, Click(form.btnOk, DialogResult.OK))
+                Assert.True(form.Visible)
+                Assert.Equal(oldAdv, c.PasswordOptionsAdv)
+                form.TabControlG.SelectedIndex = 0
+                Click(form.btnSetDefaults, DialogResult.Yes)
+                Assert.Equal("c:\obrator\lite\conductores\%year%\%drivercard%", form.txtFolder1.Text)
+                form.TabControlG.SelectedIndex = 4
+                Assert.Equal(2, form.lvLog.Items.Count)
+                Click(form.btnClearLog, DialogResult.Yes)
+                Assert.False(IO.File.Exists(log))
+            End Using
+        Finally
+            If oldLog IsNot Nothing Then IO.File.WriteAllText(log, oldLog) Else IO.File.Delete(log)
+        End Try
+    End Sub
+
     ' J10: the licence window shows this computer's id in groups, refuses a number License does not validate, and
     ' the central service, asked for the licence, grants none.
     <Fact>
@@ -220,6 +255,27 @@ Public Class SettingsJobsTests
                     End Sub)
                 Assert.Equal("Opciones básicas", main.btnModal.Text)
             End Sub)
+    End Sub
+
+    ' The start password: the main window asks for it before anything else, and closes when it is not given.
+    <Fact>
+    Public Sub MainWindowClosesWithoutTheStartPassword()
+        Dim c As Config = Config.GetInstance()
+        Dim oldIntro As String = c.PasswordIntro, oldAdv As String = c.PasswordOptionsAdv
+        c.fSet_Security("INTRO1", oldAdv)
+        Try
+            WithCentralService(
+                Sub()
+                    Using main As New FrmMain
+                        Dim title As String = Nothing
+                        OnDialog(Of FrmPassword)(AddressOf main.Show, Sub(p) title = p.lblTitle.Text)
+                        Assert.Equal("Introducir la clave de acceso para acceder al programa:", title)
+                        Assert.False(main.Visible)
+                    End Using
+                End Sub)
+        Finally
+            c.fSet_Security(oldIntro, oldAdv)
+        End Try
     End Sub
 
     ' J13 and J16: the Catalan radio button switches GetIDI and the window's texts to Catalan; Exit closes the window.
