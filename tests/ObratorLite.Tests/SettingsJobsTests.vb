@@ -194,29 +194,37 @@ Public Class SettingsJobsTests
         End Try
     End Sub
 
-    ' J10: the licence window shows this computer's id in groups, refuses a number License does not validate, and
-    ' the central service, asked for the licence, grants none.
+    ' J10: the licence window, opened from the main window, shows this computer's id in groups, refuses a number
+    ' License does not validate, and the central service, asked for the licence, grants none; the gate stays.
     <Fact>
     Public Sub LicenceWindowRefusesAMalformedNumberAndTheServiceGrantsNone()
         Dim c As Config = Config.GetInstance()
         Dim oldLicense As String = c.FileLicense
-        WithCentralService(
-            Sub()
-                Using form As New FrmLicense
-                    Assert.Empty(Answering(DialogResult.OK, AddressOf form.Show))
-                    Assert.Equal(Ixtavex.Security.HardwareID.GetVisualHardwareID(c.FileHardwareID), form.lblProductID.Text)
-                    Assert.Matches("^\w{5}-\w{5}-\w{5}-\w{5}$", form.lblProductID.Text)
-                    form.txtLicense1.Text = "ABCDE"
-                    form.txtLicense2.Text = "12345"
-                    form.txtLicense3.Text = "FGHIJ"
-                    form.txtLicense4.Text = "6789"
-                    Assert.False(form.btnOk.Enabled)
-                    Assert.False(form.PicLicense.Visible)
-                    Assert.Empty(Click(form.btnCaptureAuto, DialogResult.OK))
-                    Assert.Equal("6789", form.txtLicense4.Text)
-                    Assert.False(form.btnOk.Enabled)
-                End Using
+        Dim shown As String = Nothing, okAfterTyping As Boolean = True, okAfterService As Boolean = True, typed As String = Nothing
+        Dim messages As List(Of String) = Nothing
+        WithMain(String.Empty,
+            Sub(main)
+                messages = Answering(DialogResult.OK,
+                    Sub() OnDialog(Of FrmLicense)(AddressOf main.btnActiveLicense.PerformClick,
+                        Sub(form)
+                            shown = form.lblProductID.Text
+                            form.txtLicense1.Text = "ABCDE"
+                            form.txtLicense2.Text = "12345"
+                            form.txtLicense3.Text = "FGHIJ"
+                            form.txtLicense4.Text = "6789"
+                            okAfterTyping = form.btnOk.Enabled OrElse form.PicLicense.Visible
+                            form.btnCaptureAuto.PerformClick()
+                            typed = form.txtLicense4.Text
+                            okAfterService = form.btnOk.Enabled
+                        End Sub))
+                Assert.False(main.btnReadCard.Enabled)
             End Sub)
+        Assert.Empty(messages)
+        Assert.Equal(Ixtavex.Security.HardwareID.GetVisualHardwareID(c.FileHardwareID), shown)
+        Assert.Matches("^\w{5}-\w{5}-\w{5}-\w{5}$", shown)
+        Assert.False(okAfterTyping)
+        Assert.Equal("6789", typed)
+        Assert.False(okAfterService)
         Assert.Equal(oldLicense, c.FileLicense)
     End Sub
 
