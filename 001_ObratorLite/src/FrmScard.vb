@@ -401,7 +401,8 @@ Public Class FrmScard
 
 #Region "Init"
     Private Sub pReaderInit()
-        Me.m_ReaderCard = New WinSmartCardReader
+        ' A reader set before Load (a test's) is kept; the program always gets the PC/SC one.
+        If Me.m_ReaderCard Is Nothing Then Me.m_ReaderCard = New WinSmartCardReader
         Me.m_TachoIC = New DigitalTacho.FileTGD.ReadTachoIC(Me.m_ReaderCard)
 
         AddHandler Me.m_TachoIC.OnStartCaptureProcess, AddressOf Me.EventReaderStartOperation

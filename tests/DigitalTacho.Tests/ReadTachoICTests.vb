@@ -9,7 +9,7 @@ Public Class ReadTachoICTests
 
     ''' <summary>A Gen1 driver card download whose EFs have the sizes its application identification gives (12 events and
     ''' 24 faults a type, 13776 bytes of activities, 84 vehicles, 112 places), with one day of activities in one vehicle.</summary>
-    Private Shared Function CardImage() As Byte()
+    Friend Shared Function CardImage() As Byte()
         Return DriverCardFile("GARCÍA", "JUAN",
             DriverActivityData(13776, 0, DailyRecord(Day, 120, Change(2, 7, 0), Change(3, 7, 30), Change(0, 11, 30))).Concat(Record(&H504, 1, New Byte(127) {})).ToArray(),
             SignedRecord(&H505, {CByte(0), CByte(0)}.Concat(VehicleRecord(1000, 1120, Day.AddHours(7), Day.AddHours(12), "1234ABC")).Concat(New Byte(83 * 31 - 1) {}).ToArray()),
@@ -64,7 +64,7 @@ Public Class ReadTachoICTests
     End Sub
 
     ''' <summary>A reader holding one card that answers each command APDU through the function given.</summary>
-    Private Class CardReader
+    Friend Class CardReader
         Implements ISmartCardReader
 
         Private ReadOnly m_Answer As Func(Of Byte(), Byte())

@@ -1,0 +1,74 @@
+Imports System.Windows.Forms
+Imports ObratorLite
+
+''' <summary>The card-reading wizard FrmScard driven through its buttons, opened as FrmMain opens it, with a reader the
+''' test sets in place of the PC/SC one (ReadTachoICTests' reader over the virtual card).</summary>
+Public Class ReadCardJobsTests
+
+    ''' <summary>Shows the wizard over the reader, clicks Next twice (welcome, then read and send) and gives the step it
+    ''' ends on; the central service stand-in of the test, in the folder given, answers the proxy meanwhile.</summary>
+    Private Shared Function RunWizard(ByVal reader As Ixtavex.SmartCardAdapter.ISmartCardReader, ByVal service As String, ByRef errorText As String) As FrmScard.eStep
+        Dim listener As New System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0)
+        listener.Start()
+        Dim port As Integer = CType(listener.LocalEndpoint, System.Net.IPEndPoint).Port
+        listener.Stop()
+        Dim server As New CentralService.Server(port, service)
+        server.Start()
+        Dim settings As ObratorLite.My.MySettings = ObratorLite.My.MySettings.Default
+        Dim oldUrl As Object = settings("ObratorLite_net_tacografo_digital_dt_DTService")
+        settings("ObratorLite_net_tacografo_digital_dt_DTService") = "http://127.0.0.1:" & port & "/dt/obratorService.asmx"
+        Try
+            Using form As New FrmScard
+                GetType(FrmScard).GetField("m_ReaderCard", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(form, reader)
+                form.Show()
+                Assert.Empty(Click(form.btnNext, DialogResult.OK))
+                Assert.Empty(Click(form.btnNext, DialogResult.OK))
+                errorText = If(form.lblError.Visible, form.lblError.Text, Nothing)
+                Return form.ActualStep
+            End Using
+        Finally
+            settings("ObratorLite_net_tacografo_digital_dt_DTService") = oldUrl
+            server.Stop()
+        End Try
+    End Function
+
+    ' J2: the card is read into the driver path (named with its number) and the professional path, kept among the
+    ' accepted cards, the settings reach the central service, and the mail register waits in the mail folder. Without
+    ' a licence no transfer record is made (CommunicateTransferToIxtavex).
+    <Fact>
+    Public Sub WizardReadsTheCardFilesItAndWritesTheMail()
+        Dim archive As String = NewFolder(), pro As String = NewFolder(), service As String = NewFolder()
+        Dim c As Config = Config.GetInstance()
+        Dim oldMail As Object() = {c.MailActive, c.MailInmediate, c.MailTypeTO, c.MailTO, c.MailTypeCC, c.MailCC}
+        c.fSet_Mail(True, False, eMailAccountType.Fixe, "office@example.com", eMailAccountType.Nothing, String.Empty)
+        If IO.Directory.Exists(Config.GetTemporalFolderMail) Then IO.Directory.Delete(Config.GetTemporalFolderMail, True)
+        Dim errorText As String = Nothing
+        Try
+            WithPaths(archive & "\%drivercard%", archive, pro, String.Empty,
+                Sub() Assert.Equal(FrmScard.eStep.Finish, RunWizard(New ReadTachoICTests.CardReader(AddressOf New VirtualTachoCard.TachoCard(ReadTachoICTests.CardImage()).Answer), service, errorText)))
+        Finally
+            c.fSet_Mail(CBool(oldMail(0)), CBool(oldMail(1)), CType(oldMail(2), eMailAccountType), CStr(oldMail(3)), CType(oldMail(4), eMailAccountType), CStr(oldMail(5)))
+        End Try
+        Assert.Null(errorText)
+        Dim written As String = IO.Directory.GetFiles(IO.Path.Combine(archive, CARD_NUMBER_14)).Single
+        Assert.Contains(CARD_NUMBER_14, IO.Path.GetFileName(written))
+        Assert.True(IO.File.Exists(IO.Path.Combine(pro, IO.Path.GetFileName(written))))
+        Assert.True(c.AcceptCards.Exist("ES", CARD_NUMBER_14))
+        Assert.Single(IO.Directory.GetFiles(IO.Path.Combine(service, "settings")))
+        Dim mails As String() = IO.Directory.GetFiles(Config.GetTemporalFolderMail, "mail*.xml")
+        Assert.Contains("office@example.com", IO.File.ReadAllText(mails.Single))
+        IO.Directory.Delete(Config.GetTemporalFolderMail, True)
+    End Sub
+
+    ' A reader whose card has no tachograph application: the read step shows the wizard's error, stays there, and
+    ' nothing is written.
+    <Fact>
+    Public Sub ReaderWithoutCardGivesTheErrorAndWritesNothing()
+        Dim archive As String = NewFolder(), errorText As String = Nothing
+        WithPaths(archive & "\%drivercard%", archive, String.Empty, String.Empty,
+            Sub() Assert.Equal(FrmScard.eStep.GetInfo, RunWizard(New ReadTachoICTests.CardReader(Function(apdu) New Byte() {&H6A, &H82}), NewFolder(), errorText)))
+        Assert.StartsWith("ERROR: No hay ninguna tarjeta", errorText)
+        Assert.Empty(IO.Directory.GetFileSystemEntries(archive))
+    End Sub
+
+End Class
