@@ -58,7 +58,8 @@ Public Class SettingsJobsTests
     ''' advanced-options password, and puts Config back after.</summary>
     Private Shared Sub WithMain(ByVal passwordAdv As String, ByVal test As Action(Of FrmMain))
         Dim c As Config = Config.GetInstance()
-        Dim old As Object() = {c.Languages, c.DefaultLanguage, c.PasswordIntro, c.PasswordOptionsAdv, c.ActualLanguage, c.AdvancedMode}
+        Dim old As Object() = {c.Languages, c.DefaultLanguage, c.PasswordIntro, c.PasswordOptionsAdv, c.ActualLanguage}
+        Dim cultures As Globalization.CultureInfo() = {Threading.Thread.CurrentThread.CurrentCulture, Threading.Thread.CurrentThread.CurrentUICulture}
         Dim both As New LanguageCollection()
         both.Add(eLanguage.CAS)
         both.Add(eLanguage.CAT)
@@ -76,6 +77,8 @@ Public Class SettingsJobsTests
             c.fSet_Language(CType(old(0), LanguageCollection), CType(old(1), eLanguage))
             c.fSet_Security(CStr(old(2)), CStr(old(3)))
             c.ActualLanguage = CType(old(4), eLanguage)
+            Threading.Thread.CurrentThread.CurrentCulture = cultures(0)
+            Threading.Thread.CurrentThread.CurrentUICulture = cultures(1)
         End Try
     End Sub
 
