@@ -457,8 +457,8 @@ Partial Public Class frmInforme
         ClearSelectedFile()
         If lvDrivers.SelectedItems.Count > 0 Then
             lvFilesDriver.Items.Clear()
-            ' SubItems(0).Name is the item's own Name, which pCargaListViews set to the group key.
-            Dim sKey As String = lvDrivers.SelectedItems(0).SubItems(0).Name
+            ' The item's own Name, which pCargaListViews set to the group key (Mono keeps it apart from SubItems(0).Name).
+            Dim sKey As String = lvDrivers.SelectedItems(0).Name
             pCargaListViewArxiu(DigitalTacho.FileTGD.Dictionary.eEquipmentType.DriverCard, sKey)
             ' Safe because a group is only created together with its first file, so every listed
             ' key has at least one row.
@@ -483,7 +483,7 @@ Partial Public Class frmInforme
         ClearSelectedFile()
         If lvVehicles.SelectedItems.Count > 0 Then
             lvFilesVehicle.Items.Clear()
-            Dim sKey As String = lvVehicles.SelectedItems(0).SubItems(0).Name
+            Dim sKey As String = lvVehicles.SelectedItems(0).Name
             pCargaListViewArxiu(DigitalTacho.FileTGD.Dictionary.eEquipmentType.Vehicle, sKey)
             lvFilesVehicle.Items(0).Selected = True
 
@@ -924,15 +924,15 @@ Partial Public Class frmInforme
                     ' empty, that fallback throws too, and the outer handler leaves the selected
                     ' name empty.
                     Try
-                        key = lvFilesDriver.SelectedItems(0).SubItems(0).Name
+                        key = lvFilesDriver.SelectedItems(0).Name
                     Catch ex As System.Exception
-                        key = lvFilesDriver.Items(0).SubItems(0).Name
+                        key = lvFilesDriver.Items(0).Name
                     End Try
                 Else
                     Try
-                        key = lvFilesVehicle.SelectedItems(0).SubItems(0).Name
+                        key = lvFilesVehicle.SelectedItems(0).Name
                     Catch ex As System.Exception
-                        key = lvFilesVehicle.Items(0).SubItems(0).Name
+                        key = lvFilesVehicle.Items(0).Name
                     End Try
                 End If
                 ' The item name holds the position in m_GRP as "group-file"; "3-0" gives group 3,

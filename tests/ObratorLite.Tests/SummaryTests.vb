@@ -1,0 +1,101 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports ObratorLite
+
+''' <summary>The summary window (frmInforme, J6): its lists, the reports of 006 it opens, the HTML view and the export
+''' copy, with a driver file and a vehicle file under the configured paths (run with MONO_IOMAP=all, as the program is).</summary>
+Public Class SummaryTests
+
+    ' The window lists the driver under its card number and the vehicle under its plate. Without a licence the
+    ' selected file stays empty and no action runs; with one, the full analysis previews a document with the card.
+    <Fact>
+    Public Sub ListsDriverAndVehicleAndPreviewsTheDriverAnalysis()
+        WithSummary(eStatusAppEnum.LicenseNotFound,
+            Sub(form)
+                Assert.Equal({CARD_NUMBER_14}, form.lvDrivers.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+                Assert.Equal({"AB-123-CD"}, form.lvVehicles.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+                form.lvDrivers.Items(0).Selected = True
+                Assert.False(form.btnCompleto.Enabled)
+                form.lvDrivers.Items(0).Selected = False
+                Config.GetInstance.StatusApp = eStatusAppEnum.Active
+                form.lvDrivers.Items(0).Selected = True
+                Assert.Contains(CARD_NUMBER_14, Previewing(Sub() Assert.Empty(Click(form.btnCompleto, DialogResult.OK))))
+            End Sub)
+    End Sub
+
+    ' The right-click menu's first item writes the file's summary page (then asks the shell to open it).
+    <Fact>
+    Public Sub HtmlViewWritesAPageWithTheHolder()
+        WithSummary(eStatusAppEnum.Active,
+            Sub(form)
+                form.lvDrivers.Items(0).Selected = True
+                Dim before As String() = IO.Directory.GetFiles(IO.Path.GetTempPath(), "*.html")
+                GetType(frmInforme).GetMethod("MenuRight", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, Nothing)
+                form.ContextMenu.MenuItems(0).PerformClick()
+                Assert.Contains(IO.Directory.GetFiles(IO.Path.GetTempPath(), "*.html").Except(before),
+                                Function(page) IO.File.ReadAllText(page).Contains("GARCIA JUAN"))
+            End Sub)
+    End Sub
+
+    ' The export asks for a target in the save dialog and copies the selected file there.
+    <Fact>
+    Public Sub ExportWritesTheCopy()
+        WithSummary(eStatusAppEnum.Active,
+            Sub(form)
+                form.tabGeneral.SelectedTab = form.tabVehicles
+                form.lvVehicles.Items(0).Selected = True
+                Dim target As String = IO.Path.Combine(NewFolder(), "copy.DDD")
+                Dim dialog As Type = GetType(FileDialog), field As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+                Using timer As New Timer With {.Interval = 50}
+                    ' Mono's save dialog: type the name and press its Save button, as a user does.
+                    AddHandler timer.Tick, Sub()
+                                               If Not Application.OpenForms.Cast(Of Form).Any(Function(f) f.GetType.Name = "DialogForm" AndAlso f.Visible) Then Return
+                                               CType(dialog.GetField("fileNameComboBox", field).GetValue(form.ExportarFicheroDialog), Control).Text = target
+                                               CType(dialog.GetField("openSaveButton", field).GetValue(form.ExportarFicheroDialog), Button).PerformClick()
+                                           End Sub
+                    timer.Start()
+                    Assert.Empty(Click(form.btnExportar, DialogResult.OK))
+                End Using
+                Assert.Equal(VehicleUnitFile(&H11, "AB-123-CD", "VF1ABCDEFGH123456"), IO.File.ReadAllBytes(target))
+            End Sub)
+    End Sub
+
+    ''' <summary>Shows the window over a driver file and a vehicle file in the configured paths, with the licence status
+    ''' given; puts the status back after.</summary>
+    Private Shared Sub WithSummary(ByVal status As eStatusAppEnum, ByVal test As Action(Of frmInforme))
+        Dim root As String = NewFolder()
+        IO.Directory.CreateDirectory(IO.Path.Combine(root, "veh"))
+        IO.File.WriteAllBytes(IO.Path.Combine(root, "C_E123456789012301_JG_20240305_1026.TGD"), DriverCardFile("GARCIA", "JUAN"))
+        IO.File.WriteAllBytes(IO.Path.Combine(root, "veh", "V_20240305_1026_F_AB-123-CD_VF1ABCDEFGH123456.DDD"), VehicleUnitFile(&H11, "AB-123-CD", "VF1ABCDEFGH123456"))
+        Dim c As Config = Config.GetInstance(), old As eStatusAppEnum = c.StatusApp
+        c.StatusApp = status
+        Try
+            WithPaths(root & "\%drivercard%", root & "\veh\%vehicle%", String.Empty, String.Empty,
+                Sub()
+                    Using form As New frmInforme
+                        form.Show()
+                        test(form)
+                    End Using
+                End Sub)
+        Finally
+            c.StatusApp = old
+        End Try
+    End Sub
+
+    ''' <summary>Runs the action, closes the report preview it opens, and gives the previewed document's text.</summary>
+    Private Shared Function Previewing(ByVal action As Action) As String
+        Dim text As String = Nothing
+        Using timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick, Sub()
+                                       For Each preview As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Name = "RibbonFormReport" AndAlso f.Visible).ToList
+                                           text = preview.Controls.Find("PrintControl1", True).Single.Text
+                                           preview.Close()
+                                       Next
+                                   End Sub
+            timer.Start()
+            action()
+        End Using
+        Return text
+    End Function
+
+End Class
