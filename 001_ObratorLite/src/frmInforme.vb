@@ -789,7 +789,7 @@ Partial Public Class frmInforme
                 m_Config.DoSaveFile()
             End If
 
-            Utilities.CreateMailRegister(m_Config.MailTO, m_SelectedFileName, bResumHTML)
+            Utilities.CreateMailRegister(oFInput_Mail.Shared_MailTo, m_SelectedFileName, bResumHTML)
             m_Config.SendMailPendings(True)
 
         End If

@@ -60,6 +60,46 @@ Public Class SummaryTests
             End Sub)
     End Sub
 
+    ' The menu's mail item asks for the address (FrmInputMail) and queues a register to it with the file attached;
+    ' the automatic send that follows finds no server on 127.0.0.1:1 and leaves it queued.
+    <Fact>
+    Public Sub MailQueuesARegisterToTheAddressGiven()
+        WithSummary(eStatusAppEnum.Active,
+            Sub(form)
+                form.lvDrivers.Items(0).Selected = True
+                Dim c As Config = Config.GetInstance()
+                Dim old As Object() = {c.MailActive, c.MailInmediate, c.MailTypeTO, c.MailTO, c.MailTypeCC, c.MailCC, c.MailHostName, c.MailPortNumber, c.MailFrom}
+                c.fSet_Mail(True, False, eMailAccountType.Variable, "office@example.com", eMailAccountType.Nothing, String.Empty)
+                c.fSet_MailCfg("127.0.0.1", 1, "office@example.com", String.Empty, String.Empty, False)
+                Dim queue As String = Config.GetTemporalFolderMail
+                Dim before As String() = If(IO.Directory.Exists(queue), IO.Directory.GetFiles(queue), {})
+                Dim made As String() = {}
+                Try
+                    GetType(frmInforme).GetMethod("MenuRight", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, Nothing)
+                    Using timer As New Timer With {.Interval = 50}
+                        AddHandler timer.Tick, Sub()
+                                                   For Each input As FrmInputMail In Application.OpenForms.OfType(Of FrmInputMail).Where(Function(f) f.Visible).ToList
+                                                       input.txtMailTo.Text = "advisor@example.com"
+                                                       input.btnOk.PerformClick()
+                                                   Next
+                                                   For Each pending As FrmSendMailPdts In Application.OpenForms.OfType(Of FrmSendMailPdts).Where(Function(f) f.Visible).ToList
+                                                       pending.Close()
+                                                   Next
+                                               End Sub
+                        timer.Start()
+                        Answering(DialogResult.OK, AddressOf form.ContextMenu.MenuItems(1).PerformClick)
+                    End Using
+                    made = IO.Directory.GetFiles(queue).Except(before).ToArray
+                    Assert.Contains(made, Function(f) f.EndsWith("C_E123456789012301_JG_20240305_1026.TGD"))
+                    Assert.Contains(made, Function(f) f.EndsWith(".xml") AndAlso IO.File.ReadAllText(f).Contains("advisor@example.com"))
+                Finally
+                    Array.ForEach(made, AddressOf IO.File.Delete)
+                    c.fSet_Mail(CBool(old(0)), CBool(old(1)), CType(old(2), eMailAccountType), CStr(old(3)), CType(old(4), eMailAccountType), CStr(old(5)))
+                    c.fSet_MailCfg(CStr(old(6)), CInt(old(7)), CStr(old(8)), c.MailUserName, c.MailPassword, c.MailEnableSSL)
+                End Try
+            End Sub)
+    End Sub
+
     ''' <summary>Shows the window over a driver file and a vehicle file in the configured paths, with the licence status
     ''' given; puts the status back after.</summary>
     Private Shared Sub WithSummary(ByVal status As eStatusAppEnum, ByVal test As Action(Of frmInforme))
