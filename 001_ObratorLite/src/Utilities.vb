@@ -251,6 +251,8 @@ Friend Class Utilities
 		If resumHTML Then
 			nameFileHTML = Ixtavex.Common.IO.File.GetShortFileName(pathFileTGD)
 			nameFileHTML = Ixtavex.Common.IO.File.ChangeExtension(nameFileHTML, "html")
+			' The mail folder is made here too: MailTXT makes it only after this report is written into it.
+			Ixtavex.Common.IO.Directory.Exists(Config.GetTemporalFolderMail, True)
 			pathFileHTML = Config.GetTemporalFolderMail & "\" & nameFileHTML
 			If (DoWriteNameHTML(pathFileTGD, pathFileHTML) = False) Then Return False
 		End If

@@ -71,4 +71,14 @@ Public Class ReadCardJobsTests
         Assert.Empty(IO.Directory.GetFileSystemEntries(archive))
     End Sub
 
+    ' The summary asked after a read goes into the mail folder with the file, also when that folder is not there yet.
+    <Fact>
+    Public Sub MailRegisterWithSummaryMakesTheMailFolder()
+        If IO.Directory.Exists(Config.GetTemporalFolderMail) Then IO.Directory.Delete(Config.GetTemporalFolderMail, True)
+        Dim card As String = WriteTemp("C_E123456789012301_JG_20240305_1026.TGD", ReadTachoICTests.CardImage())
+        Assert.True(Utilities.CreateMailRegister("office@example.com", card, True))
+        Assert.True(IO.File.Exists(IO.Path.Combine(Config.GetTemporalFolderMail, "C_E123456789012301_JG_20240305_1026.html")))
+        IO.Directory.Delete(Config.GetTemporalFolderMail, True)
+    End Sub
+
 End Class
