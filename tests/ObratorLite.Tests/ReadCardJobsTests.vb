@@ -5,31 +5,43 @@ Imports ObratorLite
 ''' test sets in place of the PC/SC one (ReadTachoICTests' reader over the virtual card).</summary>
 Public Class ReadCardJobsTests
 
-    ''' <summary>Shows the wizard over the reader, clicks Next twice (welcome, then read and send) and gives the step it
-    ''' ends on; the central service stand-in of the test, in the folder given, answers the proxy meanwhile.</summary>
-    Private Shared Function RunWizard(ByVal reader As Ixtavex.SmartCardAdapter.ISmartCardReader, ByVal service As String, ByRef errorText As String) As FrmScard.eStep
+    ''' <summary>Runs the action with the proxy pointed at a central service stand-in keeping its files in the folder given;
+    ''' with no folder, at a port where nothing answers.</summary>
+    Private Shared Sub WithService(ByVal folder As String, ByVal action As Action)
         Dim listener As New System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0)
         listener.Start()
         Dim port As Integer = CType(listener.LocalEndpoint, System.Net.IPEndPoint).Port
         listener.Stop()
-        Dim server As New CentralService.Server(port, service)
-        server.Start()
+        Dim server As CentralService.Server = If(folder Is Nothing, Nothing, New CentralService.Server(port, folder))
+        If server IsNot Nothing Then server.Start()
         Dim settings As ObratorLite.My.MySettings = ObratorLite.My.MySettings.Default
         Dim oldUrl As Object = settings("ObratorLite_net_tacografo_digital_dt_DTService")
         settings("ObratorLite_net_tacografo_digital_dt_DTService") = "http://127.0.0.1:" & port & "/dt/obratorService.asmx"
         Try
-            Using form As New FrmScard
-                GetType(FrmScard).GetField("m_ReaderCard", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(form, reader)
-                form.Show()
-                Assert.Empty(Click(form.btnNext, DialogResult.OK))
-                Assert.Empty(Click(form.btnNext, DialogResult.OK))
-                errorText = If(form.lblError.Visible, form.lblError.Text, Nothing)
-                Return form.ActualStep
-            End Using
+            action()
         Finally
             settings("ObratorLite_net_tacografo_digital_dt_DTService") = oldUrl
-            server.Stop()
+            If server IsNot Nothing Then server.Stop()
         End Try
+    End Sub
+
+    ''' <summary>Shows the wizard over the reader, clicks Next twice (welcome, then read and send) and gives the step it
+    ''' ends on and the error it shows; the central service stand-in keeps its files in the folder given.</summary>
+    Private Shared Function RunWizard(ByVal reader As Ixtavex.SmartCardAdapter.ISmartCardReader, ByVal service As String, ByRef errorText As String) As FrmScard.eStep
+        Dim [step] As FrmScard.eStep, shown As String = Nothing
+        WithService(service,
+            Sub()
+                Using form As New FrmScard
+                    GetType(FrmScard).GetField("m_ReaderCard", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(form, reader)
+                    form.Show()
+                    Assert.Empty(Click(form.btnNext, DialogResult.OK))
+                    Assert.Empty(Click(form.btnNext, DialogResult.OK))
+                    shown = If(form.lblError.Visible, form.lblError.Text, Nothing)
+                    [step] = form.ActualStep
+                End Using
+            End Sub)
+        errorText = shown
+        Return [step]
     End Function
 
     ' J2: the card is read into the driver path (named with its number) and the professional path, kept among the
@@ -79,6 +91,25 @@ Public Class ReadCardJobsTests
         Assert.True(Utilities.CreateMailRegister("office@example.com", card, True))
         Assert.True(IO.File.Exists(IO.Path.Combine(Config.GetTemporalFolderMail, "C_E123456789012301_JG_20240305_1026.html")))
         IO.Directory.Delete(Config.GetTemporalFolderMail, True)
+    End Sub
+
+    ' A transfer record left queued reaches the central service and leaves the queue; with the service away it stays.
+    <Fact>
+    Public Sub QueuedTransferReachesTheServiceOrStaysQueued()
+        Dim c As Config = Config.GetInstance(), service As String = NewFolder()
+        Try
+            c.TransferCards.Add("ES", CARD_NUMBER_14, "GARCIA JUAN", "C_E123456789012301_JG_20240305_1026.TGD")
+            WithService(service, AddressOf Utilities.TransferCardsToCentral)
+            Assert.Equal(0, c.TransferCards.Count)
+            Assert.Contains(vbTab & "ES" & vbTab & CARD_NUMBER_14 & vbTab & "GARCIA JUAN" & vbTab & "C_E123456789012301_JG_20240305_1026.TGD", IO.File.ReadAllText(IO.Path.Combine(service, "transfers.txt")))
+            c.TransferCards.Add("ES", CARD_NUMBER_14, "GARCIA JUAN", "C_E123456789012301_JG_20240305_1026.TGD")
+            WithService(Nothing, AddressOf Utilities.TransferCardsToCentral)
+            Assert.Equal(1, c.TransferCards.Count)
+        Finally
+            While c.TransferCards.Count > 0
+                c.TransferCards.Delete(0)
+            End While
+        End Try
     End Sub
 
 End Class
