@@ -37,6 +37,34 @@ Public Class SummaryTests
             End Sub)
     End Sub
 
+    ' On the vehicles tab the third button gives the detailed speeds; with no acceleration set, the configuration
+    ' window opens first and the report runs once it has stored one.
+    <Fact>
+    Public Sub VehicleSpeedsAskForTheAccelerationFirst()
+        WithSummary(eStatusAppEnum.Active,
+            Sub(form)
+                Dim c As Config = Config.GetInstance(), old As Byte = c.AccelerationKHxS
+                Dim setAcceleration As Action(Of Byte) = Sub(value) c.fSet_Others(c.MaximizedMain, c.ResumAfterTransferCard, String.Empty, c.CountryDefine, c.AdvancedMode, c.AutomaticReading, value, c.IslaInferior2300M2, c.OmplirDiesDescansManual, c.OmetreSegmentsICCiICdelBlocG2, c.CountryCodeCompany)
+                setAcceleration(0)
+                form.tabGeneral.SelectedTab = form.tabVehicles
+                form.lvVehicles.Items(0).Selected = True
+                Try
+                    Using timer As New Timer With {.Interval = 50}
+                        AddHandler timer.Tick, Sub()
+                                                   For Each config As FrmConfig In Application.OpenForms.OfType(Of FrmConfig).Where(Function(f) f.Visible).ToList
+                                                       config.btnOk.PerformClick()
+                                                   Next
+                                               End Sub
+                        timer.Start()
+                        Assert.Contains("AB-123-CD", Previewing(Sub() Assert.Empty(Click(form.btnInfracciones, DialogResult.OK))))
+                    End Using
+                    Assert.NotEqual(0, CInt(c.AccelerationKHxS))
+                Finally
+                    setAcceleration(old)
+                End Try
+            End Sub)
+    End Sub
+
     ' The export asks for a target in the save dialog and copies the selected file there.
     <Fact>
     Public Sub ExportWritesTheCopy()
