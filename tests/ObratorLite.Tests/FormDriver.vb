@@ -47,4 +47,24 @@ Friend Module FormDriver
         End Try
     End Sub
 
+    ''' <summary>Runs the action with the proxy pointed at a central service stand-in keeping its files in the folder given;
+    ''' with no folder, at a port where nothing answers.</summary>
+    Friend Sub WithCentralService(ByVal folder As String, ByVal action As Action)
+        Dim listener As New System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0)
+        listener.Start()
+        Dim port As Integer = CType(listener.LocalEndpoint, System.Net.IPEndPoint).Port
+        listener.Stop()
+        Dim server As CentralService.Server = If(folder Is Nothing, Nothing, New CentralService.Server(port, folder))
+        If server IsNot Nothing Then server.Start()
+        Dim settings As ObratorLite.My.MySettings = ObratorLite.My.MySettings.Default
+        Dim oldUrl As Object = settings("ObratorLite_net_tacografo_digital_dt_DTService")
+        settings("ObratorLite_net_tacografo_digital_dt_DTService") = "http://127.0.0.1:" & port & "/dt/obratorService.asmx"
+        Try
+            action()
+        Finally
+            settings("ObratorLite_net_tacografo_digital_dt_DTService") = oldUrl
+            If server IsNot Nothing Then server.Stop()
+        End Try
+    End Sub
+
 End Module

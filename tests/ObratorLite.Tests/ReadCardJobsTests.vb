@@ -2,34 +2,14 @@ Imports System.Windows.Forms
 Imports ObratorLite
 
 ''' <summary>The card-reading wizard FrmScard driven through its buttons, opened as FrmMain opens it, with a reader the
-''' test sets in place of the PC/SC one (ReadTachoICTests' reader over the virtual card).</summary>
+''' test sets in place of the PC/SC one (TestCard's reader over the virtual card).</summary>
 Public Class ReadCardJobsTests
-
-    ''' <summary>Runs the action with the proxy pointed at a central service stand-in keeping its files in the folder given;
-    ''' with no folder, at a port where nothing answers.</summary>
-    Private Shared Sub WithService(ByVal folder As String, ByVal action As Action)
-        Dim listener As New System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0)
-        listener.Start()
-        Dim port As Integer = CType(listener.LocalEndpoint, System.Net.IPEndPoint).Port
-        listener.Stop()
-        Dim server As CentralService.Server = If(folder Is Nothing, Nothing, New CentralService.Server(port, folder))
-        If server IsNot Nothing Then server.Start()
-        Dim settings As ObratorLite.My.MySettings = ObratorLite.My.MySettings.Default
-        Dim oldUrl As Object = settings("ObratorLite_net_tacografo_digital_dt_DTService")
-        settings("ObratorLite_net_tacografo_digital_dt_DTService") = "http://127.0.0.1:" & port & "/dt/obratorService.asmx"
-        Try
-            action()
-        Finally
-            settings("ObratorLite_net_tacografo_digital_dt_DTService") = oldUrl
-            If server IsNot Nothing Then server.Stop()
-        End Try
-    End Sub
 
     ''' <summary>Shows the wizard over the reader, clicks Next twice (welcome, then read and send) and gives the step it
     ''' ends on and the error it shows; the central service stand-in keeps its files in the folder given.</summary>
     Private Shared Function RunWizard(ByVal reader As Ixtavex.SmartCardAdapter.ISmartCardReader, ByVal service As String, ByRef errorText As String) As FrmScard.eStep
         Dim [step] As FrmScard.eStep, shown As String = Nothing
-        WithService(service,
+        WithCentralService(service,
             Sub()
                 Using form As New FrmScard
                     GetType(FrmScard).GetField("m_ReaderCard", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(form, reader)
@@ -57,7 +37,7 @@ Public Class ReadCardJobsTests
         Dim errorText As String = Nothing
         Try
             WithPaths(archive & "\%drivercard%", archive, pro, String.Empty,
-                Sub() Assert.Equal(FrmScard.eStep.Finish, RunWizard(New ReadTachoICTests.CardReader(AddressOf New VirtualTachoCard.TachoCard(ReadTachoICTests.CardImage()).Answer), service, errorText)))
+                Sub() Assert.Equal(FrmScard.eStep.Finish, RunWizard(New CardReader(AddressOf New VirtualTachoCard.TachoCard(CardImage()).Answer), service, errorText)))
         Finally
             c.fSet_Mail(CBool(oldMail(0)), CBool(oldMail(1)), CType(oldMail(2), eMailAccountType), CStr(oldMail(3)), CType(oldMail(4), eMailAccountType), CStr(oldMail(5)))
         End Try
@@ -78,7 +58,7 @@ Public Class ReadCardJobsTests
     Public Sub ReaderWithoutCardGivesTheErrorAndWritesNothing()
         Dim archive As String = NewFolder(), errorText As String = Nothing
         WithPaths(archive & "\%drivercard%", archive, String.Empty, String.Empty,
-            Sub() Assert.Equal(FrmScard.eStep.GetInfo, RunWizard(New ReadTachoICTests.CardReader(Function(apdu) New Byte() {&H6A, &H82}), NewFolder(), errorText)))
+            Sub() Assert.Equal(FrmScard.eStep.GetInfo, RunWizard(New CardReader(Function(apdu) New Byte() {&H6A, &H82}), NewFolder(), errorText)))
         Assert.StartsWith("ERROR: No hay ninguna tarjeta", errorText)
         Assert.Empty(IO.Directory.GetFileSystemEntries(archive))
     End Sub
@@ -87,7 +67,7 @@ Public Class ReadCardJobsTests
     <Fact>
     Public Sub MailRegisterWithSummaryMakesTheMailFolder()
         If IO.Directory.Exists(Config.GetTemporalFolderMail) Then IO.Directory.Delete(Config.GetTemporalFolderMail, True)
-        Dim card As String = WriteTemp("C_E123456789012301_JG_20240305_1026.TGD", ReadTachoICTests.CardImage())
+        Dim card As String = WriteTemp("C_E123456789012301_JG_20240305_1026.TGD", CardImage())
         Assert.True(Utilities.CreateMailRegister("office@example.com", card, True))
         Assert.True(IO.File.Exists(IO.Path.Combine(Config.GetTemporalFolderMail, "C_E123456789012301_JG_20240305_1026.html")))
         IO.Directory.Delete(Config.GetTemporalFolderMail, True)
@@ -99,11 +79,11 @@ Public Class ReadCardJobsTests
         Dim c As Config = Config.GetInstance(), service As String = NewFolder()
         Try
             c.TransferCards.Add("ES", CARD_NUMBER_14, "GARCIA JUAN", "C_E123456789012301_JG_20240305_1026.TGD")
-            WithService(service, AddressOf Utilities.TransferCardsToCentral)
+            WithCentralService(service, AddressOf Utilities.TransferCardsToCentral)
             Assert.Equal(0, c.TransferCards.Count)
             Assert.Contains(vbTab & "ES" & vbTab & CARD_NUMBER_14 & vbTab & "GARCIA JUAN" & vbTab & "C_E123456789012301_JG_20240305_1026.TGD", IO.File.ReadAllText(IO.Path.Combine(service, "transfers.txt")))
             c.TransferCards.Add("ES", CARD_NUMBER_14, "GARCIA JUAN", "C_E123456789012301_JG_20240305_1026.TGD")
-            WithService(Nothing, AddressOf Utilities.TransferCardsToCentral)
+            WithCentralService(Nothing, AddressOf Utilities.TransferCardsToCentral)
             Assert.Equal(1, c.TransferCards.Count)
         Finally
             While c.TransferCards.Count > 0

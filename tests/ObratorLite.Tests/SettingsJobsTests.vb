@@ -6,26 +6,7 @@ Imports ObratorLite
 ''' each from its own control, with the central service stand-in (which refuses every licence) on 127.0.0.1.</summary>
 Public Class SettingsJobsTests
 
-    Private Const ServiceUrl As String = "ObratorLite_net_tacografo_digital_dt_DTService"
     Private Shared ReadOnly Settings As ObratorLite.My.MySettings = ObratorLite.My.MySettings.Default
-
-    ''' <summary>Runs the test with the proxy pointed at a stand-in central service of its own.</summary>
-    Private Shared Sub WithCentralService(ByVal test As Action)
-        Dim listener As New System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0)
-        listener.Start()
-        Dim port As Integer = CType(listener.LocalEndpoint, System.Net.IPEndPoint).Port
-        listener.Stop()
-        Dim server As New CentralService.Server(port, NewFolder())
-        server.Start()
-        Dim oldUrl As Object = Settings(ServiceUrl)
-        Settings(ServiceUrl) = "http://127.0.0.1:" & port & "/dt/obratorService.asmx"
-        Try
-            test()
-        Finally
-            Settings(ServiceUrl) = oldUrl
-            server.Stop()
-        End Try
-    End Sub
 
     ''' <summary>Runs start, which opens a modal form of type T, and acts on that form once it shows; the form is closed
     ''' after, and what act threw is thrown here.</summary>
@@ -67,7 +48,7 @@ Public Class SettingsJobsTests
         c.fSet_Security(String.Empty, passwordAdv)
         c.ActualLanguage = eLanguage.CAS
         Try
-            WithCentralService(Sub()
+            WithCentralService(NewFolder(), Sub()
                                    Using main As New FrmMain
                                        Assert.Empty(Answering(DialogResult.OK, AddressOf main.Show))
                                        test(main)
@@ -275,7 +256,7 @@ Public Class SettingsJobsTests
         Dim oldIntro As String = c.PasswordIntro, oldAdv As String = c.PasswordOptionsAdv
         c.fSet_Security("INTRO1", oldAdv)
         Try
-            WithCentralService(
+            WithCentralService(NewFolder(),
                 Sub()
                     Using main As New FrmMain
                         Dim title As String = Nothing
