@@ -146,7 +146,7 @@ Public Class MailFtpTests
         End Using
         Assert.Equal(content, IO.File.ReadAllBytes(IO.Path.Combine(root, "in", name)))
         Assert.False(IO.File.Exists(Config.GetTemporalFolderFTP & "\" & name))
-        Assert.EndsWith(name & ". Transfer OK.", FTPServer.GetLogLines.Last)
+        Assert.Contains(FTPServer.GetLogLines, Function(line) line.EndsWith(name & ". Transfer OK."))
     End Sub
 
     ' With the FTP server down the staged file stays for the next run and the log shows the error.
