@@ -2155,6 +2155,7 @@ Public Class Config
         Dim oFrmPendings As New FrmSendMailPdts
         oFrmPendings.Share_Automatic = automatic
         oFrmPendings.ShowDialog()
+        oFrmPendings.Dispose()
     End Sub
 
     Public Function GetDestinationPathXOF(ByVal _CreateDate As Date, ByVal _DriverCard14 As String) As String

@@ -511,7 +511,7 @@ Partial Public Class FrmConfig
     Private Function pCheckDades_Paths() As Boolean
         Dim oTmp As String
 
-        tSave.PathXOF = txtFolder1.Text.Trim.ToLower
+        tSave.PathXOF = txtFolder1.Text.Trim
         If tSave.PathXOF.Length = 0 Then
             TabControlG.SelectTab(0)
             pVisualError(m_Config.GetIDI("Debería seleccionar una carpeta existente.", "Hauria de seleccionar una carpeta existent."))
@@ -529,7 +529,7 @@ Partial Public Class FrmConfig
             End If
         End If
 
-        tSave.PathVEH = txtFolder2.Text.Trim.ToLower
+        tSave.PathVEH = txtFolder2.Text.Trim
         If tSave.PathVEH.Length = 0 Then
             TabControlG.SelectTab(0)
             pVisualError(m_Config.GetIDI("Debería seleccionar una carpeta existente.", "Hauria de seleccionar una carpeta existent."))
@@ -545,7 +545,7 @@ Partial Public Class FrmConfig
             End If
         End If
 
-        oTmp = txtFolderTmp.Text.Trim.ToLower
+        oTmp = txtFolderTmp.Text.Trim
         If oTmp.Length > 0 Then
             If Not Ixtavex.Common.IO.Directory.Exists(oTmp, False) Then
                 TabControlG.SelectTab(0)
@@ -555,8 +555,8 @@ Partial Public Class FrmConfig
             End If
         End If
         tSave.PathTemporal = oTmp
-        ' All three paths were lowercased, so this comparison ignores case. An empty temporary
-        ' folder never matches, because both history paths were already required to be non-empty.
+        ' An empty temporary folder never matches, because both history paths were already required
+        ' to be non-empty.
         If tSave.PathTemporal = tSave.PathXOF Or tSave.PathTemporal = tSave.PathVEH Then
             TabControlG.SelectTab(0)
             pVisualError(m_Config.GetIDI("La carpeta temporal no puede ser la misma que histórico.", "La carpeta temporal no pot ser la mateixa que l'històric."))
@@ -806,10 +806,9 @@ Partial Public Class FrmConfig
         FolderBrowserFile.SelectedPath = originalFolder
         Dim sTmp As String = originalFolder
         If FolderBrowserFile.ShowDialog() = DialogResult.OK Then
-            ' Cancelling the dialog returns the original folder unchanged. A chosen folder is
-            ' lowercased to match the path checks.
+            ' Cancelling the dialog returns the original folder unchanged.
             If FolderBrowserFile.SelectedPath IsNot String.Empty Then
-                sTmp = FolderBrowserFile.SelectedPath.ToLower
+                sTmp = FolderBrowserFile.SelectedPath
             End If
         End If
         Return sTmp

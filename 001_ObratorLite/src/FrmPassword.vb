@@ -20,7 +20,7 @@ Partial Public Class FrmPassword
     End Sub
 
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
-        If txtPassword.Text = Share_Password Then
+        If txtPassword.Text.Trim.ToUpper = Share_Password Then
             Share_bOk = True
             Me.Close()
         Else

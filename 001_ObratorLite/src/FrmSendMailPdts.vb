@@ -194,8 +194,8 @@ Public Class FrmSendMailPdts
                 ' A fresh Message per file stops recipients and attachments carrying over. CC and
                 ' Attach2 are added only when not empty.
                 Message.From = FROM
-                Message.To.Add(mail_txt.To)
-                If mail_txt.CC.Length > 0 Then Message.CC.Add(mail_txt.CC)
+                Message.To.SetNameAndAddresses(mail_txt.To)
+                If mail_txt.CC.Length > 0 Then Message.CC.SetNameAndAddresses(mail_txt.CC)
                 Message.Priority = Ixtavex.Common.Mail.Message.ePriorityType.Normal
                 Message.Subject = mail_txt.Subject
                 Message.BodyHTML = mail_txt.BodyHTML

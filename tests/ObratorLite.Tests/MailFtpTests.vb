@@ -85,7 +85,7 @@ Public Class MailFtpTests
         IO.File.WriteAllText(attach, "card download")
         c.fSet_MailCfg("127.0.0.1", port, "office@example.com", String.Empty, String.Empty, False)
         Try
-            Assert.True(MailTXT.DoWriteMail("driver@example.com", String.Empty, "Obrator files", "<p>A card</p>", attach, String.Empty))
+            Assert.True(MailTXT.DoWriteMail("driver@example.com;fleet@example.com", String.Empty, "Obrator files", "<p>A card</p>", attach, String.Empty))
             Using form As New FrmSendMailPdts With {.Share_Automatic = False}
                 form.Show()
                 Return Click(form.btnOk, DialogResult.OK)
@@ -95,7 +95,7 @@ Public Class MailFtpTests
         End Try
     End Function
 
-    ' J7: the register is sent with its attachment to the configured server, then it and its attachment's copy go.
+    ' J7: the register is sent with its attachment to each address of its list through the configured server, then it and its attachment's copy go.
     <Fact>
     Public Sub PendingMailIsSentWithItsAttachmentAndThenDeleted()
         Dim listener As New TcpListener(IPAddress.Loopback, 0)
@@ -103,6 +103,7 @@ Public Class MailFtpTests
         Assert.Contains(" 1 ", SendPending(CType(listener.LocalEndpoint, IPEndPoint).Port).Single)
         Assert.True(received.Wait(10000))
         Assert.Contains("RCPT TO:<driver@example.com>", received.Result)
+        Assert.Contains("RCPT TO:<fleet@example.com>", received.Result)
         Assert.Contains("Subject: Obrator files", received.Result)
         Assert.Contains(Convert.ToBase64String(Text.Encoding.ASCII.GetBytes("card download")), received.Result)
         Assert.Empty(IO.Directory.GetFiles(Config.GetTemporalFolderMail))

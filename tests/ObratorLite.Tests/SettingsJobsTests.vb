@@ -63,7 +63,7 @@ Public Class SettingsJobsTests
         End Try
     End Sub
 
-    ' J8: what is typed in the configuration window (paths, languages, passwords, country, options, the mail account
+    ' J8: what is typed in the configuration window (paths as typed, capitals kept, languages, passwords, country, options, the mail account
     ' through its own dialog, FTP) is saved encrypted and read back the same by the Config of the next start.
     <Fact>
     Public Sub ConfigurationEditedInTheWindowIsReadBackTheSame()
@@ -119,7 +119,7 @@ Public Class SettingsJobsTests
             Dim read As Config = Nothing
             Assert.Empty(Answering(DialogResult.OK, Sub() read = CType(Activator.CreateInstance(GetType(Config), True), Config)))
             Assert.Equal(#3/25/2026 10:30:00 AM#, created.GetValue(read))
-            Assert.Equal("/tmp/obrator/%year%/%drivercard%", read.PathXOF)
+            Assert.Equal("/tmp/Obrator/%year%/%drivercard%", read.PathXOF)
             Assert.Equal("/tmp/obrator/veh/%vehicle%", read.PathVEH)
             Assert.Equal(pro, read.PathProfessional)
             Assert.Equal({eLanguage.CAS, eLanguage.CAT}, {read.Languages(0), read.Languages(1)})
@@ -224,7 +224,8 @@ Public Class SettingsJobsTests
     End Sub
 
     ' J12: the advanced options ask for their password; a wrong one is refused and the window stays basic, the right
-    ' one switches to advanced. (The button itself stays disabled behind the refused licence: its handler is called.)
+    ' one, typed as in the configuration (which stores it upper-cased), switches to advanced. (The button itself stays
+    ' disabled behind the refused licence: its handler is called.)
     <Fact>
     Public Sub AdvancedModeAsksForThePasswordAndRefusesAWrongOne()
         WithMain("ADV5",
@@ -242,7 +243,7 @@ Public Class SettingsJobsTests
                 Assert.Equal("Opciones avanzadas", main.btnModal.Text)
                 OnDialog(Of FrmPassword)(Sub() CallHandler(main, "btnModal_Click", EventArgs.Empty),
                     Sub(p)
-                        p.txtPassword.Text = "ADV5"
+                        p.txtPassword.Text = "adv5"
                         p.btnOk.PerformClick()
                     End Sub)
                 Assert.Equal("Opciones básicas", main.btnModal.Text)

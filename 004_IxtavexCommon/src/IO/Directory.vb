@@ -117,7 +117,7 @@ Namespace IO
             Try
 
                 '--- Borramos el archivo existente
-                If File.Exists(_PathFileName) Then System.IO.Directory.Delete(_PathFileName)
+                If System.IO.Directory.Exists(_PathFileName) Then System.IO.Directory.Delete(_PathFileName)
 
                 ' Returns True whenever no exception is raised, including when the check finds
                 ' nothing to delete.
