@@ -25,8 +25,9 @@ Public Class ReadCardJobsTests
     End Function
 
     ' J2: the card is read into the driver path (named with its number) and the professional path, kept among the
-    ' accepted cards, the settings reach the central service, and the mail register waits in the mail folder. Without
-    ' a licence no transfer record is made (CommunicateTransferToIxtavex).
+    ' accepted cards, the settings reach the central service, and the mail register waits in the mail folder. Behind the
+    ' gate, the test's own call giving Config the tag of a granted workshop licence (not Customer), the transfer record
+    ' reaches the central service (SaveReg) and leaves the queue.
     <Fact>
     Public Sub WizardReadsTheCardFilesItAndWritesTheMail()
         Dim archive As String = NewFolder(), pro As String = NewFolder(), service As String = NewFolder()
@@ -35,10 +36,13 @@ Public Class ReadCardJobsTests
         c.fSet_Mail(True, False, eMailAccountType.Fixe, "office@example.com", eMailAccountType.Nothing, String.Empty)
         If IO.Directory.Exists(Config.GetTemporalFolderMail) Then IO.Directory.Delete(Config.GetTemporalFolderMail, True)
         Dim errorText As String = Nothing
+        Dim tag As Reflection.FieldInfo = GetType(Config).GetField("m_LicenseTag4", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        tag.SetValue(c, New LicenseTag4("T10A"))
         Try
             WithPaths(archive & "\%drivercard%", archive, pro, String.Empty,
                 Sub() Assert.Equal(FrmScard.eStep.Finish, RunWizard(New CardReader(AddressOf New VirtualTachoCard.TachoCard(CardImage()).Answer), service, errorText)))
         Finally
+            tag.SetValue(c, Nothing)
             c.fSet_Mail(CBool(oldMail(0)), CBool(oldMail(1)), CType(oldMail(2), eMailAccountType), CStr(oldMail(3)), CType(oldMail(4), eMailAccountType), CStr(oldMail(5)))
         End Try
         Assert.Null(errorText)
@@ -47,6 +51,8 @@ Public Class ReadCardJobsTests
         Assert.True(IO.File.Exists(IO.Path.Combine(pro, IO.Path.GetFileName(written))))
         Assert.True(c.AcceptCards.Exist("ES", CARD_NUMBER_14))
         Assert.Single(IO.Directory.GetFiles(IO.Path.Combine(service, "settings")))
+        Assert.Contains(vbTab & "ES" & vbTab & CARD_NUMBER_14 & vbTab, IO.File.ReadAllText(IO.Path.Combine(service, "transfers.txt")))
+        Assert.Equal(0, c.TransferCards.Count)
         Dim mails As String() = IO.Directory.GetFiles(Config.GetTemporalFolderMail, "mail*.xml")
         Assert.Contains("office@example.com", IO.File.ReadAllText(mails.Single))
         IO.Directory.Delete(Config.GetTemporalFolderMail, True)
