@@ -20,9 +20,13 @@ Namespace DevExpress.XtraEditors
         Inherits Button
     End Class
 
+    ''' <summary>A label that sizes to its text, as the suite's does by default.</summary>
     Public Class LabelControl
         Inherits Label
         Public ReadOnly Property Appearance As New AppearanceObject
+        Public Sub New()
+            AutoSize = True
+        End Sub
     End Class
 
     Public Class PanelControl
@@ -164,23 +168,62 @@ Namespace DevExpress.XtraLayout
     Public Class BaseLayoutItem
         Inherits Component
         Implements ISupportInitialize
+        Private _text As String
+        Private _textVisible As Boolean = True
         Public Property Name As String
         Public Property Text As String
+            Get
+                Return _text
+            End Get
+            Set(ByVal value As String)
+                _text = value
+                OnTextChanged()
+            End Set
+        End Property
         Public Property CustomizationFormText As String
         Public Property Location As Point
         Public Property Size As Size
         Public Property TextSize As Size
         Public Property TextToControlDistance As Integer
-        Public Property TextVisible As Boolean = True
+        Public Property TextVisible As Boolean
+            Get
+                Return _textVisible
+            End Get
+            Set(ByVal value As Boolean)
+                _textVisible = value
+                OnTextChanged()
+            End Set
+        End Property
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
+        ''' <summary>Called when the item's text or its visibility changes.</summary>
+        Protected Overridable Sub OnTextChanged()
+        End Sub
     End Class
 
+    ''' <summary>Shows its Text as the caption of its control: a label just left of it, unless TextVisible is off.</summary>
     Public Class LayoutControlItem
         Inherits BaseLayoutItem
+        Private _control As Control
+        Private ReadOnly _caption As New Label With {.AutoSize = True}
         Public Property Control As Control
+            Get
+                Return _control
+            End Get
+            Set(ByVal value As Control)
+                _control = value
+                OnTextChanged()
+            End Set
+        End Property
+        Protected Overrides Sub OnTextChanged()
+            If _control Is Nothing OrElse _control.Parent Is Nothing Then Return
+            _caption.Text = Text
+            _caption.Visible = TextVisible AndAlso Not String.IsNullOrEmpty(Text)
+            _caption.Location = New Point(_control.Left - TextToControlDistance - _caption.PreferredWidth, _control.Top + 3)
+            If _caption.Parent Is Nothing Then _control.Parent.Controls.Add(_caption)
+        End Sub
     End Class
 
     Public Class EmptySpaceItem

@@ -73,6 +73,7 @@ Namespace DevExpress.XtraReports.UI
             If detail IsNot Nothing Then keys.AddRange(detail.SortFields)
             _rows = Sort(_rows, keys)
             If _rows.Count = 0 AndAlso parent IsNot Nothing Then Return
+            If parent IsNot Nothing AndAlso PageBreak = PageBreak.BeforeBand Then root.NewPage()
             If _rows.Count > 0 Then MoveTo(_rows(0))
             If root Is Me Then root.PrintPageHeaders()
             For Each b As ReportHeaderBand In Bands.OfType(Of ReportHeaderBand)
@@ -83,6 +84,7 @@ Namespace DevExpress.XtraReports.UI
             For Each b As ReportFooterBand In Bands.OfType(Of ReportFooterBand)
                 PrintBand(b, _rows)
             Next
+            If parent IsNot Nothing AndAlso PageBreak = PageBreak.AfterBand Then root.NewPage()
         End Sub
 
         Private Shared Function Sort(ByVal rows As List(Of Object), ByVal keys As List(Of GroupField)) As List(Of Object)
@@ -132,17 +134,21 @@ Namespace DevExpress.XtraReports.UI
             Return header.GroupFields.All(Function(f) Object.Equals(ReportData.GetValue(a, f.FieldName), ReportData.GetValue(b, f.FieldName)))
         End Function
 
-        ''' <summary>Prints a band unless BeforePrint cancels it or leaves it hidden; scope is the rows its summaries cover.</summary>
+        ''' <summary>Prints a band unless BeforePrint cancels it or leaves it hidden; scope is the rows its summaries cover.
+        ''' Its controls' bindings are all applied before their BeforePrint, which may read a sibling's text.</summary>
         Friend Sub PrintBand(ByVal band As Band, ByVal scope As List(Of Object))
             If Not band.RaiseBeforePrint() OrElse Not band.Visible Then Return
             If band.PageBreak = PageBreak.BeforeBand Then _root.NewPage()
+            For Each c As XRControl In band.Controls.ToList()
+                Bind(c, scope)
+            Next
             For Each c As XRControl In band.Controls.ToList()
                 PrintControl(c, scope)
             Next
             If band.PageBreak = PageBreak.AfterBand Then _root.NewPage()
         End Sub
 
-        Private Sub PrintControl(ByVal c As XRControl, ByVal scope As List(Of Object))
+        Private Sub Bind(ByVal c As XRControl, ByVal scope As List(Of Object))
             Dim textBinding As XRBinding = Nothing
             For Each b As XRBinding In c.DataBindings
                 Dim value As Object = BoundValue(GetCurrentRow(), b)
@@ -158,6 +164,12 @@ Namespace DevExpress.XtraReports.UI
             If label IsNot Nothing AndAlso label.Summary.Running <> SummaryRunning.None AndAlso textBinding IsNot Nothing Then
                 label.Summarize(scope.Select(Function(r) BoundValue(r, textBinding)).ToList(), textBinding.FormatString)
             End If
+            For Each child As XRControl In c.Controls.ToList()
+                Bind(child, scope)
+            Next
+        End Sub
+
+        Private Sub PrintControl(ByVal c As XRControl, ByVal scope As List(Of Object))
             If Not c.RaiseBeforePrint() OrElse Not c.Visible Then Return
             Dim ps As PrintingSystem = _root.PrintingSystem
             If TypeOf c Is XRPageBreak Then
@@ -200,10 +212,17 @@ Namespace DevExpress.XtraReports.UI
             Return Math.Max(1, _root.PrintingSystem.Pages.Count)
         End Function
 
-        ''' <summary>A binding's value on a row; a binding with its own data source reads that source's first row.</summary>
+        ''' <summary>A binding's value on a row; a binding with its own data source reads that source's first row. A path
+        ''' that begins with the DataMember of this band or a master ("Flotas.Nombre" under "Flotas") is read on that
+        ''' band's current row.</summary>
         Private Function BoundValue(ByVal row As Object, ByVal b As XRBinding) As Object
             Dim found As Boolean
             If b.DataSource IsNot Nothing Then row = ReportData.Rows(b.DataSource).FirstOrDefault()
+            Dim m As XtraReportBase = Me
+            While m IsNot Nothing AndAlso b.DataSource Is Nothing
+                If m.DataMember <> "" AndAlso If(b.DataMember, "").StartsWith(m.DataMember & ".") Then Return ReportData.GetValue(If(m Is Me, row, m.GetCurrentRow()), b.DataMember.Substring(m.DataMember.Length + 1))
+                m = m._parent
+            End While
             Dim p As XtraReportBase = Me
             While True
                 Dim v As Object = ReportData.Resolve(If(p Is Me, row, p.GetCurrentRow()), b.DataMember, found)

@@ -106,11 +106,8 @@ Namespace DigitalTacho.FileTGD
             Blocks.Clear()
             Errors.Clear()
             Dim records = ReadRecords(_bytes)
-            If records Is Nothing Then
-                HasMajorErrors = True
-                Errors.Add(New ErrorItem("The file is not a driver card download (EF records)."))
-                Return
-            End If
+            ' No download at all: the reader gives up; a damaged block of a real download is only an entry in Errors.
+            If records Is Nothing OrElse records.Count = 0 Then Throw New FormatException("The file is not a driver card download (EF records).")
             For Each record In records
                 Dim type As Integer = record.Key And &HFF
                 If type >= 2 Then Generation = eGenerationTacho.G2

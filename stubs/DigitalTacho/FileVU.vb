@@ -48,10 +48,8 @@ Namespace DigitalTacho.FileTGD
             Data = IO.File.ReadAllBytes(_pathFileName)
             Errors.Clear()
             vuResumHeader = Nothing
-            If Not IsVUFile(Data) Then
-                Errors.Add(New ErrorItem("The file is not a vehicle unit download (TREP blocks)."))
-                Return
-            End If
+            ' No download at all: the reader gives up; a damaged block of a real download is only an entry in Errors.
+            If Not IsVUFile(Data) Then Throw New FormatException("The file is not a vehicle unit download (TREP blocks).")
             Generation = If(Data(1) >= &H21, eGenerationTacho.G2, eGenerationTacho.G1)
             If Data(1) <> &H1 Then Errors.Add(New ErrorItem("The file does not begin with a Gen1 overview block (76 01)."))
             ReadBlocks()

@@ -15,19 +15,25 @@ Public Class DataReportTests
             New itemReportKmsInicioFinPeriodo("FLOTA NORTE", "1234ABC", New Date(2024, 1, 2), New Date(2024, 3, 30), 118000, 120500)} Implements KmsInicioFinPeriodo.IReport.Kilometraje
     End Class
 
-    ''' <summary>One fleet with one driver with one infraction: the object stands for each level.</summary>
+    ''' <summary>One fleet with one driver (who stands for his one infraction too).</summary>
     Private Class PorConductor
-        Implements ResumenInfraccionesPorConductor.IReport, ResumenInfraccionesPorConductor.IFlota, ResumenInfraccionesPorConductor.IConductor, ResumenInfraccionesPorConductor.IInfraccion
-        Public ReadOnly Property FechaInicio As Date = New Date(2024, 3, 4, 6, 0, 0) Implements ResumenInfraccionesPorConductor.IReport.FechaInicio, ResumenInfraccionesPorConductor.IInfraccion.FechaInicio
-        Public ReadOnly Property FechaFin As Date = New Date(2024, 3, 4, 15, 0, 0) Implements ResumenInfraccionesPorConductor.IReport.FechaFin, ResumenInfraccionesPorConductor.IInfraccion.FechaFin
+        Implements ResumenInfraccionesPorConductor.IReport, ResumenInfraccionesPorConductor.IFlota
+        Public ReadOnly Property FechaInicio As Date = New Date(2024, 3, 4, 6, 0, 0) Implements ResumenInfraccionesPorConductor.IReport.FechaInicio
+        Public ReadOnly Property FechaFin As Date = New Date(2024, 3, 4, 15, 0, 0) Implements ResumenInfraccionesPorConductor.IReport.FechaFin
         Public ReadOnly Property Flotas As List(Of ResumenInfraccionesPorConductor.IFlota) = New List(Of ResumenInfraccionesPorConductor.IFlota) From {Me} Implements ResumenInfraccionesPorConductor.IReport.Flotas
         Public ReadOnly Property SaltoDePaginaPorConductor As Boolean Implements ResumenInfraccionesPorConductor.IReport.SaltoDePaginaPorConductor
         Public ReadOnly Property Nombre As String = "FLOTA NORTE" Implements ResumenInfraccionesPorConductor.IFlota.Nombre
-        Public ReadOnly Property Conductores As List(Of ResumenInfraccionesPorConductor.IConductor) = New List(Of ResumenInfraccionesPorConductor.IConductor) From {Me} Implements ResumenInfraccionesPorConductor.IFlota.Conductores
-        Public ReadOnly Property NombreConductor As String = "PEREZ ANA" Implements ResumenInfraccionesPorConductor.IConductor.Nombre
+        Public ReadOnly Property Conductores As List(Of ResumenInfraccionesPorConductor.IConductor) = New List(Of ResumenInfraccionesPorConductor.IConductor) From {New Conductor} Implements ResumenInfraccionesPorConductor.IFlota.Conductores
+    End Class
+
+    Private Class Conductor
+        Implements ResumenInfraccionesPorConductor.IConductor, ResumenInfraccionesPorConductor.IInfraccion
+        Public ReadOnly Property Nombre As String = "PEREZ ANA" Implements ResumenInfraccionesPorConductor.IConductor.Nombre
         Public ReadOnly Property ExternalCode As String = "X7" Implements ResumenInfraccionesPorConductor.IConductor.ExternalCode
         Public ReadOnly Property NombreAndExternalCode As String = "PEREZ ANA (X7)" Implements ResumenInfraccionesPorConductor.IConductor.NombreAndExternalCode
         Public ReadOnly Property Infracciones As List(Of ResumenInfraccionesPorConductor.IInfraccion) = New List(Of ResumenInfraccionesPorConductor.IInfraccion) From {Me} Implements ResumenInfraccionesPorConductor.IConductor.Infracciones
+        Public ReadOnly Property FechaInicio As Date = New Date(2024, 3, 4, 6, 0, 0) Implements ResumenInfraccionesPorConductor.IInfraccion.FechaInicio
+        Public ReadOnly Property FechaFin As Date = New Date(2024, 3, 4, 15, 0, 0) Implements ResumenInfraccionesPorConductor.IInfraccion.FechaFin
         Public ReadOnly Property Infraccion As String = "Conducción ininterrumpida" Implements ResumenInfraccionesPorConductor.IInfraccion.Infraccion
         Public ReadOnly Property DescripcionLimite As String = "04:30h" Implements ResumenInfraccionesPorConductor.IInfraccion.DescripcionLimite
         Public ReadOnly Property DescripcionTiempo As String = "08:30h" Implements ResumenInfraccionesPorConductor.IInfraccion.DescripcionTiempo
@@ -55,6 +61,19 @@ Public Class DataReportTests
         Public ReadOnly Property Gravedad As Integer = 2 Implements ResumenInfraccionesPorGravedad.IInfraccion.Gravedad
     End Class
 
+    ''' <summary>The notices of two fleets, each fleet's list followed by a page break.</summary>
+    Private Class NoticesBreakingAfterFleet
+        Implements AvisosProximasRevisionesDescargas.IReport
+        Public ReadOnly Property Title As String = "Avisos" Implements AvisosProximasRevisionesDescargas.IReport.Title
+        Public ReadOnly Property SubTitle As String = "" Implements AvisosProximasRevisionesDescargas.IReport.SubTitle
+        Public ReadOnly Property BreakAfterFleet As Boolean = True Implements AvisosProximasRevisionesDescargas.IReport.BreakAfterFleet
+        Public ReadOnly Property Flotas As AvisosProximasRevisionesDescargas.IFlota() = {Fleet("FLOTA NORTE", "PEREZ ANA"), Fleet("FLOTA SUR", "LOPEZ LUIS")} Implements AvisosProximasRevisionesDescargas.IReport.Flotas
+        Private Shared Function Fleet(ByVal name As String, ByVal driver As String) As itemReportFlotas
+            Return New itemReportFlotas({New itemReportConductorVehiculo({New itemReportCategoria(
+                {New itemReportAviso("Enviado", New Date(2024, 3, 4, 9, 30, 0), "600111222")}, "Descarga tarjeta")}, driver)}, name)
+        End Function
+    End Class
+
     <Fact>
     Public Sub KmsAtStartAndEndOfPeriod()
         Dim text As String = Preview.Shown(AddressOf factoryReport.getReport(New Kms).DisplayPreview)
@@ -68,7 +87,7 @@ Public Class DataReportTests
     <Fact>
     Public Sub InfractionsPerDriver()
         Dim text As String = Preview.Shown(AddressOf factoryReport.getReport(CType(New PorConductor, ResumenInfraccionesPorConductor.IReport)).DisplayPreview)
-        For Each value As String In {"FLOTA NORTE", "PEREZ ANA (X7)", "04/03/2024 06:00", "Conducción ininterrumpida", "08:30h", "1.001 - 2.000 €"}
+        For Each value As String In {"Flota: FLOTA NORTE", "PEREZ ANA (X7)", "04/03/2024 06:00", "Conducción ininterrumpida", "08:30h", "1.001 - 2.000 €"}
             Assert.Contains(value, text)
         Next
     End Sub
@@ -89,6 +108,10 @@ Public Class DataReportTests
         For Each value As String In {"FLOTA NORTE", "PEREZ ANA", "Descarga tarjeta", "Enviado", "600111222"}
             Assert.Contains(value, text)
         Next
+        ' Asked to break after each fleet, each fleet's notices begin a page.
+        Dim pages As String() = Preview.Shown(AddressOf factoryReport.getReport(New NoticesBreakingAfterFleet).DisplayPreview).Split(vbFormFeed(0))
+        Assert.Single(pages, Function(page) page.Contains("PEREZ ANA") AndAlso Not page.Contains("LOPEZ LUIS"))
+        Assert.Single(pages, Function(page) page.Contains("LOPEZ LUIS") AndAlso Not page.Contains("PEREZ ANA"))
     End Sub
 
     Private Shared Function Gestor(ByVal path As String) As DigitalRules.GestorInfracciones

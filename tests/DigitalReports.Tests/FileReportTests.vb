@@ -104,13 +104,15 @@ Public Class FileReportTests
         Assert.Contains("118" & vbTab & "119", text)
     End Sub
 
-    ' A file that cannot be read gives the error report with the reader's message, whichever report is asked; so does a
-    ' vehicle unit file asked with no acceleration.
+    ' A file that cannot be read, or that holds no download under a download's name, gives the error report with the
+    ' reader's message, whichever report is asked; so does a vehicle unit file asked with no acceleration.
     <Fact>
     Public Sub UnreadableFileGivesTheErrorReport()
         Dim report As IFileReport = FactoryFileReport.getFileReport("/nonexistent/card.ddd", Dictionary.eEquipmentType.Conductor, True, True, 1)
         Dim text As String = Preview.Shown(Sub() report.RunReportAnalysis(eBaremoSancionador.RD560, True, False, False, Spain, Date.MinValue))
         Assert.Contains("/nonexistent/card.ddd", text)
+        report = FactoryFileReport.getFileReport(WriteTemp("C_E123456789012301_JG_20240305_1026.TGD", System.Text.Encoding.ASCII.GetBytes("not a download")), Dictionary.eEquipmentType.Conductor, True, True, 1)
+        Assert.Contains("not a driver card download", Preview.Shown(Sub() report.RunReportInfractions(eBaremoSancionador.RD560, True, False, Spain, Date.MinValue)))
         Dim vu As String = WriteTemp("vu.ddd", VehicleUnitFile(&HF, "1234ABC", "VF1ABCDEFGH123456"))
         report = FactoryFileReport.getFileReport(vu, Dictionary.eEquipmentType.Vehiculo, True, True, 0)
         Assert.Contains("Acceleracion no admitida", Preview.Shown(AddressOf report.RunReportContents))

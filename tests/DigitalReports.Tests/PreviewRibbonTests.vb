@@ -23,6 +23,25 @@ Public Class PreviewRibbonTests
         Assert.Contains("[X]", text)
     End Sub
 
+    ' The document fills the preview window (the ribbon and status bar of the stand-in take no room).
+    <Fact>
+    Public Sub DocumentFillsThePreviewWindow()
+        Dim window As Size, view As Size
+        Using timer As New Windows.Forms.Timer With {.Interval = 50}
+            AddHandler timer.Tick, Sub()
+                                       For Each f As RibbonFormReport In Windows.Forms.Application.OpenForms.OfType(Of RibbonFormReport).ToList()
+                                           window = f.ClientSize
+                                           view = f.Controls.Find("PrintControl1", True).Single.Size
+                                           f.Close()
+                                       Next
+                                   End Sub
+            timer.Start()
+            DirectCast(New repActividades, IPreviewRibbon).ShowPreviewRibbon()
+        End Using
+        Assert.True(window.Width > 200 AndAlso window.Height > 200)
+        Assert.Equal(window, view)
+    End Sub
+
     ' Minutes of each day print as hours, and the week's sum below them.
     <Fact>
     Public Sub AnalisisTiempos()
@@ -34,15 +53,17 @@ Public Class PreviewRibbonTests
         Assert.Contains("09:30", text)
     End Sub
 
-    ' The speeds of an over-speeding incident print.
+    ' The speeds of an over-speeding incident print, the maximum in red (after another incident's, in white).
     <Fact>
     Public Sub Incidencies()
         Dim r As New repIncidencies
-        Dim text As String = Show(r, {New With {.Conductor = "PEREZ ANA", .Matricula = "9999ZZZ", .Descripcion = "Exceso velocidad", .Maxima = 95}},
+        Dim text As String = Show(r, {New With {.Conductor = "PEREZ ANA", .Matricula = "9999ZZZ", .Descripcion = "Otra", .Maxima = 0},
+                                      New With {.Conductor = "PEREZ ANA", .Matricula = "9999ZZZ", .Descripcion = "Exceso velocidad", .Maxima = 95}},
                                   (r.lblConductor, "Conductor"), (r.lblMatricula, "Matricula"), (r.lblDescripcio, "Descripcion"), (r.lblVelocitatMaxima, "Maxima"))
         For Each value As String In {"PEREZ ANA", "9999ZZZ", "Exceso velocidad", "95"}
             Assert.Contains(value, text)
         Next
+        Assert.Equal(Color.FromArgb(167, 0, 67), r.lblVelocitatMaxima.ForeColor)
     End Sub
 
     <Fact>
