@@ -789,9 +789,9 @@ Public Class FrmMain
  
     Private Sub CardTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CardTimer.Tick
         ' After a card read the timer is left at LONG_WAITING_TIME (10000 ms). When the wizard closes
-        ' the timer is turned back on (as Activated does), and the first tick comes after 10 s and only restores the 500 ms interval
-        ' without polling. This gives a 10 s pause before the reader is checked again, e.g. while
-        ' the card is still in the reader.
+        ' the timer is turned back on (as Activated does), and the first tick comes after 10 s and only
+        ' restores the 500 ms interval without polling. This gives a 10 s pause before the reader is
+        ' checked again, e.g. while the card is still in the reader.
         If CardTimer.Interval > NORMAL_WAITING_TIME Then
             CardTimer.Interval = NORMAL_WAITING_TIME
             Exit Sub
