@@ -30,10 +30,13 @@ Public Class ControlActualitzacions
             End If
         End Try
         Dim request As WebRequest = WebRequest.Create(millorDeUrl)
-        Dim response As WebResponse = request.GetResponse
-        'Read the deployment manifest online so we can read its version number directly
-        Dim reader As New IO.StreamReader(response.GetResponseStream, System.Text.Encoding.UTF7)
-        Dim xmlDocument As String = reader.ReadToEnd
+        Dim xmlDocument As String
+        Using response As WebResponse = request.GetResponse
+            'Read the deployment manifest online so we can read its version number directly
+            Using reader As New IO.StreamReader(response.GetResponseStream, System.Text.Encoding.UTF8)
+                xmlDocument = reader.ReadToEnd
+            End Using
+        End Using
         'Extract the value of the version attribute of the application's <assemblyIdentity
         Dim j As Integer = xmlDocument.IndexOf("<assemblyIdentity name=" & Chr(34) & "ObratorLite.application" & _
                                                Chr(34) & " version=")
