@@ -855,7 +855,9 @@ Partial Public Class FrmConfig
         ' the main dialog afterwards keeps them.
         If oForm.Share_Exit Then
             m_Config.fSet_MailCfg(oForm.Share_HostName, oForm.Share_PortNumber, oForm.Share_From, oForm.Share_UserName, oForm.Share_Password, oForm.Share_EnableSSL)
-            m_Config.DoSaveFile()
+            If Not m_Config.DoSaveFile() Then
+                pVisualError(m_Config.GetIDI("No se ha podido guardar la configuración.", "No s'ha pogut desar la configuració."))
+            End If
         End If
         oForm.Dispose()
     End Sub
