@@ -135,6 +135,13 @@ Public Class FrmFormatFiles
 
     End Function
 
+    Private Sub DeleteTempCopy(ByVal _path As String)
+        Try
+            If File.Exists(_path) Then File.Delete(_path)
+        Catch ex As Exception
+        End Try
+    End Sub
+
     Private Sub btnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowseInput.Click
         txtOrigin.Text = pSelectBrowse(lblOrigin.Text, txtOrigin.Text)
         DisplayFilesInFolder(False)
@@ -147,7 +154,7 @@ Public Class FrmFormatFiles
 
         ' The earlier empty check guarantees a length of at least 1. For example, "c:\tacho\"
         ' becomes "c:\tacho".
-        If m_FolderToFormat.Substring(m_FolderToFormat.Length - 1, 1) = "\" Then
+        If m_FolderToFormat.Substring(m_FolderToFormat.Length - 1, 1) = "\" AndAlso Not m_FolderToFormat.EndsWith(":\") Then
             m_FolderToFormat = m_FolderToFormat.Substring(0, m_FolderToFormat.Length - 1)
         End If
 
@@ -253,6 +260,7 @@ Public Class FrmFormatFiles
                     If File.Exists(sFileOut) Then File.Delete(sFileOut)
                     '' lo copiamos
                     File.Copy(sFileTemp, sFileOut)
+                    Dim sTempCopy As String = sFileOut
                     '' lo creamos
                     Dim oFileTGD As IFileInfo
 
@@ -275,6 +283,8 @@ Public Class FrmFormatFiles
 
                     Catch ex As Exception
 
+                    Finally
+                        DeleteTempCopy(sTempCopy)
                     End Try
 
                     '' crear un fichero de vehículo dummy
@@ -285,6 +295,7 @@ Public Class FrmFormatFiles
                     If File.Exists(sFileOut) Then File.Delete(sFileOut)
                     '' lo copiamos
                     File.Copy(sFileTemp, sFileOut)
+                    sTempCopy = sFileOut
                     '' lo creamos
                     Dim oFileTGD_vu As IFileInfo
 
@@ -306,6 +317,8 @@ Public Class FrmFormatFiles
                         ' without a message.
                         Continue For
 
+                    Finally
+                        DeleteTempCopy(sTempCopy)
                     End Try
 
                 End If
@@ -391,8 +404,9 @@ Public Class FrmFormatFiles
 
         Next
 
-        ' RunWorkerAsync throws if the worker is still busy from an earlier call.
-        bgrWorker.RunWorkerAsync()
+        ' A worker still busy from an earlier call is left to finish; the files staged now wait in
+        ' the folder for the next send.
+        If Not bgrWorker.IsBusy Then bgrWorker.RunWorkerAsync()
 
     End Sub
 
