@@ -66,7 +66,7 @@ Public Class FrmImportFiles
 
         ' A trailing backslash is removed, e.g. "c:\tacho\" becomes "c:\tacho", so later paths can
         ' be built with "\" & name.
-        If m_FolderImport.Substring(m_FolderImport.Length - 1, 1) = "\" Then
+        If m_FolderImport.Substring(m_FolderImport.Length - 1, 1) = "\" AndAlso Not m_FolderImport.EndsWith(":\") Then
             m_FolderImport = m_FolderImport.Substring(0, m_FolderImport.Length - 1)
         End If
 
@@ -157,7 +157,9 @@ Public Class FrmImportFiles
             Next
             ' Sending runs on the background worker from the temporary FTP folder, not from the
             ' original paths, so the dialog is not blocked and the later move does not affect it.
-            bgrWorker.RunWorkerAsync()
+            If Not bgrWorker.IsBusy Then
+                bgrWorker.RunWorkerAsync()
+            End If
         End If
     End Sub
 
@@ -187,9 +189,10 @@ Public Class FrmImportFiles
                     ' With immediate sending, a modal send dialog opens once for every imported
                     ' file.
                     If m_Config.MailInmediate Then
-                        Dim _mailSend As New FrmSendMailPdts
-                        _mailSend.Share_Automatic = True
-                        _mailSend.ShowDialog()
+                        Using _mailSend As New FrmSendMailPdts
+                            _mailSend.Share_Automatic = True
+                            _mailSend.ShowDialog()
+                        End Using
                     End If
                 End If
             End If
@@ -391,8 +394,8 @@ Public Class FrmImportFiles
         grpImportFiles.Text = m_Config.GetIDI("Ficheros seleccionados", "Fitxers selecionats") & ": " & ckLlistaFitxers.CheckedItems.Count
     End Sub
 
-    Private Sub ckLlistaFitxers_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckLlistaFitxers.SelectedValueChanged
-        DisplayNumberOfCheckedItems()
+    Private Sub ckLlistaFitxers_ItemCheck(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckLlistaFitxers.ItemCheck
+        Me.BeginInvoke(New MethodInvoker(AddressOf DisplayNumberOfCheckedItems))
     End Sub
 #End Region
 
