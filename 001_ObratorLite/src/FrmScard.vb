@@ -788,8 +788,14 @@ Public Class FrmScard
         Dim readerCard As New WinSmartCardReader
         Dim tachoIc As New FileTGD.ReadTachoIC(readerCard)
         If tachoIc.DoReaderIDE() Then
+            Me.m_Error = False
+            Me.pIsPossibleTransferToCentral()
             ' leer la tarjeta automáticamente
             Me.m_ActualStep = eStep.DownWelcome
+            If Me.m_Error Then
+                Me.pActiveControls(True)
+                Return
+            End If
             ' The first call runs the whole DownWelcome branch: read, send, and move to Finish
             ' when there is no error. The second call, from Finish, only refreshes the controls.
             Me.GoToNextStep()

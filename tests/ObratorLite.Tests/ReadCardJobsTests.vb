@@ -58,6 +58,53 @@ Public Class ReadCardJobsTests
         IO.Directory.Delete(Config.GetTemporalFolderMail, True)
     End Sub
 
+    ' Automatic reading, with the card already in the reader as the wizard opens, keeps the limit of downloads not yet
+    ' reported: with 20 queued and the central service away, it shows the limit and reads nothing (the virtual card sits
+    ' in pcscd's vpcd reader, where the wizard looks for it).
+    <Fact>
+    Public Sub AutomaticReadingStopsAtTheOfflineLimit()
+        Dim archive As String = NewFolder(), c As Config = Config.GetInstance(), errorText As String = Nothing
+        Dim start As New ProcessStartInfo("mono", """" & GetType(VirtualTachoCard.TachoCard).Assembly.Location & """ """ & WriteTemp("card.bin", CardImage()) & """") With {.UseShellExecute = False}
+        Dim automatic As Reflection.FieldInfo = GetType(Config).GetField("m_AutomaticReading", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim tag As Reflection.FieldInfo = GetType(Config).GetField("m_LicenseTag4", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Using card As Process = Process.Start(start)
+            Try
+                For i As Integer = 1 To 40
+                    If New DigitalTacho.FileTGD.ReadTachoIC(New Ixtavex.SmartCardAdapter.Models.WinSmartCardReader).DoReaderIDE() Then Exit For
+                    Threading.Thread.Sleep(250)
+                Next
+                tag.SetValue(c, New LicenseTag4("T10A"))
+                automatic.SetValue(c, True)
+                For i As Integer = 1 To 20
+                    c.TransferCards.Add("ES", CARD_NUMBER_14, "GARCIA JUAN", "C_E123456789012301_JG_20240305_1026.TGD")
+                Next
+                WithPaths(archive & "\%drivercard%", archive, String.Empty, String.Empty, Sub() WithCentralService(Nothing,
+                    Sub()
+                        Using form As New FrmScard(True)
+                            GetType(FrmScard).GetField("m_ReaderCard", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(form, New CardReader(AddressOf New VirtualTachoCard.TachoCard(CardImage()).Answer))
+                            Answering(DialogResult.OK, Sub()
+                                                           form.Show()
+                                                           While form.CardTimer.Enabled
+                                                               Application.DoEvents()
+                                                           End While
+                                                       End Sub)
+                            errorText = If(form.lblError.Visible, form.lblError.Text, Nothing)
+                            Assert.Equal(FrmScard.eStep.DownWelcome, form.ActualStep)
+                        End Using
+                    End Sub))
+            Finally
+                card.Kill()
+                tag.SetValue(c, Nothing)
+                automatic.SetValue(c, False)
+                While c.TransferCards.Count > 0
+                    c.TransferCards.Delete(0)
+                End While
+            End Try
+        End Using
+        Assert.Contains("off-line", errorText)
+        Assert.Empty(IO.Directory.GetFileSystemEntries(archive))
+    End Sub
+
     ' A reader whose card has no tachograph application: the read step shows the wizard's error, stays there, and
     ' nothing is written.
     <Fact>
