@@ -31,7 +31,7 @@ Public Class ItemComparer
             Return False
         End If
         Select Case _value
-            Case "string", "date", "numeric"
+            Case "string", "date", "number"
                 Return True
         End Select
         Return False
@@ -73,7 +73,7 @@ Public Class ItemComparer
                 dblY = Double.Parse(CType(y, ListViewItem).SubItems(Me.m_columnIdx).Text)
 
                 ' Return the result of the comparison.
-                Return res * CInt(dblY - dblX)
+                Return res * dblX.CompareTo(dblY)
 
             Case Else
                 ' The user wants to sort by string. Leave the strings as they are.
