@@ -101,7 +101,9 @@ Friend Class Utilities
 
 	Private Shared Function pDoInformeHTML(ByVal _PathFileTGD As String) As Boolean
 		' The appended ".html" makes the shell open the report with the default HTML handler.
-		Dim _PathFileHTML As String = Path.GetTempFileName & ".html"
+		Dim _PathFileTemp As String = Path.GetTempFileName
+		System.IO.File.Delete(_PathFileTemp)
+		Dim _PathFileHTML As String = _PathFileTemp & ".html"
 		If pDoWriteNameHTML(_PathFileTGD, _PathFileHTML) = False Then Return False
 		System.Diagnostics.Process.Start(_PathFileHTML)
 		Return True
@@ -162,6 +164,9 @@ Friend Class Utilities
 			End Select
 			_Document.Styles(i).StringStyle = _StringStyle
 		Next
+		_fontTitle.Dispose()
+		_fontNormal.Dispose()
+		_fontSmall.Dispose()
 		_Document.DoWriteHTML(_PathFileOutputHTML)
 		' Success is judged by whether the output file exists afterwards.
 		Return Ixtavex.Common.IO.File.Exists(_PathFileOutputHTML)
