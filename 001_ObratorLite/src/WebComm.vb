@@ -278,6 +278,7 @@ Public Class WebComm
 		_WS.SessionHeaderValue = soapSession
 		_WS.Timeout = 3000
 		Dim _Ret As String = _WS.isAdvertismentActive(fPasswordWeb, _Config.FileHardwareID)
+		_WS.Dispose()
 		' Only a reply starting with "SI" enables it. An empty or Nothing reply, or a call
 		' that throws, gives False.
 		If String.IsNullOrEmpty(_Ret) = False AndAlso _Ret.StartsWith("SI") Then
