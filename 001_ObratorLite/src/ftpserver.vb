@@ -91,8 +91,11 @@ Public Class FTPServer
 
         ftpRequest.ContentLength = fileBuffer.Length
         ftpStream = ftpRequest.GetRequestStream()
-        ftpStream.Write(fileBuffer, 0, fileBuffer.Length)
-        ftpStream.Close()
+        Try
+            ftpStream.Write(fileBuffer, 0, fileBuffer.Length)
+        Finally
+            ftpStream.Close()
+        End Try
 
         ' Waiting for the server response before deleting means a failed transfer throws first and
         ' leaves the local file in place for the next run.
