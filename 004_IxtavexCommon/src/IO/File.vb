@@ -109,6 +109,15 @@ Namespace IO
 									 ByVal _String As String, _
 									 ByVal _Append As Boolean) As Boolean
 
+			Dim xFileBuffer() As Byte
+			Dim xOriginal() As Char = _String.ToCharArray
+			ReDim xFileBuffer(xOriginal.Length - 1)
+			For i As Integer = 0 To xOriginal.Length - 1
+				' One byte per character; codes above 255 make CByte throw, so Write returns
+				' False.
+				xFileBuffer(i) = CByte(AscW(xOriginal(i)))
+			Next
+
 			Dim xFileMode As FileMode
 			If _Append Then
 				xFileMode = FileMode.Append
@@ -119,21 +128,16 @@ Namespace IO
 				xFileMode = FileMode.CreateNew
 			End If
 
-			Dim xFileBuffer() As Byte
-			Dim xOriginal() As Char = _String.ToCharArray
 			' Empty input returns False, after any delete above.
 			If xOriginal.Length = 0 Then Return False
-			ReDim xFileBuffer(xOriginal.Length - 1)
-			For i As Integer = 0 To xOriginal.Length - 1
-				' One byte per character; codes above 255 make CByte throw, so Write returns
-				' False.
-				xFileBuffer(i) = CByte(AscW(xOriginal(i)))
-			Next
 
 			Dim xFileStream As New FileStream(_PathFileName, xFileMode, FileAccess.Write, FileShare.None)
-			xFileStream.Write(xFileBuffer, 0, xFileBuffer.Length)
-			xFileStream.Flush()
-			xFileStream.Close()
+			Try
+				xFileStream.Write(xFileBuffer, 0, xFileBuffer.Length)
+				xFileStream.Flush()
+			Finally
+				xFileStream.Close()
+			End Try
 			Return True
 
 		End Function
