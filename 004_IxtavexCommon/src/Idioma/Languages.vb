@@ -317,7 +317,7 @@ Namespace Idioma
 
                 Case eLanguage.Basque
                     Select Case _Mes
-                        Case 1 : _RET = "Urria"
+                        Case 1 : _RET = "Urtarrilla"
                         Case 2 : _RET = "Otsaila"
                         Case 3 : _RET = "Martzoa"
                         Case 4 : _RET = "Apirila"
@@ -326,7 +326,7 @@ Namespace Idioma
                         Case 7 : _RET = "Uztaila"
                         Case 8 : _RET = "Abuztua"
                         Case 9 : _RET = "Iraila"
-                        Case 10 : _RET = "Urtarrilla"
+                        Case 10 : _RET = "Urria"
                         Case 11 : _RET = "Azaroa"
                         Case 12 : _RET = "Abendua"
                     End Select
