@@ -113,6 +113,19 @@ Public Class MailTests
         Assert.Contains("Subject: Async", sink.Data)
     End Sub
 
+    ' FrmConfigMail's SSL box holds also for a server that takes no user name: this one offers no TLS, so nothing is sent.
+    <Fact>
+    Public Sub SslWithoutUserNameSendsNothingInTheClear()
+        Dim sink As New SmtpSink
+        Dim smtp As SMTP = SMTP.GetInstance
+        smtp.DisConnect()
+        Assert.True(smtp.Connect("127.0.0.1", sink.Port, "", "", True))
+        Dim sent As Boolean = smtp.Send(New Message("a@b.c", "d@e.f", "Secret", "body"))
+        smtp.DisConnect()
+        Assert.False(sent)
+        Assert.Equal("", sink.Data)
+    End Sub
+
     <Fact>
     Public Sub SendToClosedPortFailsWithLastErrorString()
         Dim closed As New TcpListener(IPAddress.Loopback, 0)

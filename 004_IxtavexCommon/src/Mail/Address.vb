@@ -615,10 +615,11 @@ Partial Public Class SMTP
     End Function
 
     ''' <summary>
-    ''' Only drops the client. The stored host and credentials stay readable.
+    ''' Disposes and drops the client. The stored host and credentials stay readable.
     ''' </summary>
     Public Sub DisConnect()
         If m_IsConnected Then
+            m_SmtpClientW.Dispose()
             m_SmtpClientW = Nothing
             m_IsConnected = False
         End If
@@ -643,6 +644,7 @@ Partial Public Class SMTP
                 m_SmtpClientW.UseDefaultCredentials = True
             Catch ex As NotImplementedException
             End Try
+            m_SmtpClientW.EnableSsl = m_EnableSsl
         Else
             m_SmtpClientW.UseDefaultCredentials = False
             Try
