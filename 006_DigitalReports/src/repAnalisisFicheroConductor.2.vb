@@ -48,9 +48,13 @@ Partial Public Class repAnalisisFicheroConductor
                 ' same date can print a different week number on machines with different regional
                 ' settings.
                 Dim intWeekNumber As Integer = ci.Calendar.GetWeekOfYear(BeginDateOfFirstDisk, ci.DateTimeFormat.CalendarWeekRule, ci.DateTimeFormat.FirstDayOfWeek)
+                Dim intWeekYear As Integer = BeginDateOfFirstDisk.Year
+                If BeginDateOfFirstDisk.Month = 1 AndAlso intWeekNumber >= 52 Then
+                    intWeekYear -= 1
+                End If
                 ' Both parts are zero-padded so the text sorts chronologically. For example, year
                 ' 2023 and week 7 print as "2023-07", not "2023-7".
-                e.Value = BeginDateOfFirstDisk.Year.ToString("0000") & "-" & intWeekNumber.ToString("00")
+                e.Value = intWeekYear.ToString("0000") & "-" & intWeekNumber.ToString("00")
             ElseIf e.Column Is cBeginDate Then
                 Dim BeginDateOfFirstDisk As Date = CDate(view.GetRowCellValue(e.RowHandle, "BeginDateOfFirstDisk"))
                 Dim dayString As String = Util.LongDate(BeginDateOfFirstDisk)
