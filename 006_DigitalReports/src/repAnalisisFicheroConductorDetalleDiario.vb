@@ -141,7 +141,11 @@ Public Class repAnalisisFicheroConductorDetalleDiario
             gridSesionesConduccion.DataSource = Nothing
             gridActividades.DataSource = Nothing
             gridEventos.DataSource = Nothing
-            DrawDisk(Nothing, dt.FileTGD.Dictionary.eCardSlotNumber.ConductorIndex) 'draw disc conductor
+            Try
+                DrawDisk(Nothing, dt.FileTGD.Dictionary.eCardSlotNumber.ConductorIndex) 'draw disc conductor
+            Catch exDisk As Exception
+                imgDisc.Image = Nothing
+            End Try
         End Try
     End Sub
 
@@ -306,12 +310,15 @@ Public Class repAnalisisFicheroConductorDetalleDiario
         drawing.ColorTextValues = Color.SteelBlue
 
         Try
-            ' If drawing fails, imgDisc keeps whatever image it already had, either the resource
-            ' image or the previous day's disc.
+            ' If drawing fails, imgDisc is cleared so that no other day's disc is shown.
             drawing.Draw(0, 0, imgSize, imgSize)
         Catch ex As Exception
+            g.Dispose()
+            bmp.Dispose()
+            imgDisc.Image = Nothing
             Exit Sub
         End Try
+        g.Dispose()
         imgDisc.Image = bmp
     End Sub
 #End Region
