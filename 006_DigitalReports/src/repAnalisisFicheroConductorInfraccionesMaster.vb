@@ -34,12 +34,14 @@ Partial Public Class repAnalisisFicheroConductorInfraccionesMaster
 
         ' Each value and its caption label hide together when the field equals String.Empty; with
         ' CanShrink set, the space they take collapses.
-        Me.iDetalle.Visible = (Not infraccion.ArticuloInfraccion = String.Empty)
-        Me.labDetalle.Visible = (Not infraccion.ArticuloInfraccion = String.Empty)
-        Me.iNorma.Visible = (Not infraccion.NormaSancionadora = String.Empty)
-        Me.labNorma.Visible = (Not infraccion.NormaSancionadora = String.Empty)
-        Me.iSancion.Visible = (Not infraccion.ArticuloSancionador = String.Empty)
-        Me.labSancion.Visible = (Not infraccion.ArticuloSancionador = String.Empty)
+        If Not infraccion Is Nothing Then
+            Me.iDetalle.Visible = (Not infraccion.ArticuloInfraccion = String.Empty)
+            Me.labDetalle.Visible = (Not infraccion.ArticuloInfraccion = String.Empty)
+            Me.iNorma.Visible = (Not infraccion.NormaSancionadora = String.Empty)
+            Me.labNorma.Visible = (Not infraccion.NormaSancionadora = String.Empty)
+            Me.iSancion.Visible = (Not infraccion.ArticuloSancionador = String.Empty)
+            Me.labSancion.Visible = (Not infraccion.ArticuloSancionador = String.Empty)
+        End If
 
     End Sub
 
