@@ -10,6 +10,7 @@ Public Class repContenidoFicheroVehiculoVelocidades
     Dim segonActual As Integer
     Dim fechaAnterior As Date
     Dim color As Color
+    Dim fuentePequena As New Font("Trebuchet MS", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point)
 
     'obtenemos el segundo en y los diferenciamos con colores de fondo primero 'Gainsboro' y segundo 'NavajoWhite'
     'vamos avanzando con variable segonActual desde el inicio del dia
@@ -22,9 +23,10 @@ Public Class repContenidoFicheroVehiculoVelocidades
 
         nombreCelda = e.Column.Name
         If nombreCelda.StartsWith("colSpeed") Then
-            ' Relies on each row's BeginTime cell being styled before its speed cells, which
-            ' resets segonActual to -1: Speed_00 is BeginTime+0 s, Speed_59 is +59 s.
-            segonActual += 1 'incrementamos en 1 segundo
+            ' The second is taken from the column's field name and the base time from the
+            ' row's BeginTime: Speed_00 is BeginTime+0 s, Speed_59 is +59 s.
+            segonActual = CInt(e.Column.FieldName.Substring(e.Column.FieldName.Length - 2)) 'segundo de la columna
+            dataArrel = View.GetRowCellValue(e.RowHandle, "BeginTime")
             dataReal = dataArrel.AddSeconds(segonActual)
 
             ' The display text must parse as 0–255, or Convert.ToByte throws.
@@ -38,7 +40,7 @@ Public Class repContenidoFicheroVehiculoVelocidades
             End If
             ' Three-digit speeds drop to 6pt to fit the narrow columns.
             If velocidad > 99 Then
-                e.Appearance.Font = New Font(New System.Drawing.FontFamily("Trebuchet MS"), 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point)
+                e.Appearance.Font = fuentePequena
             End If
             'chequear aceleración
             difVelocitat = Math.Abs((CInt(ultimaVelocitat) - velocidad))
