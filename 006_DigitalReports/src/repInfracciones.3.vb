@@ -274,15 +274,21 @@ Partial Public Class repInfracciones
                 Case colTiempo7.FieldName
                     ' ValorActual and ValorLimite are minutes. They are shown as hours and
                     ' minutes with an "h" suffix.
-                    e.Value = DigitalTacho.Util.GethhmmFromMinutes(infraccionDetalle.ValorActual) & "h"
+                    If (Not (infraccionDetalle Is Nothing)) Then
+                        e.Value = DigitalTacho.Util.GethhmmFromMinutes(infraccionDetalle.ValorActual) & "h"
+                    End If
                 Case colLimite7.FieldName
-                    e.Value = DigitalTacho.Util.GethhmmFromMinutes(infraccionDetalle.ValorLimite) & "h"
+                    If (Not (infraccionDetalle Is Nothing)) Then
+                        e.Value = DigitalTacho.Util.GethhmmFromMinutes(infraccionDetalle.ValorLimite) & "h"
+                    End If
                 Case colInfraccionDetalle7.FieldName
                     If (Not (infraccionDetalle Is Nothing)) Then
                         e.Value = infraccionDetalle.Nombre
                     End If
                 Case colImporte.FieldName
-                    importe = infraccionDetalle.ImporteSancion
+                    If (Not (infraccionDetalle Is Nothing)) Then
+                        importe = infraccionDetalle.ImporteSancion
+                    End If
                     ' Amounts that start with a digit are shown whole. Otherwise only the text
                     ' before the first space is kept; for example, "ABC 300" becomes "ABC".
                     ' Text without a space is also left whole.
