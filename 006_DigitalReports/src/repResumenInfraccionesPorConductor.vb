@@ -104,6 +104,11 @@ Public Class repResumenInfraccionesPorConductor
 
     Private isFirstBand As Boolean = True
 
+    Private Sub repResumenInfraccionesPorConductor_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
+        ' Each new document starts again from the first driver.
+        isFirstBand = True
+    End Sub
+
     Private Sub DetailBandConductor_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles DetailBandConductor.BeforePrint
         ' The break is set on every print, so a value left from an earlier driver never carries
         ' over.
