@@ -28,7 +28,7 @@ Public Class repResumenInfraccionesPorGravedad
         Me.lblInfraccion.BackColor = style.label.backgroundColor.column
         Me.lblLimite.BackColor = style.label.backgroundColor.column
         Me.lblTiempo.BackColor = style.label.backgroundColor.column
-        Me.lblTitulo.BackColor = style.label.backgroundColor.column
+        Me.lblTitulo.BackColor = style.label.backgroundColor.titol
         Me.lblTitulo.Font = style.label.font.titol
 
         Me.lblConductor.Size = New Size(style.label.width.conductor, style.label.height)
@@ -103,7 +103,7 @@ Public Class repResumenInfraccionesPorGravedad
         Try
             Util.PreviewReport(Me, String.Empty, True)
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
