@@ -266,8 +266,10 @@ Namespace DevExpress.XtraReports.UI
             End Get
         End Property
 
-        ''' <summary>Prints the report into its PrintingSystem: page header, the bands over the rows, page footer.</summary>
+        ''' <summary>Prints the report into its PrintingSystem, once its own BeforePrint has run: page header, the bands over
+        ''' the rows, page footer.</summary>
         Public Sub CreateDocument()
+            RaiseBeforePrint()
             PrintingSystem.ClearContent()
             PrintingSystem.PageSettings.Landscape = Landscape
             Run(Me, Nothing)
