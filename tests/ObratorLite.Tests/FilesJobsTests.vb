@@ -5,7 +5,7 @@ Imports ObratorLite
 ''' (run with MONO_IOMAP=all, as the program is: its paths are built with "\").</summary>
 Public Class FilesJobsTests
 
-    ' J4: the import lists the files of the configured name patterns, files each checked one by its content under
+    ' The import lists the files of the configured name patterns, files each checked one by its content under
     ' the driver or vehicle template, copies it to the professional path, and refuses a name it cannot read.
     <Fact>
     Public Sub ImportFilesDriverAndVehicleFilesAndRefusesAnUnknownName()
@@ -29,7 +29,7 @@ Public Class FilesJobsTests
         Assert.Equal({"C_UNKNOWN.TGD"}, IO.Directory.GetFiles(source).Select(Function(f) IO.Path.GetFileName(f)))
     End Sub
 
-    ' J5: each checked file is copied under its name in the chosen convention; a name no convention reads is first
+    ' Each checked file is copied under its name in the chosen convention; a name no convention reads is first
     ' read under the dummy name Builder makes. The originals stay.
     <Fact>
     Public Sub ChangeFormatCopiesUnderTheOtherConventionsName()
@@ -51,7 +51,7 @@ Public Class FilesJobsTests
                      IO.Directory.GetFiles(folder).Select(Function(f) IO.Path.GetFileName(f)).OrderBy(Function(f) f, StringComparer.Ordinal))
     End Sub
 
-    ' J9: the driver and vehicle files under the template roots whose content is older than the date given go.
+    ' The driver and vehicle files under the template roots whose content is older than the date given go.
     <Fact>
     Public Sub DeleteRemovesTheOldFileAndKeepsTheNewOne()
         Dim root As String = NewFolder()

@@ -3,7 +3,7 @@ Imports System.Net.Sockets
 Imports System.Windows.Forms
 Imports ObratorLite
 
-''' <summary>Sending the pending mails (J7) and uploading by FTP (the FTP step of a read or an import, FrmConfig's
+''' <summary>Sending the pending mails and uploading by FTP (the FTP step of a read or an import, FrmConfig's
 ''' FTP test), against servers on 127.0.0.1 that the tests start.</summary>
 Public Class MailFtpTests
 
@@ -95,7 +95,7 @@ Public Class MailFtpTests
         End Try
     End Function
 
-    ' J7: the register is sent with its attachment to each address of its list through the configured server, then it and its attachment's copy go.
+    ' The register is sent with its attachment to each address of its list through the configured server, then it and its attachment's copy go.
     <Fact>
     Public Sub PendingMailIsSentWithItsAttachmentAndThenDeleted()
         Dim listener As New TcpListener(IPAddress.Loopback, 0)
@@ -109,7 +109,7 @@ Public Class MailFtpTests
         Assert.Empty(IO.Directory.GetFiles(Config.GetTemporalFolderMail))
     End Sub
 
-    ' J7: with no server listening the error is shown, nothing counts as sent and the register stays for next time.
+    ' With no server listening the error is shown, nothing counts as sent and the register stays for next time.
     <Fact>
     Public Sub WithTheMailServerDownTheRegisterStays()
         Dim texts As List(Of String) = SendPending(FreePort())
@@ -164,7 +164,7 @@ Public Class MailFtpTests
         Assert.StartsWith("* ", FTPServer.GetLogLines.Last)
     End Sub
 
-    ' J8: FrmConfig's FTP test saves the dialog and uploads its test file to the server typed in.
+    ' FrmConfig's FTP test saves the dialog and uploads its test file to the server typed in.
     <Fact>
     Public Sub FtpTestButtonUploadsTheTestFile()
         Dim root As String = NewFolder(), paths As String = NewFolder(), port As Integer

@@ -24,7 +24,7 @@ Public Class ReadCardJobsTests
         Return [step]
     End Function
 
-    ' J2: the card is read into the driver path (named with its number) and the professional path, kept among the
+    ' The card is read into the driver path (named with its number) and the professional path, kept among the
     ' accepted cards, the settings reach the central service, and the mail register waits in the mail folder. Behind the
     ' gate, the test's own call giving Config the tag of a granted workshop licence (not Customer), the transfer record
     ' reaches the central service (SaveReg) and leaves the queue.

@@ -63,7 +63,7 @@ Public Class SettingsJobsTests
         End Try
     End Sub
 
-    ' J8: what is typed in the configuration window (paths as typed, capitals kept, languages, passwords, country, options, the mail account
+    ' What is typed in the configuration window (paths as typed, capitals kept, languages, passwords, country, options, the mail account
     ' through its own dialog, FTP) is saved encrypted and read back the same by the Config of the next start.
     <Fact>
     Public Sub ConfigurationEditedInTheWindowIsReadBackTheSame()
@@ -143,7 +143,7 @@ Public Class SettingsJobsTests
         End Try
     End Sub
 
-    ' J8's rules: a confirmation that differs from the password is refused and nothing is saved; Set defaults puts the
+    ' The configuration's rules: a confirmation that differs from the password is refused and nothing is saved; Set defaults puts the
     ' template paths; the FTP log goes after the question.
     <Fact>
     Public Sub ConfigurationRefusesADifferentConfirmationSetsDefaultsAndClearsTheLog()
@@ -178,7 +178,7 @@ Public Class SettingsJobsTests
         End Try
     End Sub
 
-    ' J10: the licence window, opened from the main window, shows this computer's id in groups, refuses a number
+    ' The licence window, opened from the main window, shows this computer's id in groups, refuses a number
     ' License does not validate, and the central service, asked for the licence, grants none; the gate stays.
     <Fact>
     Public Sub LicenceWindowRefusesAMalformedNumberAndTheServiceGrantsNone()
@@ -212,7 +212,7 @@ Public Class SettingsJobsTests
         Assert.Equal(oldLicense, c.FileLicense)
     End Sub
 
-    ' J11: no ClickOnce deployment and no published version to be had: no update, and the update form just closes.
+    ' No ClickOnce deployment and no published version to be had: no update, and the update form just closes.
     <Fact>
     Public Sub UpdateCheckFindsNoUpdateAndTheFormCloses()
         Assert.Equal(ControlActualitzacions.eTipusActualitzacio.SenseActualitzacions, ControlActualitzacions.TipusActualitzacio())
@@ -223,7 +223,7 @@ Public Class SettingsJobsTests
         End Using
     End Sub
 
-    ' J12: the advanced options ask for their password; a wrong one is refused and the window stays basic, the right
+    ' The advanced options ask for their password; a wrong one is refused and the window stays basic, the right
     ' one, typed as in the configuration (which stores it upper-cased), switches to advanced. (The button itself stays
     ' disabled behind the refused licence: its handler is called.)
     <Fact>
@@ -271,7 +271,7 @@ Public Class SettingsJobsTests
         End Try
     End Sub
 
-    ' J13 and J16: the Catalan radio button switches GetIDI and the window's texts to Catalan; Exit closes the window.
+    ' The Catalan radio button switches GetIDI and the window's texts to Catalan; Exit closes the window.
     <Fact>
     Public Sub CatalanButtonSwitchesTheLanguageAndExitCloses()
         WithMain(String.Empty,
@@ -288,7 +288,7 @@ Public Class SettingsJobsTests
             End Sub)
     End Sub
 
-    ' J14: the help link of the change-of-format window shows the description of the file names of each convention.
+    ' The help link of the change-of-format window shows the description of the file names of each convention.
     <Fact>
     Public Sub FormatHelpNamesTheFileFormats()
         Dim html As String = Nothing

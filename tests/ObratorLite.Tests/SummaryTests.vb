@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports ObratorLite
 
-''' <summary>The summary window (frmInforme, J6): its lists, the reports of 006 it opens, the HTML view, the export copy
+''' <summary>The summary window (frmInforme): its lists, the reports of 006 it opens, the HTML view, the export copy
 ''' and the mail item, with a driver file and a vehicle file under the configured paths (run with MONO_IOMAP=all, as the
 ''' program is). The central service grants no licence: the tests of the actions begin behind the gate, their own call
 ''' setting the status a granted licence gives (Config's StatusApp), and put it back after.</summary>
