@@ -1,4 +1,0 @@
-Partial Public Class repContenidoFicheroVehiculo
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
