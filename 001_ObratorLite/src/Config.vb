@@ -1471,8 +1471,8 @@ Public Class Config
 
     ''' <summary>
     ''' An empty list becomes CAS alone, with CAS as default. Languages other than CAS and CAT are
-    ''' removed when no translation file exists for them. If the default is no longer in the list,
-    ''' the first entry becomes the default.
+    ''' removed when no translation file exists for them; if that empties the list, CAS is added. If
+    ''' the default is no longer in the list, the first entry becomes the default.
     ''' </summary>
     Private Sub pVerifyLanguagesFile()
         'Recojo el nombre del idioma a cargar
@@ -1500,6 +1500,7 @@ Public Class Config
                 End Select
             Next
         End While
+        If m_LangSelected.Count = 0 Then m_LangSelected.Add(Idioma.eLanguage.CAS)
 
         For i As Integer = 0 To m_LangSelected.Count - 1
             If m_LangSelected(i) = m_DefaultLanguage Then Exit Sub

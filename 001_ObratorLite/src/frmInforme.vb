@@ -695,8 +695,8 @@ Partial Public Class frmInforme
             If ExportarFicheroDialog.ShowDialog = DialogResult.OK Then
                 Try
                     ' Copying a file onto itself is skipped; otherwise the delete below would
-                    ' remove the source.
-                    If m_SelectedFileName <> ExportarFicheroDialog.FileName Then
+                    ' remove the source. Windows paths are compared without regard to case.
+                    If Not String.Equals(m_SelectedFileName, ExportarFicheroDialog.FileName, StringComparison.OrdinalIgnoreCase) Then
                         ' File.Copy without overwrite fails on an existing target, so the target
                         ' is deleted first. Any copy error is ignored without a message.
                         If System.IO.File.Exists(ExportarFicheroDialog.FileName) Then System.IO.File.Delete(ExportarFicheroDialog.FileName)

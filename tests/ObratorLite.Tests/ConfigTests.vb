@@ -31,4 +31,27 @@ Public Class ConfigTests
             ObratorLite.My.MySettings.Default.Save()
         End Try
     End Sub
+
+    ' A saved language whose translation file is gone is dropped at the next start; with none left, Castilian is the
+    ' only and default language, as for a configuration with no languages.
+    <Fact>
+    Public Sub LanguagesWithoutTranslationFileFallBackToCastilian()
+        Dim oConfig As Config = Config.GetInstance()
+        Dim oldLangs As LanguageCollection = oConfig.Languages, oldDefault As Ixtavex.Common.Idioma.eLanguage = oConfig.DefaultLanguage
+        Try
+            oConfig.fSet_Language(New LanguageCollection("eu,gl"), Ixtavex.Common.Idioma.eLanguage.Basque)
+            Assert.True(oConfig.DoSaveFile())
+            ObratorLite.My.MySettings.Default.Save()
+            ObratorLite.My.MySettings.Default.Reload()
+
+            Dim oRead As Config = CType(Activator.CreateInstance(GetType(Config), True), Config)
+            Assert.Equal(1, oRead.Languages.Count)
+            Assert.Equal(Ixtavex.Common.Idioma.eLanguage.CAS, oRead.Languages(0))
+            Assert.Equal(Ixtavex.Common.Idioma.eLanguage.CAS, oRead.DefaultLanguage)
+        Finally
+            oConfig.fSet_Language(oldLangs, oldDefault)
+            oConfig.DoSaveFile()
+            ObratorLite.My.MySettings.Default.Save()
+        End Try
+    End Sub
 End Class
